@@ -1,0 +1,4 @@
+Partial Class Zahlungssystem
+    Inherits System.Windows.Forms.UserControl
+
+End Class
