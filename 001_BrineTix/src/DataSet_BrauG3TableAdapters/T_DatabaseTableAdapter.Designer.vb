@@ -617,7 +617,7 @@ Namespace DataSet_BrauG3TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Devart.Data.SQLite.SQLiteConnection()
-            Me._connection.ConnectionString = Global.BrineTix.My.MySettings.Default.Connection_BrauG3
+            Me._connection.ConnectionString = My.MySettings.Default.Connection_BrauG3
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

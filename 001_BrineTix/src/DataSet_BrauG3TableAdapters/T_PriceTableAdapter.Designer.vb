@@ -475,7 +475,7 @@ Namespace DataSet_BrauG3TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSet_BrauG3.T_PriceDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -488,9 +488,9 @@ Namespace DataSet_BrauG3TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable
+        Public Overloads Overridable Function GetData() As DataSet_BrauG3.T_PriceDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable = New Global.BrineTix.DataSet_BrauG3.T_PriceDataTable()
+            Dim dataTable As DataSet_BrauG3.T_PriceDataTable = New DataSet_BrauG3.T_PriceDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -499,10 +499,10 @@ Namespace DataSet_BrauG3TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetRowByPriceNb(ByVal Param1 As Long) As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable
+        Public Overloads Overridable Function GetRowByPriceNb(ByVal Param1 As Long) As DataSet_BrauG3.T_PriceDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(Param1,Long)
-            Dim dataTable As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable = New Global.BrineTix.DataSet_BrauG3.T_PriceDataTable()
+            Dim dataTable As DataSet_BrauG3.T_PriceDataTable = New DataSet_BrauG3.T_PriceDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -510,14 +510,14 @@ Namespace DataSet_BrauG3TableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As Global.BrineTix.DataSet_BrauG3.T_PriceDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As DataSet_BrauG3.T_PriceDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As Global.BrineTix.DataSet_BrauG3) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As DataSet_BrauG3) As Integer
             Return Me.Adapter.Update(dataSet, "T_Price")
         End Function
         

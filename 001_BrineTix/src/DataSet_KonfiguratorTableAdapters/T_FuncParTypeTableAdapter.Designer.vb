@@ -673,7 +673,7 @@ Namespace DataSet_KonfiguratorTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Devart.Data.SQLite.SQLiteConnection()
-            Me._connection.ConnectionString = Global.BrineTix.My.MySettings.Default.Connection_Konfigurator
+            Me._connection.ConnectionString = My.MySettings.Default.Connection_Konfigurator
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -448,6 +448,316 @@ Namespace DataSet_ProdukteTableAdapters
             End If
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetMaxDosNbByProdNb(ByVal ProdNb As Global.System.Nullable(Of Long)) As Global.System.Nullable(Of Long)
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(8)
+            If (ProdNb.HasValue = true) Then
+                command.Parameters(0).Value = CType(ProdNb.Value,Long)
+            Else
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try 
+                returnValue = CType(command.ExecuteScalar,Global.System.Object)
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing)  _
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                Return New Global.System.Nullable(Of Long)()
+            Else
+                Return New Global.System.Nullable(Of Long)(CType(returnValue,Long))
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function GetMaxKey() As Global.System.Nullable(Of Long)
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(9)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Object
+            Try 
+                returnValue = CType(command.ExecuteScalar,Global.System.Object)
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            If ((returnValue Is Nothing)  _
+                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+                Return New Global.System.Nullable(Of Long)()
+            Else
+                Return New Global.System.Nullable(Of Long)(CType(returnValue,Long))
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, false)>  _
+        Public Overloads Overridable Function InsertRow(ByVal Key As Long, ByVal ProdNb As Global.System.Nullable(Of Long), ByVal DosNb As Global.System.Nullable(Of Long), ByVal Beschreibung As String, ByVal Datum As String, ByVal Zeit As String, ByVal Version As String, ByVal Zuckerausgabe As Global.System.Nullable(Of Long), ByVal Bechergroesse As Global.System.Nullable(Of Long), ByVal DosTyp As Global.System.Nullable(Of Long), ByVal Mixer As Global.System.Nullable(Of Long), ByVal Locked As Global.System.Nullable(Of Boolean), ByVal StartKey As Global.System.Nullable(Of Long), ByVal RowCount As Global.System.Nullable(Of Long), ByVal Zutat1 As Global.System.Nullable(Of Long), ByVal Zutat2 As Global.System.Nullable(Of Long), ByVal Zutat3 As Global.System.Nullable(Of Long), ByVal Zutat4 As Global.System.Nullable(Of Long)) As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(13)
+            command.Parameters(0).Value = CType(Key,Long)
+            If (ProdNb.HasValue = true) Then
+                command.Parameters(1).Value = CType(ProdNb.Value,Long)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (DosNb.HasValue = true) Then
+                command.Parameters(2).Value = CType(DosNb.Value,Long)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (Beschreibung Is Nothing) Then
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(3).Value = CType(Beschreibung,String)
+            End If
+            If (Datum Is Nothing) Then
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(4).Value = CType(Datum,String)
+            End If
+            If (Zeit Is Nothing) Then
+                command.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(5).Value = CType(Zeit,String)
+            End If
+            If (Version Is Nothing) Then
+                command.Parameters(6).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(6).Value = CType(Version,String)
+            End If
+            If (Zuckerausgabe.HasValue = true) Then
+                command.Parameters(7).Value = CType(Zuckerausgabe.Value,Long)
+            Else
+                command.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (Bechergroesse.HasValue = true) Then
+                command.Parameters(8).Value = CType(Bechergroesse.Value,Long)
+            Else
+                command.Parameters(8).Value = Global.System.DBNull.Value
+            End If
+            If (DosTyp.HasValue = true) Then
+                command.Parameters(9).Value = CType(DosTyp.Value,Long)
+            Else
+                command.Parameters(9).Value = Global.System.DBNull.Value
+            End If
+            If (Mixer.HasValue = true) Then
+                command.Parameters(10).Value = CType(Mixer.Value,Long)
+            Else
+                command.Parameters(10).Value = Global.System.DBNull.Value
+            End If
+            If (Locked.HasValue = true) Then
+                command.Parameters(11).Value = CType(Locked.Value,Boolean)
+            Else
+                command.Parameters(11).Value = Global.System.DBNull.Value
+            End If
+            If (StartKey.HasValue = true) Then
+                command.Parameters(12).Value = CType(StartKey.Value,Long)
+            Else
+                command.Parameters(12).Value = Global.System.DBNull.Value
+            End If
+            If (RowCount.HasValue = true) Then
+                command.Parameters(13).Value = CType(RowCount.Value,Long)
+            Else
+                command.Parameters(13).Value = Global.System.DBNull.Value
+            End If
+            If (Zutat1.HasValue = true) Then
+                command.Parameters(14).Value = CType(Zutat1.Value,Long)
+            Else
+                command.Parameters(14).Value = Global.System.DBNull.Value
+            End If
+            If (Zutat2.HasValue = true) Then
+                command.Parameters(15).Value = CType(Zutat2.Value,Long)
+            Else
+                command.Parameters(15).Value = Global.System.DBNull.Value
+            End If
+            If (Zutat3.HasValue = true) Then
+                command.Parameters(16).Value = CType(Zutat3.Value,Long)
+            Else
+                command.Parameters(16).Value = Global.System.DBNull.Value
+            End If
+            If (Zutat4.HasValue = true) Then
+                command.Parameters(17).Value = CType(Zutat4.Value,Long)
+            Else
+                command.Parameters(17).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function UpdateChangesByProdNbAndDosNb(ByVal Beschreibung As String, ByVal Bechergroesse As Global.System.Nullable(Of Long), ByVal DosTyp As Global.System.Nullable(Of Long), ByVal ProdNb As Global.System.Nullable(Of Long), ByVal DosNb As Global.System.Nullable(Of Long)) As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(15)
+            If (Beschreibung Is Nothing) Then
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                command.Parameters(0).Value = CType(Beschreibung,String)
+            End If
+            If (Bechergroesse.HasValue = true) Then
+                command.Parameters(1).Value = CType(Bechergroesse.Value,Long)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (DosTyp.HasValue = true) Then
+                command.Parameters(2).Value = CType(DosTyp.Value,Long)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            If (ProdNb.HasValue = true) Then
+                command.Parameters(3).Value = CType(ProdNb.Value,Long)
+            Else
+                command.Parameters(3).Value = Global.System.DBNull.Value
+            End If
+            If (DosNb.HasValue = true) Then
+                command.Parameters(4).Value = CType(DosNb.Value,Long)
+            Else
+                command.Parameters(4).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function UpdateDosNbByDosNbAndProdNb(ByVal DosNbNew As Global.System.Nullable(Of Long), ByVal DosNbOld As Global.System.Nullable(Of Long), ByVal ProdNb As Global.System.Nullable(Of Long)) As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(17)
+            If (DosNbNew.HasValue = true) Then
+                command.Parameters(0).Value = CType(DosNbNew.Value,Long)
+            Else
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (DosNbOld.HasValue = true) Then
+                command.Parameters(1).Value = CType(DosNbOld.Value,Long)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (ProdNb.HasValue = true) Then
+                command.Parameters(2).Value = CType(ProdNb.Value,Long)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function UpdateKeyByKey(ByVal NewKey As Long, ByVal OldKey As Long) As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(18)
+            command.Parameters(0).Value = CType(NewKey,Long)
+            command.Parameters(1).Value = CType(OldKey,Long)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, false)>  _
+        Public Overloads Overridable Function UpdateLockedByProdNbAndDosNb(ByVal Locked As Global.System.Nullable(Of Boolean), ByVal ProdNb As Global.System.Nullable(Of Long), ByVal DosNb As Global.System.Nullable(Of Long)) As Integer
+            Dim command As Global.Devart.Data.SQLite.SQLiteCommand = Me.CommandCollection(19)
+            If (Locked.HasValue = true) Then
+                command.Parameters(0).Value = CType(Locked.Value,Boolean)
+            Else
+                command.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (ProdNb.HasValue = true) Then
+                command.Parameters(1).Value = CType(ProdNb.Value,Long)
+            Else
+                command.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (DosNb.HasValue = true) Then
+                command.Parameters(2).Value = CType(DosNb.Value,Long)
+            Else
+                command.Parameters(2).Value = Global.System.DBNull.Value
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                command.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
     End Class
     
 End Namespace

@@ -829,5 +829,12 @@ Namespace DataSet_ProdukteTableAdapters
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Devart.Data.SQLite.SQLiteConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.Connection_Produkte_Archiv
+        End Sub
     End Class
 End Namespace

@@ -556,7 +556,7 @@ Namespace DataSet_TexteTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.Devart.Data.SQLite.SQLiteConnection()
-            Me._connection.ConnectionString = Global.BrineTix.My.MySettings.Default.Connection_TexteArchiv
+            Me._connection.ConnectionString = My.MySettings.Default.Connection_TexteArchiv
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
