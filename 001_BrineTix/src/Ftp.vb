@@ -175,7 +175,7 @@ Public Class Ftp
         Dim myStream As Stream
         Dim bSuccess As Boolean = True
 
-        requestFTP = DirectCast(WebRequest.Create("ftp://brau:@192.168.100.200:21/" & sName.ToUpper), FtpWebRequest)
+        requestFTP = DirectCast(WebRequest.Create("ftp://brau:@" & My.Settings.Maschine_Adresse & ":" & My.Settings.Ftp_Port & "/" & sName.ToUpper), FtpWebRequest)
 
         requestFTP.UseBinary = True
         requestFTP.UsePassive = True
@@ -227,7 +227,7 @@ Public Class Ftp
         Dim bFile() As Byte = IO.File.ReadAllBytes(FilePfad)
         Dim requestFTP As FtpWebRequest
 
-        requestFTP = DirectCast(WebRequest.Create("ftp://brau:@192.168.100.200:21/" & fileName), FtpWebRequest)
+        requestFTP = DirectCast(WebRequest.Create("ftp://brau:@" & My.Settings.Maschine_Adresse & ":" & My.Settings.Ftp_Port & "/" & fileName), FtpWebRequest)
         requestFTP.UseBinary = True
         requestFTP.Timeout = 30000
         requestFTP.ReadWriteTimeout = 30000

@@ -205,7 +205,7 @@ Public Class Telnet
 
         If IsNothing(tcpClient) Then
             tcpClient = New TcpClient
-            connectResult = tcpClient.BeginConnect("192.168.100.200", 23, Nothing, Nothing)
+            connectResult = tcpClient.BeginConnect(My.Settings.Maschine_Adresse, My.Settings.Telnet_Port, Nothing, Nothing)
             Timeout = 0
         End If
 

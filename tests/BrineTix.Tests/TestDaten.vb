@@ -1,0 +1,69 @@
+' Helpers for the tests: databases built from the shipped schema-and-seed scripts, and the program
+' started behind its login on a freshly laid-down data folder.
+Imports Devart.Data.SQLite
+Imports BrineTix
+
+' The screens share the program's globals and its one data folder: no two tests at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module TestDaten
+
+    Function RepoRoot() As String
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "Automat.slnx"))
+            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
+        Loop
+        Return dir
+    End Function
+
+    ''' <summary>Writes a new database file from 001_BrineTix/data/&lt;script&gt;.sql and returns its path.</summary>
+    Function NeueDatenbank(script As String) As String
+        Dim db As String = Path.Combine(Path.GetTempPath(), "brinetix-test-" & Guid.NewGuid().ToString("N") & ".db")
+        Dim p As New ProcessStartInfo("sqlite3", """" & db & """") With {.RedirectStandardInput = True, .UseShellExecute = False}
+        Using proc As Process = Process.Start(p)
+            proc.StandardInput.Write(File.ReadAllText(Path.Combine(RepoRoot(), "001_BrineTix", "data", script & ".sql")))
+            proc.StandardInput.Close()
+            proc.WaitForExit()
+            Assert.Equal(0, proc.ExitCode)
+        End Using
+        Return db
+    End Function
+
+    Function Verbindung(db As String) As SQLiteConnection
+        Return New SQLiteConnection With {.ConnectionString = "DataSource=" & db}
+    End Function
+
+    Function Sql(db As String, query As String) As String
+        Dim p As New ProcessStartInfo("sqlite3", """" & db & """ """ & query & """") With {.RedirectStandardOutput = True, .UseShellExecute = False}
+        Using proc As Process = Process.Start(p)
+            Dim out As String = proc.StandardOutput.ReadToEnd().Trim()
+            proc.WaitForExit()
+            Return out
+        End Using
+    End Function
+
+    ''' <summary>The data folder the program uses under Mono (CommonDocuments is empty there).</summary>
+    Public Const Datenordner As String = "/Valrivan/Konfigurator/"
+
+    ''' <summary>Lays the data folder down anew from the shipped scripts.</summary>
+    Sub FrischeDaten()
+        Dim p As New ProcessStartInfo("bash", """" & Path.Combine(RepoRoot(), "001_BrineTix", "data", "install-data.sh") & """ --force") With {.UseShellExecute = False}
+        Using proc As Process = Process.Start(p)
+            proc.WaitForExit()
+            Assert.Equal(0, proc.ExitCode)
+        End Using
+    End Sub
+
+    ''' <summary>Starts the program as it starts itself, with a login stored in Konfigurator.db, and returns the main form.</summary>
+    Function StarteHinterLogin(Optional login As Defines.eLogin = Defines.eLogin.Administrator) As Hauptform
+        FrischeDaten()
+        Sql(Datenordner & "Datenbanken/Konfigurator.db", "UPDATE T_Konfigurator_Property SET Login = " & CInt(login))
+        BrineTix.My.MyProject.Forms.Hauptform.Dispose()
+        Dim anmeldung As New Popup_Login()
+        anmeldung.Show()
+        Application.DoEvents()
+        Return BrineTix.My.MyProject.Forms.Hauptform
+    End Function
+
+End Module
+
