@@ -374,6 +374,11 @@ Public Module Defines
         Reserve
         EBoilerFlowAndGrinder
         EBoilerFlow
+        ''' <summary>
+        ''' Machine without bean products: Service_Optionen hides the bean options for it. Added at
+        ''' the end, so it is 6.
+        ''' </summary>
+        BREWBOY
     End Enum
 
     ''' <summary>
@@ -487,6 +492,198 @@ Public Module Defines
         Direkt_Ventil_Kalt
         Direkt_Mixer
         Direkt_Flow_Ventil_Heiss
+    End Enum
+
+    ''' <summary>
+    ''' The older names of eVideo_State, still used by Grafik_Automat's video events: each member
+    ''' has the value of the eVideo_State member that MainWindow tests for it.
+    ''' </summary>
+    Public Enum eVWTouchState
+        OhneKaution = eVideo_State.Stopped_Kredit
+        Zubereiten = eVideo_State.Stopped_Zubereitung
+        MainMenu = eVideo_State.Stopped_Menu
+        FTP = eVideo_State.Stopped_Uebertragung
+        MitKaution = eVideo_State.Start_KeinKredit
+        Ready = eVideo_State.Start_Ready
+        RestartSychro = eVideo_State.Start_Restart
+        DatabaseSynchro = eVideo_State.Start_DatabaseReceived
+    End Enum
+
+    ''' <summary>
+    ''' Cup parameters read for the recipe text: the cup size of the small, medium and large cup.
+    ''' The same numbers as Service_Dosierung reads for the three cup types (109, 73, 102).
+    ''' </summary>
+    Public Enum eParam
+        Becherdeckel = cPAR_Kleine_Portion
+        Kleiner_Becher = cPAR_Bechergroesse1
+        Grosser_Becher = cPAR_Bechergroesse2
+    End Enum
+
+    ''' <summary>
+    ''' Parameters that have no cPAR_ constant; they follow the last one (153).
+    ''' </summary>
+    Public Enum eParNb
+        Uebersicht_Grosse_Bilder = 154
+        Wartung2_Status_Anzeigen = 155
+    End Enum
+
+    ''' <summary>
+    ''' Start of the mixer property parameters. ParamOffset.MixProp + a ParamMix member is a
+    ''' parameter number.
+    ''' </summary>
+    Public Enum ParamOffset
+        MixProp = 70
+    End Enum
+
+    ''' <summary>
+    ''' Mixer properties, counted from ParamOffset.MixProp: 71 machine type (cPAR_Boiler), 72
+    ''' sugar output (cPAR_Zuckerausgabe), 73 cup size (cPAR_Bechergroesse1).
+    ''' </summary>
+    Public Enum ParamMix
+        Praegemotor = 1
+        Zuckerausgabe = 2
+        Portion = 3
+    End Enum
+
+    ''' <summary>
+    ''' Texts of the touchscreen in T_Text (fGetText). Each has the cTXT_ number of the text with
+    ''' the same meaning; a text without one has a number after the last cTXT_ (279), which
+    ''' fGetText returns as "" until T_Text holds it.
+    ''' </summary>
+    Public Enum eTexte
+        F00Touch_Tastaturplatine = cTXT_Tastatur
+        F00Touch_Taste_We = cTXT_Becher_Unterstellen
+        F01Touch_Softwarefehler_OK_drücken = cTXT_Ok_druecken
+        F02Touch_Bitte_warten_W = cTXT_Bitte_Warten
+        F03Touch_Verbindung_unterbrochen = cTXT_Keine_Verbindung
+        F04Touch_Datenaustausch_prüfen = cTXT_mit_dem_Automat
+        F05Touch_Maschine_startet = cTXT_Vorwaermen
+        F06Touch_Standby1 = cTXT_Nachtabsenkung
+        F07Touch_Standby2 = cTXT_Ausser_Betrieb
+        F08Touch_Datenabgleich = cTXT_Datenbank_Update_laeuft
+        F09Touch_Stickvoll = cTXT_USB_Speicher_voll
+        F10Touch_Stickschreibfehler = cTXT_USB_Schreibfehler
+        F12Touch_ScanVorspuelen = cTXT_Vorspuelen
+        F13Touch_Zubereitung = cTXT_Zubereitung_laeuft
+        F14Touch_Getränk_WA = cTXT_Getraenk_entnehmen
+        F18Touch_Reinigung = cTXT_Reinigung_laeuft
+        F19Touch_Tablettenreinigung = cTXT_Tablette_einlegen
+        F22Touch_USB_Stick_entfernen_und_Automat_aus_und_wieder_einschalten = 280
+        F69Touch_Nachfuellen = cTXT_Boilerfuellung
+    End Enum
+
+    ''' <summary>
+    ''' Texts of the status bar in T_Text (fGetText), numbered like eTexte.
+    ''' </summary>
+    Public Enum eTextNb
+        Becher_entnehmen = cTXT_Becher_entnehmen
+        Beliebige_Taste = 284
+        Bereit = cTXT_Automat_bereit
+        BohnenLeer = cTXT_Bohenbehaelter_leer
+        Bohnen_1_Leer = cTXT_Bohnen_1_leer
+        Bohnen_2_Leer = cTXT_Bohnen_2_leer
+        Boiler_heizt_auf = cTXT_Boiler_heizt_auf
+        Credit = cTXT_Guthaben
+        Credit_SPiele = 282
+        Getraenkewahl = cTXT_Produkt_waehlen
+        Kalibrierung = cTXT_Kalibrierung
+        KeinZahlsystem = 281
+        Kein_Impulsfluss = cTXT_keine_Impulse_Flow
+        Kolben_bewegt_sich_nicht = cTXT_Kolben_bewegt_nicht
+        Nullen = cTXT_Reset
+        Passwort_eingeben = cTXT_Passwort_eingeben
+        Preis = cTXT_Preis_dp
+        Raehmliwerk_leer = cTXT_Keine_Raehmli_mehr
+        STOERUNG = cTXT_FEHLER
+        Schieber_klemmt = cTXT_Schieber_klemmt
+        Testwahl = cTXT_Testwahl
+        TopCup_leer1 = cTXT_Becher_1_leer
+        TopCup_leer2 = cTXT_Becher_2_leer
+        TopLid_defekt1 = cTXT_Lid_1_bewegt_nicht
+        TopLid_defekt2 = cTXT_Lid_2_bewegt_nicht
+        TopLid_leer1 = cTXT_Lid_1_leer
+        TopLid_leer2 = cTXT_Lid_2_leer
+        Umsatz_loeschen = cTXT_Umsatz_reset
+        Ungueltige_Angaben = cTXT_Ungueltiges_Produkt
+        Verkauf_nicht_moeglich = cTXT_Kein_Verkauf_moeglich
+        Verkauf_ohne_Becher_nicht_erlaubt = 283
+        WartungFaellig_1 = cTXT_Wartung2
+        WartungFaellig_2 = cTXT_Wartung2_notwendig
+        Wartung_2_faellig = cTXT_Wartung2_notwendig
+        Wartung_faellig = cTXT_Wartung1_notwendig
+        Zahlsystem_einschieben = cTXT_Geld_einwerfen
+        Zubereitung = cTXT_Zubereitung_laeuft
+    End Enum
+
+    ''' <summary>
+    ''' Captions of the service main menu in T_Text (fGetText).
+    ''' </summary>
+    Public Enum eText
+        Kalibrierung = cTXT_Kalibrierung
+        Umsatz = cTXT_Umsatz
+    End Enum
+
+    ''' <summary>
+    ''' Texts in T_KonfTexte (fGetKonfText reads them by row): the K number is the row.
+    ''' </summary>
+    Public Enum eKonfTexte
+        K132Konfig_Konfig_Aktiv_Rezeptur_Waehlen = 132
+        K135Konfig_AutomatVersionVonAlteVersionNichtUnterStütztVersionOderNeuer = 135
+        K136Konfig_AutomatVersionVonMeisterVersionNichtUnterStütztVersionOderNeuer = 136
+        K148Konfig_UpdateCorrupt = 148
+        K149Konfig_FromStation = 149
+        K153Konfig_Mühle = 153
+        K157Konfig_Becherdeckel = 157
+        K158Konfig_Kleiner_Becher = 158
+        K159Konfig_Grosser_Becher = 159
+        K160Konfig_Service_Touch_Calibrierung = 160
+    End Enum
+
+    ''' <summary>
+    ''' Service page names in the status bar, rows of T_KonfTexte (fGetKonfText): the cTEXT_ row
+    ''' with the same meaning.
+    ''' </summary>
+    Public Enum eKonfTextNb
+        Diagnose = cTEXT_DIAGNOSE
+        Dosierung = cTEXT_DOSIERUNG
+        Ingredients_Rezepturen = cTEXT_REZEPTUREN
+        Optionen = cTEXT_OPTIONEN
+        Preise = cTEXT_PREISE
+        ServiceKey = cTEXT_TECHNIKER
+        TechnischeEinstellungen = cTEXT_EINSTELLUNGEN
+        ZahlsystemManagement = cTEXT_ZAHLSYSTEME
+        Zeitsteuerung = cTEXT_ZEITSTEUERUNG
+    End Enum
+
+    ''' <summary>
+    ''' Captions of the service main menu, rows of T_KonfTexte (fGetKonfText), as eKonfTextNb.
+    ''' </summary>
+    Public Enum eKonfText
+        Diagnose = cTEXT_DIAGNOSE
+        Einstellungen = cTEXT_EINSTELLUNGEN
+        Optionen = cTEXT_OPTIONEN
+        Preisfaktoren = cTEXT_PREISE
+        Rezepturen = cTEXT_REZEPTUREN
+        Zahlsysteme = cTEXT_ZAHLSYSTEME
+        Zeitsteuerung = cTEXT_ZEITSTEUERUNG
+    End Enum
+
+    ''' <summary>
+    ''' Texts of the dosing page, rows of T_KonfTexte (fGetKonfText), as eKonfTextNb.
+    ''' </summary>
+    Public Enum LanguageKonfig
+        ColDosSeq_No_Delay = cTEXT_VERZUG
+        ColDosSeq_No_Duration = cTEXT_DAUER
+        ColDosSeq_No_Function = cTEXT_FUNKTION
+        ColDosSeq_No_Parameter = cTEXT_PARAMETER
+        ErrorMSgMixDosNotFound = cTEXT_DOSIERUNG_NICHT_VORHANDEN
+    End Enum
+
+    ''' <summary>
+    ''' Texts of the dosing page in T_Text (fGetText), numbered like eTexte.
+    ''' </summary>
+    Public Enum TextId
+        MixIngStart = cTXT_Zubereiten
     End Enum
 
 #End Region

@@ -25,7 +25,7 @@ Public Class Direktwahl_Daten
 
     Public Sub New(DirektWahlRow As T_Touch_DirektwahlRow, DirektNb As Integer)
         Dim localDb As New MelreTro.DataSet_KonfiguratorTableAdapters.T_Touch_PresetsTableAdapter
-        Dim localProdDb As New DataSet_ProdG3TableAdapters.T_ProductTableAdapter
+        Dim localProdDb As New DataSet_ProdukteTableAdapters.T_ProductTableAdapter
 
         vDirektWahlRow = DirektWahlRow
 

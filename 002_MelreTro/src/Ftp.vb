@@ -289,7 +289,7 @@ Public Class Ftp
         FileLength = 0
 
 
-        RequestFtp = WebRequest.Create("ftp://brau:@192.168.100.200:21/" & "DbG3.crc".ToUpper)
+        RequestFtp = WebRequest.Create("ftp://brau:@" & My.Settings.Maschine_Adresse & ":" & My.Settings.Ftp_Port & "/" & "DbG3.crc".ToUpper)
         RequestFtp.UseBinary = True
         RequestFtp.UsePassive = True
         RequestFtp.Timeout = 30000
@@ -389,7 +389,7 @@ Public Class Ftp
         Dim Bytes As Integer = 0
         Dim Success As Boolean = True
 
-        RequestFtp = WebRequest.Create("ftp://brau:@192.168.100.200:21/" & sName.ToUpper)
+        RequestFtp = WebRequest.Create("ftp://brau:@" & My.Settings.Maschine_Adresse & ":" & My.Settings.Ftp_Port & "/" & sName.ToUpper)
         RequestFtp.UseBinary = True
         RequestFtp.UsePassive = True
         RequestFtp.Timeout = 30000
@@ -456,7 +456,7 @@ Public Class Ftp
         ' starts.
         Dim File() As Byte = System.IO.File.ReadAllBytes(FilePfad)
 
-        RequestFtp = WebRequest.Create("ftp://brau:@192.168.100.200:21/" & fileName)
+        RequestFtp = WebRequest.Create("ftp://brau:@" & My.Settings.Maschine_Adresse & ":" & My.Settings.Ftp_Port & "/" & fileName)
         RequestFtp.UseBinary = True
         RequestFtp.Timeout = 30000
         RequestFtp.ReadWriteTimeout = 30000

@@ -380,16 +380,16 @@ Module Functions
     ''' </summary>
     Public Function fGetKonfVersion() As String
         Dim wkBrauG3DBTA As MelreTro.DataSet_BrauG3TableAdapters.T_DatabaseTableAdapter
-        Dim wkProdG3DBTA As MelreTro.DataSet_ProdG3TableAdapters.T_InfoTableAdapter
-        Dim wkTextG3DBTA As MelreTro.DataSet_TextG3TableAdapters.T_InfoTableAdapter
+        Dim wkProdG3DBTA As MelreTro.DataSet_ProdukteTableAdapters.T_InfoTableAdapter
+        Dim wkTextG3DBTA As MelreTro.DataSet_TexteTableAdapters.T_InfoTableAdapter
         Dim wkInstallDBTA As MelreTro.DataSet_BrauG3TableAdapters.T_DatabaseTableAdapter
         Dim wkVersion As String
         Dim wkStandort As String
         Dim wkProgrammVersion As String
 
         wkBrauG3DBTA = New MelreTro.DataSet_BrauG3TableAdapters.T_DatabaseTableAdapter()
-        wkProdG3DBTA = New MelreTro.DataSet_ProdG3TableAdapters.T_InfoTableAdapter()
-        wkTextG3DBTA = New MelreTro.DataSet_TextG3TableAdapters.T_InfoTableAdapter()
+        wkProdG3DBTA = New MelreTro.DataSet_ProdukteTableAdapters.T_InfoTableAdapter()
+        wkTextG3DBTA = New MelreTro.DataSet_TexteTableAdapters.T_InfoTableAdapter()
         wkInstallDBTA = New MelreTro.DataSet_BrauG3TableAdapters.T_DatabaseTableAdapter()
         wkVersion = ""
         Try
@@ -671,11 +671,11 @@ Module Functions
         Return sText
     End Function
     Public Function CheckZutat(ByVal Zutat As eZutaten, ByVal ProdNb As Integer) As Boolean
-        Dim wkZutatAnzahlTA As DataSet_ProdG3TableAdapters.T_ProdSequenceTableAdapter
+        Dim wkZutatAnzahlTA As DataSet_ProdukteTableAdapters.T_ProdSequenceTableAdapter
         Dim wkZutatAnzahl As Nullable(Of Long)
         Dim wkFound As Nullable(Of Boolean)
 
-        wkZutatAnzahlTA = New DataSet_ProdG3TableAdapters.T_ProdSequenceTableAdapter()
+        wkZutatAnzahlTA = New DataSet_ProdukteTableAdapters.T_ProdSequenceTableAdapter()
         wkZutatAnzahl = wkZutatAnzahlTA.GetCountByProdNbAndFuncNbAndZutat(ProdNb, 1, Zutat)
         ' A null count makes wkFound Nothing, which does not equal True, so the result is False.
         wkFound = (wkZutatAnzahl > 0)

@@ -11,7 +11,7 @@ Module Globals
     ''' <summary>
     ''' Starts empty, so fGetText returns "" until it is filled.
     ''' </summary>
-    Public gTexteTable As New DataSet_TextG3.T_TextDataTable
+    Public gTexteTable As New DataSet_Texte.T_TextDataTable
     Public gKonfTexteTable As New DataSet_Konfigurator.T_KonfTexteDataTable
     Public gNoUSBUpdate As Boolean = False
     Public gNoKonfigUpdate As Boolean = False

@@ -57,7 +57,7 @@ Public Class GrafikDataStream
         Me.VlcControl.SourceProvider.CreatePlayer(libDirectory, VlcOptions)
         ' This only sets the media. Play is first called on a tick that reaches the Connected
         ' state.
-        VlcControl.SourceProvider.MediaPlayer.SetMedia("udp://@192.168.101.201:1234")
+        VlcControl.SourceProvider.MediaPlayer.SetMedia(My.Settings.Stream_Ziel_Url)
 
         DataStreamTime = 0
         Me.VlcControl.EndInit()
@@ -73,7 +73,7 @@ Public Class GrafikDataStream
                 If Not PingVideoSource.IsBusy Then
                     ' The ping runs in the background, so the flag read below is from the last
                     ' finished ping. On the first tick it is still False.
-                    PingVideoSource.RunWorkerAsync("192.168.101.202")
+                    PingVideoSource.RunWorkerAsync(My.Settings.Stream_Quelle_Adresse)
                 End If
 
                 If PingSuccessful Then
@@ -144,7 +144,7 @@ Public Class GrafikDataStream
     Private Sub PingVideoSourceDoWork(sender As Object, e As DoWorkEventArgs) Handles PingVideoSource.DoWork
         Try
             ' The timeout is in milliseconds. An exception counts as a failed ping.
-            PingSuccessful = My.Computer.Network.Ping("192.168.101.202", 10)
+            PingSuccessful = My.Computer.Network.Ping(My.Settings.Stream_Quelle_Adresse, 10)
         Catch ex As Exception
             PingSuccessful = False
         End Try

@@ -148,7 +148,7 @@ Public Class Grafik_Automat
         Dim TAT_Touch_Layout As New DataSet_BrauG3TableAdapters.T_Touch_LayoutTableAdapter
         Dim TAT_Touch_Seiten As New DataSet_BrauG3TableAdapters.T_Touch_SeitenTableAdapter
         Dim TAT_KonfTexte As New DataSet_KonfiguratorTableAdapters.T_KonfTexteTableAdapter
-        Dim TAT_Texte As New DataSet_TextG3TableAdapters.T_TextTableAdapter
+        Dim TAT_Texte As New DataSet_TexteTableAdapters.T_TextTableAdapter
         Dim DT_Touch_Layout As New DataSet_BrauG3.T_Touch_LayoutDataTable
         Dim DT_Touch_Seiten As New DataSet_BrauG3.T_Touch_SeitenDataTable
         Dim MenuWidth As Integer
@@ -156,7 +156,7 @@ Public Class Grafik_Automat
 
         Me.gStandardBecherInvers = fGetParValue(3)
         Me.gStandardLanguage = fGetParValue(55)
-        If Me.gStandardLanguage = eLanguage.Deutsch Then
+        If Me.gStandardLanguage = eLanguage.German Then
             Globals.gLangString = "Text_1"
         ElseIf Me.gStandardLanguage = eLanguage.French Then
             Globals.gLangString = "Text_2"
@@ -265,7 +265,7 @@ Public Class Grafik_Automat
     Public Sub ReloadTexte(ByVal Language As eLanguage)
         telnetCom.ForceSending()
 
-        If Language = eLanguage.Deutsch Then
+        If Language = eLanguage.German Then
             Globals.gLangString = "Text_1"
         ElseIf Language = eLanguage.French Then
             Globals.gLangString = "Text_2"
@@ -307,7 +307,7 @@ Public Class Grafik_Automat
     Private Sub SetGrafik_Automat(ByVal InhaltObjekt As Object, ByVal MenuTyp As eMenuTyp, ByVal bStatusEnable As Boolean, ByVal DataStreamEnable As Boolean)
 
         If (InhaltObjekt.GetType Is GetType(Uebersicht_Grafik)) AndAlso (telnetCom.RXReadyState = Telnet.eReadyState.LowCredit) Then
-            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Ready
+            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Abort
         End If
 
         Me.Inhalt.Content = InhaltObjekt
@@ -754,7 +754,7 @@ Public Class Grafik_Automat
 
         If Me.Inhalt.Content.GetType Is GetType(Produktwahl_Grafik) Or Me.Inhalt.Content.GetType Is GetType(Uebersicht_Grafik) Then
 
-            If telnetCom.RXReadyState = Telnet.eReadyState.Ready Then
+            If telnetCom.RXReadyState = Telnet.eReadyState.Idle Then
 
                 ReloadTexte(gStandardLanguage)
                 gAktSeite = 1
@@ -798,7 +798,7 @@ Public Class Grafik_Automat
         Dim vTouchOptions As Telnet.eTouchOptions
 
         If telnetCom.RXReadyState = Telnet.eReadyState.LowCredit Then
-            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Ready
+            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Abort
             Exit Sub
         End If
 
@@ -827,16 +827,16 @@ Public Class Grafik_Automat
 
         vTouchOptions = Telnet.eTouchOptions.Normal
         If Data.NoCup Then
-            vTouchOptions += Telnet.eTouchOptions.NoShowCup
+            vTouchOptions += Telnet.eTouchOptions.NoCup
         End If
         If Data.BecherTyp = Produktwahl_Daten.eBecherTyp.Large Then
-            vTouchOptions += Telnet.eTouchOptions.ShowLargeCup
+            vTouchOptions += Telnet.eTouchOptions.Becher_L
         ElseIf Data.BecherTyp = Produktwahl_Daten.eBecherTyp.Small Then
-            vTouchOptions += Telnet.eTouchOptions.ShowSmallCup
+            vTouchOptions += Telnet.eTouchOptions.Becher_S
         End If
         Me.telnetCom.TXOptionen = vTouchOptions
 
-        Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Direktproduktwahl
+        Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.VendGo
 
 
         Me.vZubereitung_Data.Produktwahl_Data = Data.Clone
@@ -849,7 +849,7 @@ Public Class Grafik_Automat
         Dim vTouchOptions As Telnet.eTouchOptions
 
         If telnetCom.RXReadyState = Telnet.eReadyState.LowCredit Then
-            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Ready
+            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Abort
             Exit Sub
         End If
 
@@ -900,16 +900,16 @@ Public Class Grafik_Automat
 
 
         If Data.NoCup Then
-            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.NoShowCup
+            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.NoCup
         End If
         If Data.BecherTyp = Produktwahl_Daten.eBecherTyp.Large Then
-            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.ShowLargeCup
+            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.Becher_L
         ElseIf Data.BecherTyp = Produktwahl_Daten.eBecherTyp.Small Then
-            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.ShowSmallCup
+            vTouchOptions = vTouchOptions + Telnet.eTouchOptions.Becher_S
         End If
         Me.telnetCom.TXOptionen = vTouchOptions
 
-        Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Direktproduktwahl
+        Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.VendGo
 
         Me.vZubereitung_Data.Produktwahl_Data = Data
         Me.vZubereitung_Data.WahlNb = WahlNb
@@ -919,7 +919,7 @@ Public Class Grafik_Automat
 
     Private Sub AnyProductChange_Clicked()
         If telnetCom.RXReadyState = Telnet.eReadyState.LowCredit Then
-            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Ready
+            telnetCom.TXTouchEvent += Telnet.eTouchEvent.Abort
         End If
     End Sub
 
@@ -1000,7 +1000,7 @@ Public Class Grafik_Automat
 
                 If fGetParValue(55) <> gStandardLanguage Then
                     'Sprache wurde geändert.....
-                    telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_LanguageChange
+                    telnetCom.TXTouchEvent += Telnet.eTouchEvent.ReloadDb
                 End If
 
                 If gStandardBecherInvers <> fGetParValue(3) Then
@@ -1120,12 +1120,12 @@ Public Class Grafik_Automat
 
             vTouchOptions = Telnet.eTouchOptions.Normal
             If NoCup Then
-                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.NoShowCup
+                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.NoCup
             End If
             If vProduktwahlDaten.BecherTyp = Produktwahl_Daten.eBecherTyp.Large Then
-                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.ShowLargeCup
+                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.Becher_L
             ElseIf vProduktwahlDaten.BecherTyp = Produktwahl_Daten.eBecherTyp.Small Then
-                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.ShowSmallCup
+                vTouchOptions = vTouchOptions + Telnet.eTouchOptions.Becher_S
             End If
             Me.telnetCom.TXOptionen = vTouchOptions
 
@@ -1149,7 +1149,7 @@ Public Class Grafik_Automat
                 gFooter.CloseKeypad()
             Else
                 Me.vZubereitung_Data.ShowDirektNb = True
-                Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Direktproduktwahl
+                Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.VendGo
                 Me.vZubereitung_Data.Produktwahl_Data = vProduktwahlDaten
                 Me.vZubereitung_Data.WahlNb = WahlNb
                 Me.vZubereitung_Data.Background = gSeiten(SiteNb - 1).Background
@@ -1159,7 +1159,7 @@ Public Class Grafik_Automat
 
             Me.telnetCom.TXProdNb = 0
 
-            Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Direktproduktwahl
+            Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.VendGo
 
         End If
 
@@ -1170,7 +1170,7 @@ Public Class Grafik_Automat
     End Sub
 
     Private Sub ServiceMenuZubereiten(ByVal ProdNb As Integer, ByVal TastIndex As Integer, ByVal Text As String, ByVal BecherTyp As Produktwahl_Daten.eBecherTyp, ByVal Muehle As Telnet.eMuehle)
-        Dim DT_Produkt As New DataSet_ProdG3TableAdapters.T_ProductTableAdapter
+        Dim DT_Produkt As New DataSet_ProdukteTableAdapters.T_ProductTableAdapter
         Dim vTouchOptions As Telnet.eTouchOptions
 
         'Datenabfrage Produkt
@@ -1208,9 +1208,9 @@ Public Class Grafik_Automat
 
         vTouchOptions = Telnet.eTouchOptions.Normal
         If BecherTyp = Produktwahl_Daten.eBecherTyp.Large Then
-            vTouchOptions += Telnet.eTouchOptions.ShowLargeCup
+            vTouchOptions += Telnet.eTouchOptions.Becher_L
         ElseIf BecherTyp = Produktwahl_Daten.eBecherTyp.Small Then
-            vTouchOptions += Telnet.eTouchOptions.ShowSmallCup
+            vTouchOptions += Telnet.eTouchOptions.Becher_S
         End If
         Me.telnetCom.TXOptionen = vTouchOptions
 
@@ -1482,7 +1482,7 @@ Public Class Grafik_Automat
             ElseIf telnetCom.Compatibility = Telnet.eCompatibility.AutomatAlt Or ftpCom.Corrupt Then
                 telnetCom.fStartCommunication()
             Else
-                Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_PlusMinus
+                Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Accept
 
             End If
 
@@ -1495,7 +1495,7 @@ Public Class Grafik_Automat
             Me.vServiceMenuNb = Service_Hauptmenu.eMenuNb.Einstellungen
             UpdateInhalt()
         Else
-            Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Request_Ready
+            Me.telnetCom.TXTouchEvent += Telnet.eTouchEvent.Abort
         End If
     End Sub
 

@@ -55,8 +55,8 @@ Class MainWindow
         ' Connection strings are set only after any restore, so every connection opens the
         ' restored files.
         My.Settings("Connection_BrauG3") = "Data Source=" & gDataPath & "Datenbanken\BrauG3.db"
-        My.Settings("Connection_ProdG3") = "Data Source=" & gDataPath & "Datenbanken\ProdG3.db"
-        My.Settings("Connection_TextG3") = "Data Source=" & gDataPath & "Datenbanken\TextG3.db"
+        My.Settings("Connection_Produkte_Archiv") = "Data Source=" & gDataPath & "Datenbanken\ProdG3.db"
+        My.Settings("Connection_TexteArchiv") = "Data Source=" & gDataPath & "Datenbanken\TextG3.db"
         My.Settings("Connection_Konfigurator") = "Data Source=" & gDataPath & "Datenbanken\Konfigurator.db"
 
         'Ordnerstruktur anpassen

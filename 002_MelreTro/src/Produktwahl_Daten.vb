@@ -46,12 +46,12 @@ Public Class Produktwahl_Daten
     Sub New(ByVal LayoutRow As DataSet_BrauG3.T_Touch_LayoutRow)
         Dim myT_Touch_DirektwahlTableAdapter As New DataSet_BrauG3TableAdapters.T_Touch_DirektwahlTableAdapter
         Dim myT_Touch_VorwahlTableAdapter As New DataSet_BrauG3TableAdapters.T_Touch_VorwahlTableAdapter
-        Dim myT_DosageTableAdapter As New DataSet_ProdG3TableAdapters.T_DosageTableAdapter
+        Dim myT_DosageTableAdapter As New DataSet_ProdukteTableAdapters.T_DosageTableAdapter
         Dim myT_Touch_DirektwahlDataTable As DataSet_BrauG3.T_Touch_DirektwahlDataTable
         Dim myT_Touch_VorwahlDataTable As DataSet_BrauG3.T_Touch_VorwahlDataTable
 
 
-        Dim myT_DosageDataTable As New DataSet_ProdG3.T_DosageDataTable
+        Dim myT_DosageDataTable As New DataSet_Produkte.T_DosageDataTable
         Dim i As Integer
         Dim y As Integer
 
@@ -265,7 +265,15 @@ Public Class Produktwahl_Daten
     ''' <summary>
     ''' The index is the array slot, from 0 to 5. An empty slot returns Nothing.
     ''' </summary>
-    Default Public ReadOnly Property Direktwahl_Data(ByVal index As Integer) As Direktwahl_Daten
+    Default Public ReadOnly Property Item(ByVal index As Integer) As Direktwahl_Daten
+        Get
+            Return vDirektwahl_Daten(index)
+        End Get
+    End Property
+    ''' <summary>
+    ''' The same slot as Item, under the name Grafik_Automat reads it by.
+    ''' </summary>
+    Public ReadOnly Property Produkt_Data(ByVal index As Integer) As Direktwahl_Daten
         Get
             Return vDirektwahl_Daten(index)
         End Get

@@ -634,7 +634,7 @@ Public Class Produktwahl_Grafik
         '**************************************************************
         'v0.78 - start
 
-        Dim ta As New DataSet_ProdG3TableAdapters.T_DosageTableAdapter
+        Dim ta As New DataSet_ProdukteTableAdapters.T_DosageTableAdapter
 
         ' Picks the direct selection to start. With no sugar slider it is 1. With the sugar slider
         ' above its minimum, it is the first selection with sugar at 100. Otherwise it is the

@@ -2,35 +2,6 @@ Imports System.Windows.Threading
 Imports Common
 Imports System.Threading
 
-Public Class NTCPoint
-    Private vTemperature As Int32
-    Private vRnominal As Int32
-
-    Public Property Temperature() As Integer
-        Get
-            Return vTemperature
-        End Get
-        Set(ByVal value As Integer)
-            vTemperature = value
-        End Set
-    End Property
-
-    Public Property Rnominal() As Integer
-        Get
-            Return vRnominal
-        End Get
-        Set(ByVal value As Integer)
-            vRnominal = value
-        End Set
-    End Property
-
-    Public Sub New(Temp As Int32, Rnominal As Int32)
-        vTemperature = Temp
-        vRnominal = Rnominal
-    End Sub
-
-End Class
-
 Class Service_Diagnose
     Private Const COUNT_OF_NTC_POINT As Int32 = 25
     Private Const TEMP_FILTER_COUNT As Int32 = 16
@@ -272,7 +243,7 @@ Class Service_Diagnose
 
         ' This runs after the reason is set, so Off always shows "-". An unmatched reason keeps
         ' the previous text.
-        If HeatState = Telnet.eHeatState.Off Then
+        If HeatState = Telnet.eHeatState.Idle Then
             Label_HeizState_Value.Content = "Off"
             Label_HeizGrund_Value.Content = "-"
         ElseIf HeatState = Telnet.eHeatState.Heizen Then

@@ -59,8 +59,8 @@ Public Class Service_Dosierung
         Dim IngredientTable As New DataSet_KonfiguratorTableAdapters.T_ProdBehaelterTableAdapter
         Dim FunctionParTypTable As New DataSet_KonfiguratorTableAdapters.T_FuncParTypeTableAdapter
         Dim FunctionParTable As New DataSet_KonfiguratorTableAdapters.T_FuncParsTableAdapter
-        Dim ProdSequenceTable As New DataSet_ProdG3TableAdapters.T_ProdSequenceTableAdapter
-        Dim DosSeqOneRowTable As DataSet_ProdG3.T_ProdSequenceDataTable
+        Dim ProdSequenceTable As New DataSet_ProdukteTableAdapters.T_ProdSequenceTableAdapter
+        Dim DosSeqOneRowTable As DataSet_Produkte.T_ProdSequenceDataTable
         Dim Parameter1, Parameter2, Parameter3, Parameter4 As Integer
         Dim ParameterWert As Integer
         Dim Parameter As String
@@ -175,17 +175,17 @@ Public Class Service_Dosierung
         Dim i, Zuckerausgabe, Bechergroesse, DosMengeParameter1, DosMengeParameter2, DosMengeParameter3, CountCommonMenge As Integer
         Dim DosageIngredient(4) As Integer
         Dim Mixer, PraegeMotor, DosTyp, ZutatTypNb, CountMaxMenge As Integer
-        Dim ProdSelectPart1 As DataSet_ProdG3.T_DosageDataTable
+        Dim ProdSelectPart1 As DataSet_Produkte.T_DosageDataTable
         Dim IngredTypeTable As DataSet_BrauG3.T_MixerVentileDataTable
         Dim MotorenTable As DataSet_BrauG3.T_ProduktMotorenDataTable
 
         Dim IngredientTypTableAdapter As New MelreTro.DataSet_BrauG3TableAdapters.T_MixerVentileTableAdapter
         Dim ProdMotorenTableAdapter As New MelreTro.DataSet_BrauG3TableAdapters.T_ProduktMotorenTableAdapter
-        Dim DosageTableAdapter As New MelreTro.DataSet_ProdG3TableAdapters.T_DosageTableAdapter
+        Dim DosageTableAdapter As New MelreTro.DataSet_ProdukteTableAdapters.T_DosageTableAdapter
 
         IngredTypeTable = New DataSet_BrauG3.T_MixerVentileDataTable
         MotorenTable = New DataSet_BrauG3.T_ProduktMotorenDataTable
-        ProdSelectPart1 = New DataSet_ProdG3.T_DosageDataTable
+        ProdSelectPart1 = New DataSet_Produkte.T_DosageDataTable
 
         Zuckerausgabe = fGetParValue(ParamOffset.MixProp + ParamMix.Zuckerausgabe)
         ' Each cup type reads its cup size from its own parameter number; a recipe row matches
@@ -384,7 +384,7 @@ Public Class Service_Dosierung
         End If
     End Sub
     Private Sub KeypadOKPushed(Result As String, sender As Object) Handles vFooter.ServiceKeypadOkPushed
-        Dim DatatableAdapter As New DataSet_ProdG3TableAdapters.T_ProdSequenceTableAdapter
+        Dim DatatableAdapter As New DataSet_ProdukteTableAdapters.T_ProdSequenceTableAdapter
         ' Keypad results from any other sender are ignored, and so are cells of other grids.
         If sender.GetType = GetType(DataGridCell) Then
             Dim cellInfo As DataGridCell
@@ -475,8 +475,8 @@ Public Class Service_Dosierung
         Dim SugarText As String
         Dim DosTypText As String
         Dim DosDesString As String
-        Dim ProdTable As New DataSet_ProdG3TableAdapters.T_ProductTableAdapter
-        Dim DosageTable As New DataSet_ProdG3TableAdapters.T_DosageTableAdapter
+        Dim ProdTable As New DataSet_ProdukteTableAdapters.T_ProductTableAdapter
+        Dim DosageTable As New DataSet_ProdukteTableAdapters.T_DosageTableAdapter
 
         If Not IsDBNull(ProdTable.GetRowByProdNb(ProdNb).Rows(0)(gLangString)) Then
             ' The product name is stored as bytes and decoded with the system default code page.

@@ -88,10 +88,10 @@ Partial Public Class Service_Kalibrierung
     End Sub
 
     Public Sub LoadKalibrierungen()
-        Dim tabProdukt As New DataSet_ProdG3.T_ProductDataTable
-        Dim adpProdukt As New DataSet_ProdG3TableAdapters.T_ProductTableAdapter
-        Dim tabDosage As New DataSet_ProdG3.T_DosageDataTable
-        Dim adpDosage As New DataSet_ProdG3TableAdapters.T_DosageTableAdapter
+        Dim tabProdukt As New DataSet_Produkte.T_ProductDataTable
+        Dim adpProdukt As New DataSet_ProdukteTableAdapters.T_ProductTableAdapter
+        Dim tabDosage As New DataSet_Produkte.T_DosageDataTable
+        Dim adpDosage As New DataSet_ProdukteTableAdapters.T_DosageTableAdapter
         Dim strProdName As String
         Dim ProdNb As Integer
         Dim Zuckerausgabe As Integer = fGetParValue(72)

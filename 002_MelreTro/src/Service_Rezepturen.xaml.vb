@@ -4,7 +4,7 @@ Imports System.Windows.Input
 Imports System.Resources
 Imports System.Data.DataRow
 Imports System.Timers
-Imports MelreTro.DataSet_ProdG3TableAdapters
+Imports MelreTro.DataSet_ProdukteTableAdapters
 Imports MelreTro.DataSet_BrauG3TableAdapters
 
 
@@ -54,7 +54,7 @@ Partial Public Class Service_Rezepturen
 
         Dim vTa_Products As New T_ProductTableAdapter
         Dim vTable As New DataTable
-        Dim vProductsTable As New DataSet_ProdG3.T_ProductDataTable
+        Dim vProductsTable As New DataSet_Produkte.T_ProductDataTable
         ' VB array bounds are inclusive, so this holds 256 product numbers, indices 0 to 255.
         Dim vTastaturArray(255) As Integer
         Dim vView As New DataView
@@ -162,7 +162,7 @@ Partial Public Class Service_Rezepturen
     Public Sub fLoad_ProdukteTabelleTexte()
 
         Dim vTa_Products As New T_ProductTableAdapter
-        Dim vProductsTable As New DataSet_ProdG3.T_ProductDataTable
+        Dim vProductsTable As New DataSet_Produkte.T_ProductDataTable
         Dim vTastaturArray(255) As Integer
         Dim vView As New DataView
         Dim vProdNb As Integer
@@ -202,7 +202,7 @@ Partial Public Class Service_Rezepturen
     ''' </summary>
     Public Function fGetTastaturProdukte(ByRef ProdArray() As Integer) As Integer
 
-        Dim vProductsTable As New DataSet_ProdG3.T_ProductDataTable
+        Dim vProductsTable As New DataSet_Produkte.T_ProductDataTable
         Dim vTa_Products As New T_ProductTableAdapter
         Dim vTa_Direktwahl As New DataSet_BrauG3TableAdapters.T_Touch_DirektwahlTableAdapter
         Dim vTa_Vorwahl As New DataSet_BrauG3TableAdapters.T_Touch_VorwahlTableAdapter

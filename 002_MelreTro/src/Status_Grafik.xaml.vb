@@ -206,13 +206,12 @@ Public Class Status_Grafik
                     vStatus2Text = fGetText(eTextNb.Verkauf_nicht_moeglich)
                 ElseIf telnetCom.RXReadyState = Telnet.eReadyState.ProduktUngueltig Then
                     vStatus2Text = fGetText(eTextNb.Ungueltige_Angaben)
-                ElseIf telnetCom.RXReadyState = Telnet.eReadyState.CoinEscrowReturn Then
-                    ' Credit state Keine matches no branch here and keeps the previous row-two
-                    ' text.
+                ElseIf telnetCom.RXReadyState = Telnet.eReadyState.Idle Then
+                    ' Every credit state has a branch here.
                     If telnetCom.RXCreditState = Telnet.eCreditState.Zahlsystem Or telnetCom.RXCreditState = Telnet.eCreditState.Token Then
-                        ' And binds tighter than Or. Any credit other than 65535, or a set VendOK
-                        ' bit, asks for a drink choice; otherwise payment is requested.
-                        If telnetCom.RXCredit <> 65535 Or telnetCom.RXVendState And Telnet.eVendState.VendOK Then
+                        ' And binds tighter than Or. Any credit other than 65535, or a set
+                        ' MediumInserted bit, asks for a drink choice; otherwise payment is requested.
+                        If telnetCom.RXCredit <> 65535 Or telnetCom.RXVendState And Telnet.eVendState.MediumInserted Then
                             vStatus2Text = fGetText(eTextNb.Getraenkewahl)
                         Else
                             vStatus2Text = fGetText(eTextNb.Zahlsystem_einschieben)
@@ -226,7 +225,7 @@ Public Class Status_Grafik
             ElseIf telnetCom.RXCPUMainState = Telnet.eCPUMainState.Zubereitung Then
                 vStatus2Text = fGetText(eTextNb.Zubereitung)
             ElseIf telnetCom.RXCPUMainState = Telnet.eCPUMainState.Menu Then
-                If telnetCom.RXMenuState = Telnet.eCPUMenuState.Keine Then
+                If telnetCom.RXMenuState = Telnet.eCPUMenuState.Idle Then
                     vStatus2Text = ""
                 ElseIf telnetCom.RXMenuState = Telnet.eCPUMenuState.Passwort Then
                     vStatus2Text = fGetText(eTextNb.Passwort_eingeben)
@@ -274,7 +273,7 @@ Public Class Status_Grafik
                 Label_KreditValue.Content = fGetKonfText(eKonfTextNb.ServiceKey)
 
             Else
-                If telnetCom.RXCreditState = Telnet.eCreditState.Keine Then
+                If telnetCom.RXCreditState = Telnet.eCreditState.Zahlsystem Then
                     ' A nonzero bit test counts as True.
                     If telnetCom.RXVendState And Telnet.eVendState.NoDisplay Then
                         Label_Kredit.Visibility = Visibility.Collapsed
@@ -282,7 +281,7 @@ Public Class Status_Grafik
                         Label_KreditValue.Content = fGetText(eTextNb.Beliebige_Taste)
 
                     Else
-                        ' 65535 hides the credit, matching the check in the CoinEscrowReturn
+                        ' 65535 hides the credit, matching the check in the Idle ready-state
                         ' branch.
                         If telnetCom.RXCredit = 65535 Then
                             Label_Kredit.Visibility = Visibility.Collapsed
@@ -296,8 +295,7 @@ Public Class Status_Grafik
                         End If
                     End If
                 Else
-                    ' Credit state Zahlsystem matches none of these branches and leaves the credit
-                    ' labels as they were.
+                    ' Zahlsystem is handled above, so every credit state left has a branch here.
                     If telnetCom.RXCreditState = Telnet.eCreditState.Freiverkauf Or telnetCom.RXCreditState = Telnet.eCreditState.Token Then
                         Label_Kredit.Visibility = Visibility.Collapsed
                         Label_KreditValue.Visibility = Visibility.Visible

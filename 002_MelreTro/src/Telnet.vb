@@ -127,6 +127,10 @@ Public Class Telnet
         CH1Preise = 2 ^ 4
         CH2Preise = 2 ^ 5
         LadenFailed = 2 ^ 6
+        ''' <summary>
+        ''' The one bit left in the byte. Status_Grafik shows the ready text only while it is set.
+        ''' </summary>
+        DontSpeak = 2 ^ 7
     End Enum
 
 
@@ -842,7 +846,7 @@ Public Class Telnet
         ' Nothing elsewhere makes the next tick reconnect.
         If (IsNothing(tcpClient)) Then
             tcpClient = New TcpClient()
-            connectResult = tcpClient.BeginConnect("192.168.100.200", 23, Nothing, Nothing)
+            connectResult = tcpClient.BeginConnect(My.Settings.Maschine_Adresse, My.Settings.Telnet_Port, Nothing, Nothing)
         End If
 
         If (tcpClient.Connected) Then
