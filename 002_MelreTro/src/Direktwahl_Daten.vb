@@ -78,7 +78,8 @@ Public Class Direktwahl_Daten
         Dim localDb As New MelreTro.DataSet_KonfiguratorTableAdapters.T_Touch_PresetsTableAdapter
 
         Try
-            vText = localDb.GetRowByKey(vDirektWahlRow.Item("PresetNb")).Rows(0).Item(gLangString).ToString
+            ' As in New, a PresetNb of 0 or less has no preset and keeps its empty label.
+            If vDirektWahlRow.Item("PresetNb") > 0 Then vText = localDb.GetRowByKey(vDirektWahlRow.Item("PresetNb")).Rows(0).Item(gLangString).ToString
         Catch
             ErrorHandler("BrauG3.db", "T_Touch_Presets", "PresetNb: " & vDirektWahlRow.Item("PresetNb").ToString)
         End Try

@@ -521,7 +521,7 @@ Public Class Ftp
         End Get
     End Property
 
-    Public ReadOnly Property ConfigVersion As Boolean
+    Public ReadOnly Property ConfigVersion As String
         Get
 
             Return vKonfigVersion

@@ -14,8 +14,9 @@
 '   touch takes byte 17 only when it changes, so a frame with 0 follows every answer.
 ' - A little of the controller's state machine: the service handshake (MainState Menu with
 '   MenuState Passwort, the touch answers TouchMenuState Aktiv, MenuState goes Aktiv; MenuExit
-'   returns to Ready) and a short preparation after the touch event VendGo. Other states are set
-'   from stdin (Befehl).
+'   returns to Ready), a short preparation after the touch event VendGo, and in service the same
+'   preparation as a recipe (MenuState Rezeptur) after TouchMenuState RezepturStart. Other states
+'   are set from stdin (Befehl).
 
 Module TouchSeite
 
@@ -168,6 +169,12 @@ Module TouchSeite
                 Zustand(B_MAINSTATE) = 1
                 Zustand(B_MENUSTATE) = 0
                 Ausgabe("Zustand: MenuExit, MainState Ready")
+            ElseIf Zustand(B_MAINSTATE) = 3 And Zustand(B_MENUSTATE) = 3 And MenuState = 2 And ZubereitungTakte = 0 Then
+                ' RezepturStart (calibration, dosing, the diagnosis product test): a recipe runs.
+                Zustand(B_MENUSTATE) = 4
+                Zustand(B_PREPSTATE) = 1
+                ZubereitungTakte = 20
+                Ausgabe("Zustand: Rezeptur laeuft")
             End If
 
             ' VendGo (eTouchEvent bit 1): about 2 s preparing, 1 s "take the drink".

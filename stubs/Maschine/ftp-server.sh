@@ -10,7 +10,9 @@
 # The folder holds what the programs upload (INFO.BIN, BRAUG3.DB, PRODG3.DB, TEXTG3.DB, APPL.BIN)
 # and download (BRAUG3.DB, PRODG3.DB, TEXTG3.DB; the touchscreen also DBG3.CRC and UM.CSV).
 # Missing databases are built from 001_BrineTix/data/*.sql with sqlite3; a konf-version stamps
-# their T_Database/T_Info Version (MelreTro installs only C5.84). UM.CSV is copied from the
+# their T_Database/T_Info Version (MelreTro installs only C5.84) and, as on a machine with a
+# touchscreen, parameter 65 (Tastaturtyp) to 4 = Touch (MelreTro checks it after each sync and
+# shows a keyboard error otherwise). UM.CSV is copied from the
 # sample next to this script if missing. DBG3.CRC (4 bytes, big-endian CRC-32 over BRAUG3.DB,
 # PRODG3.DB and TEXTG3.DB joined in that order, as 002 Ftp.vb IsDatabaseCrc32Equal checks it) is
 # written at start and again whenever one of the three databases is uploaded.
@@ -34,6 +36,7 @@ if [ -n "$VERSION" ]; then
   sqlite3 "$WURZEL/BRAUG3.DB" "UPDATE T_Database SET Version = '$VERSION';"
   sqlite3 "$WURZEL/PRODG3.DB" "UPDATE T_Info SET Version = '$VERSION';"
   sqlite3 "$WURZEL/TEXTG3.DB" "UPDATE T_Info SET Version = '$VERSION';"
+  sqlite3 "$WURZEL/BRAUG3.DB" "UPDATE T_Par SET ParVal = 4 WHERE ParNb = 65;"
 fi
 [ -f "$WURZEL/UM.CSV" ] || cp "$HIER/UM.CSV" "$WURZEL/UM.CSV"
 

@@ -70,17 +70,17 @@ Public Class DatenzugriffTests
         Dim produkte As New T_ProductTableAdapter With {.Connection = Verbindung(db)}
         Dim dosierungen As New T_DosageTableAdapter With {.Connection = Verbindung(db)}
         Dim schritte As New T_ProdSequenceTableAdapter With {.Connection = Verbindung(db)}
-        Dim text As Byte() = Text.Encoding.Default.GetBytes("Tee")
+        Dim name As Byte() = System.Text.Encoding.Default.GetBytes("Tee")
 
         Dim prodKey As Long = CLng(produkte.GetMaxKey()) + 1
         Dim dosKey As Long = CLng(dosierungen.GetMaxKey()) + 1
         Dim seqKey As Long = CLng(schritte.GetMaxKey()) + 1
-        produkte.InsertRow(prodKey, 77, 0, 0, text, text, text, text, text, 0, text)
+        produkte.InsertRow(prodKey, 77, 0, 0, name, name, name, name, name, 0, name)
         dosierungen.InsertRow(dosKey, 77, 1, "Tee normal", "01.01.24", "12:00:00", "C1.00", 1, 1, 1, 1, False, seqKey, 2, 1, 0, 0, 0)
         schritte.InsertRow(seqKey, 77, 1, 0, 0, 0, 0, 0, 50, 1, 1, 2, 0, 0, 0, 0)
         schritte.InsertRow(seqKey + 1, 77, 1, 0, 0, 0, 0, 10, 80, 2, 1, 0, 0, 0, 0, 0)
 
-        Assert.Equal("Tee", Text.Encoding.Default.GetString(produkte.GetRowByProdNb(77)(0).Text_1))
+        Assert.Equal("Tee", System.Text.Encoding.Default.GetString(produkte.GetRowByProdNb(77)(0).Text_1))
         Assert.Equal("Tee normal", dosierungen.GetRowByProdNbAndDosNb(77, 1)(0).Beschreibung)
         Assert.Equal(2L, schritte.GetCountOfRowsByProdNb(77).Value)
         Assert.Equal(80L, schritte.GetRowsByProdNbAndDosNb(77, 1)(1).Duration)

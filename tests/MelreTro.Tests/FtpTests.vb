@@ -1,0 +1,159 @@
+' The FTP jobs (Ftp.vb) against the machine's FTP stand-in (ftp-server.sh): the configuration sync
+' after a connect with its CRC check, the version label over the installed databases, and the sales
+' file UM.CSV read by Service_Umsatz's grid models.
+Public Class FtpTests
+
+    ''' <summary>Runs one transfer as Grafik_Automat starts it and waits for its result event.</summary>
+    Private Function Abgleich(f As Ftp, art As Ftp.eFTPTransfer) As String
+        Dim ergebnis As String = ""
+        Dim ok As Action = Sub() ergebnis = "ok"
+        Dim fehler As Action = Sub() ergebnis = "failed"
+        Dim defekt As Action = Sub() ergebnis = "corrupt"
+        AddHandler f.FTP_RXDatabase_Successed, AddressOf ok.Invoke
+        AddHandler f.FTP_DatabaseFailed, AddressOf fehler.Invoke
+        AddHandler f.FTP_DatabaseCorrupt, AddressOf defekt.Invoke
+        AddHandler f.FTP_RXUmsatz_Successed, AddressOf ok.Invoke
+        AddHandler f.FTP_RXUmsatz_Failed, AddressOf fehler.Invoke
+        f.fStartTransfer(art)
+        Assert.True(f.Busy)
+        Assert.True(Warten(Function() ergebnis <> "", 60), "no result")
+        Assert.False(f.Busy)
+        RemoveHandler f.FTP_RXDatabase_Successed, AddressOf ok.Invoke
+        RemoveHandler f.FTP_DatabaseFailed, AddressOf fehler.Invoke
+        RemoveHandler f.FTP_DatabaseCorrupt, AddressOf defekt.Invoke
+        RemoveHandler f.FTP_RXUmsatz_Successed, AddressOf ok.Invoke
+        RemoveHandler f.FTP_RXUmsatz_Failed, AddressOf fehler.Invoke
+        Return ergebnis
+    End Function
+
+    ''' <summary>
+    ''' Configuration sync: unequal CRC downloads and installs the three databases (with backups),
+    ''' equal CRC downloads nothing, a changed local copy makes the CRC unequal again.
+    ''' </summary>
+    <Fact>
+    Sub Konfigurationsabgleich_mit_CRC_Pruefung()
+        Using d As New Datenordner(), server As New FtpServer(Path.Combine(d.Basis, "ftp"))
+            ZeigeAuf(0, server.Port)
+            Dim f As New Ftp()
+
+            Assert.Equal("ok", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            Assert.Equal(Ftp.eSynchState.Synchron, f.SynchState)
+            Assert.Equal(Telnet.eCompatibility.Kompatibel, f.Compatibility)
+            Assert.Equal(1, server.Abrufe("DBG3.CRC"))
+            For Each paar As String() In {({"BRAUG3.DB", "BrauG3"}), ({"PRODG3.DB", "ProdG3"}), ({"TEXTG3.DB", "TextG3"})}
+                Dim maschine As Byte() = File.ReadAllBytes(Path.Combine(server.Wurzel, paar(0)))
+                Assert.Equal(1, server.Abrufe(paar(0)))
+                Assert.Equal(maschine, File.ReadAllBytes(gDataPath & "FTP\Konf_Receive\" & paar(1) & ".db"))
+                Assert.Equal(maschine, File.ReadAllBytes(gDataPath & "Datenbanken\" & paar(1) & ".db"))
+                Assert.Equal(maschine, File.ReadAllBytes(gDataPath & "FTP\Konf_Backup\" & paar(1) & "_Backup.db"))
+            Next
+            Assert.False(File.Exists(gDataPath & "FTP\Konf_Backup\Rollback.txt"))
+
+            ' CRC equal: only DBG3.CRC is fetched.
+            Assert.Equal("ok", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            Assert.Equal(2, server.Abrufe("DBG3.CRC"))
+            Assert.Equal(1, server.Abrufe("BRAUG3.DB"))
+
+            ' CRC unequal: the local copy differs from what the machine holds; all three come again.
+            Sql(Echt(gDataPath & "FTP\Konf_Receive\BrauG3.db"), "UPDATE T_Database SET Name = 'Lokal'")
+            Assert.Equal("ok", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            Assert.Equal(2, server.Abrufe("BRAUG3.DB"))
+            Assert.Equal(2, server.Abrufe("TEXTG3.DB"))
+            Assert.Equal("Demo", Sql(Echt(gDataPath & "Datenbanken\BrauG3.db"), "SELECT Name FROM T_Database"))
+        End Using
+    End Sub
+
+    ''' <summary>A newer configuration on the machine is not installed; its version is kept for the message.</summary>
+    <Fact>
+    Sub Neuere_Konfiguration_wird_nicht_installiert()
+        Using d As New Datenordner(), server As New FtpServer(Path.Combine(d.Basis, "ftp"), "C5.85")
+            ZeigeAuf(0, server.Port)
+            Dim f As New Ftp()
+            Assert.Equal("ok", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            Assert.Equal(Telnet.eCompatibility.AutomatNeu, f.Compatibility)
+            Assert.Equal("C5.85", f.ConfigVersion)
+            Assert.False(File.Exists(gDataPath & "Datenbanken\BrauG3.db"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Version label after the sync (Grafik_Automat.ShowVersion): the machine software from the
+    ''' startup text and fGetKonfVersion over the installed databases.
+    ''' </summary>
+    <Fact>
+    Sub Versionsanzeige_nach_dem_Abgleich()
+        Using d As New Datenordner(), server As New FtpServer(Path.Combine(d.Basis, "ftp")), m As New Maschine()
+            Dim t As Telnet = m.Verbinden()
+            ' Grafik_Automat.telnetCom_ConnectionStateChanged: compatible, so Telnet stops and FTP fetches.
+            Assert.Equal(Telnet.eCompatibility.Kompatibel, t.Compatibility)
+            t.fStopCommunication()
+            ZeigeAuf(m.Port, server.Port)
+            Dim f As New Ftp()
+            Assert.Equal("ok", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            ' FTP_RXDatabase_Successed: Telnet starts again and reconnects.
+            t.fStartCommunication()
+            Assert.True(Warten(Function() t.Connected AndAlso t.RXCPUMainState = Telnet.eCPUMainState.Ready))
+            d.VerbindungenSetzen()
+            ' Grafik_Automat.ftpCom_FTP_RXDatabase_Successed: a touch keyboard (parameter 65 = 4) means no keyboard error.
+            Assert.Equal(4, fGetParValue(65))
+            Assert.Equal("D5.84 - B5.84 - Demo \ Werk \ Grundkonfiguration \ 01.01.24 \ 12:00:00 \ C5.84 C5.84 C5.84",
+                         "D5.84 - " & t.RXAutomatenSW & " - " & fGetKonfVersion())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Sales: UM.CSV fetched as Grafik_Automat.GetUmsatzFile starts it, its blocks in the tables
+    ''' where Service_Umsatz.LoadUmsatzTables puts them, read back through the four grid models.
+    ''' </summary>
+    <Fact>
+    Sub Umsatz_CSV_in_den_Rastermodellen()
+        Using d As New Datenordner(), server As New FtpServer(Path.Combine(d.Basis, "ftp"))
+            d.DatenbankenAnlegen()
+            ZeigeAuf(0, server.Port)
+            Assert.Equal("ok", Abgleich(New Ftp(), Ftp.eFTPTransfer.ftpReceiveUmsatz))
+            Dim zeilen As String() = File.ReadAllLines(gDataPath & "FTP\Konf_Receive\UM.CSV", Text.Encoding.Default)
+            Assert.Equal(File.ReadAllLines(Path.Combine(server.Wurzel, "UM.CSV")), zeilen)
+
+            ' The columns Service_Umsatz's Load*Table methods fill: counters lines 8-32, ingredients
+            ' lines 8-16 (fields 9, 10, 12), products from line 36 to the empty line, then from 4 lines on.
+            Dim felder = Function(i As Integer) zeilen(i).Split(";"c)
+            Dim fuellen = Sub(tabelle As DataTable, spalten As Integer, von As Integer, bis As Integer, quelle As Integer())
+                              tabelle.Columns.Clear()
+                              tabelle.Rows.Clear()
+                              For c As Integer = 0 To spalten - 1
+                                  tabelle.Columns.Add("Col_" & c, GetType(String))
+                              Next
+                              For i As Integer = von To bis
+                                  Dim f As String() = felder(i)
+                                  tabelle.Rows.Add(quelle.Select(Function(q) If(q < f.Length, f(q), "")).ToArray())
+                              Next
+                          End Sub
+            Dim ende As Integer = Array.IndexOf(zeilen, "", 35)
+            fuellen(Zaehler_Table, 6, 7, 31, {0, 2, 3, 4, 5, 6})
+            fuellen(Zutaten_Table, 3, 7, 15, {8, 9, 11})
+            fuellen(Produkte1_Table, 12, 35, ende - 1, {0, 1, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12})
+            fuellen(Produkte2_Table, 12, ende + 4, zeilen.Length - 1, {0, 1, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12})
+            Zaehler_Col0_Width = zeilen.Skip(7).Take(25).Max(Function(z) z.Split(";"c)(0).Length)
+
+            Dim zaehler As New Zaehler_Grid()
+            Assert.Equal(25, zaehler.RowCount)
+            Assert.Equal(6, zaehler.ColumnCount)
+            Assert.Equal("Zaehler 2", zaehler.GetCellText(1, 0))
+            Assert.Equal("101", zaehler.GetCellText(1, 2))
+            Assert.Equal(RTrim(fGetKonfText(279)) & ":", zaehler.GetColumnHeader(Nothing, 3).Blocks(0).TextData)
+            Dim zutaten As New Zutaten_Grid()
+            Assert.Equal(9, zutaten.RowCount)
+            Assert.Equal("Milch", zutaten.GetCellText(1, 0))
+            Assert.Equal("g", zutaten.GetCellText(1, 2))
+            Dim produkte1 As New Produkte1_Grid()
+            Assert.Equal(3, produkte1.RowCount)
+            Assert.Equal(12, produkte1.ColumnCount)
+            Assert.Equal("Espresso", produkte1.GetCellText(1, 1))
+            Assert.Equal("25.00", produkte1.GetCellText(1, 11))
+            Dim produkte2 As New Produkte2_Grid()
+            Assert.Equal(2, produkte2.RowCount)
+            Assert.Equal("Schokolade", produkte2.GetCellText(1, 1))
+        End Using
+    End Sub
+
+End Class
