@@ -732,7 +732,7 @@ Module Drucken
         ' ---- aktuelle Instanzen
         Dim g As Graphics = e.Graphics
         ' Schrift für Rezeptur-Ausdruck (andere Schrift für Header-Ausdruck)
-        If gConnTyp = eConnTyp.Virtual Then
+        If gConnTyp = eConnTyp.Archiv Then
             Standort = gKonfTexteTable.Rows(19).Item(gLangString).ToString
         Else
             Standort = adapter.GetData.Rows(0).Item("Name") & " " & System.Text.Encoding.Default.GetString(adapter.GetData.Rows(0).Item("Standort"))
@@ -913,7 +913,7 @@ Module Drucken
         ' Bild holen
         Picture = gDatabaseAdapter.GetData.Rows(0).Item("InfoFile")
         ' Bild drucken: Es wird kein Label mitgedruckt -> Der Automatentyp fehlt! Weiter beachten!!!
-        g.DrawImage(Image.FromFile(gDataPath & "Dokumentation\Bilder\" & Picture), gMax_X - PicWidth, YPoint, PicWidth, PicHeight)
+        g.DrawImage(Image.FromFile((gDataPath & "Dokumentation\Bilder\" & Picture).Replace("\"c, IO.Path.DirectorySeparatorChar)), gMax_X - PicWidth, YPoint, PicWidth, PicHeight)
         g.DrawRectangle(gPen_1, gMax_X - PicWidth, YPoint, PicWidth, PicHeight)
         ' Die Labels layouten und die Koordinaten auf dem Ausdruck ermitteln
         XPoint = gMax_X - PicWidth

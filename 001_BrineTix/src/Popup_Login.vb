@@ -71,7 +71,7 @@ Public Class Popup_Login
             ' Wenn sich Benutzer vorher angemeldet hatte soll Popup übersprungen werden
             ' Wenn gelöst soll immer Popup angezeigt werden
             gLogin = CType(gProperty.GetData().Rows(0).Item("Login"), eLogin)
-            If (gLogin = eLogin.Administrator) Or (gLogin = eLogin.Fabrikation) Or (gLogin = eLogin.Operateur) Or (gLogin = eLogin.Techniker) Or (gLogin = eLogin.Techniker_Leomat) Or (gLogin = eLogin.Kunde) Then
+            If (gLogin = eLogin.Administrator) Or (gLogin = eLogin.Fabrikation) Or (gLogin = eLogin.Operateur) Or (gLogin = eLogin.Techniker) Or (gLogin = eLogin.Techniker_Midanor) Or (gLogin = eLogin.Kunde) Then
                 Me.Hide()
                 Hauptform.Show()
                 Hauptform.Focus()
@@ -108,7 +108,7 @@ Public Class Popup_Login
             Hauptform.Show()
             Hauptform.Focus()
         ElseIf sBenutzername = "Techniker" And sPasswort = "<PASSWORT_TECHNIKER_LEOMAT>" Then
-            gLogin = eLogin.Techniker_Leomat
+            gLogin = eLogin.Techniker_Midanor
             gProperty.UpdateLogin(CInt(gLogin))
             Me.Hide()
             Hauptform.Dispose()
@@ -140,7 +140,7 @@ Public Class Popup_Login
         ' Nach Logout (Breu-Taste) und abbrechen nicht die Hauptform verlassen
         ' Nach Start und abbrechen Programm beenden
         gLogin = CType(gProperty.GetData().Rows(0).Item("Login"), eLogin)
-        If (gLogin = eLogin.Administrator) Or (gLogin = eLogin.Fabrikation) Or (gLogin = eLogin.Operateur) Or (gLogin = eLogin.Techniker) Or (gLogin = eLogin.Techniker_Leomat) Or (gLogin = eLogin.Kunde) Then
+        If (gLogin = eLogin.Administrator) Or (gLogin = eLogin.Fabrikation) Or (gLogin = eLogin.Operateur) Or (gLogin = eLogin.Techniker) Or (gLogin = eLogin.Techniker_Midanor) Or (gLogin = eLogin.Kunde) Then
             Me.Hide()
             Hauptform.Show()
             Hauptform.Focus()

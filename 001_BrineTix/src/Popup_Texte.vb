@@ -197,7 +197,7 @@ Public Class Popup_Texte
         lIndex = 0
 
         ' TastRegul lists table rows 0 to 89. Every other keyboard type lists rows 90 to 185.
-        If gPopupTyp = Defines.eTextPopup.TastRegul Then
+        If gPopupTyp = Defines.eTextPopup.TastNumerisch Then
             lIndexNb = 0
             lIndexMaxNb = 89
         Else
@@ -233,7 +233,7 @@ Public Class Popup_Texte
                 End If
                 If lOK = True Then
                     lTabDir.Rows.Add()
-                    If gPopupTyp = Defines.eTextPopup.TastRegul Then
+                    If gPopupTyp = Defines.eTextPopup.TastNumerisch Then
                         ' Regular keys show their KeyCode as the number.
                         lTabDir.Rows(lIndex).Item("TXT_Nr") = lTable.Rows(lIndexNb).Item("KeyCode")
                     Else

@@ -58,11 +58,17 @@ Module TestDaten
     Function StarteHinterLogin(Optional login As Defines.eLogin = Defines.eLogin.Administrator) As Hauptform
         FrischeDaten()
         Sql(Datenordner & "Datenbanken/Konfigurator.db", "UPDATE T_Konfigurator_Property SET Login = " & CInt(login))
-        BrineTix.My.MyProject.Forms.Hauptform.Dispose()
-        Dim anmeldung As New Popup_Login()
+        ' The machine is the stand-in on this computer, never the address the program defaults to.
+        BrineTix.My.MySettings.Default.Item("Maschine_Adresse") = "127.0.0.1"
+        Dim formulare = BrineTix.My.MyProject.Forms
+        formulare.Hauptform.Dispose()
+        formulare.Popup_Login.Dispose()
+        Dim anmeldung As Popup_Login = formulare.Popup_Login
         anmeldung.Show()
+        ' A bare Xvfb has no window manager to activate the form: raise Activated as one would.
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(anmeldung, {EventArgs.Empty})
         Application.DoEvents()
-        Return BrineTix.My.MyProject.Forms.Hauptform
+        Return formulare.Hauptform
     End Function
 
 End Module
