@@ -10,5 +10,6 @@ export MONO_IOMAP=all
 MONO_REGISTRY_PATH="$(mktemp -d)"
 export MONO_REGISTRY_PATH
 dotnet test tests/MelreTro.Tests/MelreTro.Tests.vbproj --no-build -nologo
+bash stubs/Drucker/drucker.sh
 xvfb-run -a dotnet test tests/BrineTix.Tests/BrineTix.Tests.vbproj --no-build -nologo
 bash tests/PostInstaller.Tests/run-tests.sh -nologo
