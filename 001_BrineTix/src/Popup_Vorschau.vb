@@ -39,7 +39,7 @@ Public Class Popup_Vorschau
 
         If IO.File.Exists(gDataPath & "Dokumentation\Bilder\" & sInfoFile) Then
             '-Popup Vorschau wird nur bei vorhandenem Bild zur Auswahl angeboten
-            Panel_Picture.BackgroundImage = Image.FromFile(gDataPath & "Dokumentation\Bilder\" & sInfoFile)
+            Panel_Picture.BackgroundImage = Image.FromFile((gDataPath & "Dokumentation\Bilder\" & sInfoFile).Replace("\"c, IO.Path.DirectorySeparatorChar))
             ' Must run after BackgroundImage is set, because the scale factors divide by the
             ' image's width and height.
             fShowPictureLabels(sInfoFile)

@@ -189,6 +189,7 @@ Partial Public Class Tastatur
                 ' The grid is rebound after the dialog closes, so the rows show the database state
                 ' and the cell edit is replaced.
                 Me.DataGrid_Zehner.DataSource = fLoad_ZehnerTabelle(False)
+                e.Cancel = True
             Else
                 e.Cancel = True
             End If

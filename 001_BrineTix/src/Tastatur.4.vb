@@ -180,6 +180,7 @@ Partial Public Class Tastatur
                 frmPopup = New Popup_Texte(1, DataGrid_DirTastatur.CurrentRow.Cells("D_Key").Value, 0, 0)
                 frmPopup.ShowDialog()
                 DataGrid_DirTastatur.DataSource = fLoad_DirektTabelle()
+                e.Cancel = True
             Else
                 e.Cancel = True
             End If

@@ -465,6 +465,7 @@ Public Class Touchscreen_Seite
             DataGrid_Produkte.DataSource = LoadProdukte(vSiteNb)
             ' Replacing DataSource loses the current row, so the previous row is selected again.
             DataGrid_Produkte.CurrentCell = DataGrid_Produkte.Rows(row).Cells("PRO_PlaceNb")
+            e.Cancel = True
 
         End If
 

@@ -152,7 +152,7 @@ Public Class Zeitsteuerung
         Me.T_TimeControlTableAdapter.UpdateSpuelungOnByDayNb(hWert, Row)
     End Sub
 
-    Private Sub DataGrid_FreiNacht_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid_FreiNacht.CellValidated
+    Private Sub DataGrid_FreiNacht_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid_FreiNacht.CellEndEdit
         Dim On_Time, Off_Time, Row As Integer
         If e.ColumnIndex = DataGrid_FreiNacht.Columns("FreiNacht_on1").Index Or e.ColumnIndex = DataGrid_FreiNacht.Columns("FreiNacht_off1").Index Then
             ' The day number comes from the hidden DayNb column, not from the row position.
