@@ -29,4 +29,18 @@ Public Class StartTests
         hf.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Start_uebernimmt_Sprache_und_Anmeldung_aus_Konfigurator_alt_und_loescht_sie()
+        FrischeDaten()
+        Dim alt As String = Datenordner & "Datenbanken/Konfigurator_alt.db"
+        File.Copy(Datenordner & "Datenbanken/Konfigurator.db", alt)
+        Sql(alt, "UPDATE T_Konfigurator_Property SET Language = 1, Login = " & CInt(Defines.eLogin.Kunde))
+        BrineTix.My.MyProject.Forms.Popup_Login.Dispose()
+        Dim anmeldung As Popup_Login = BrineTix.My.MyProject.Forms.Popup_Login
+        Assert.False(File.Exists(alt))
+        Assert.Equal("Text_2", Globals.gLangString)
+        Assert.Equal("1|" & CInt(Defines.eLogin.Kunde), Sql(Datenordner & "Datenbanken/Konfigurator.db", "SELECT Language, Login FROM T_Konfigurator_Property"))
+        anmeldung.Dispose()
+    End Sub
+
 End Class
