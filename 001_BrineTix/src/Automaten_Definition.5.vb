@@ -250,7 +250,7 @@ Partial Public Class Automaten_Definition
         If System.IO.File.Exists(gDataPath & "Dokumentation\Bilder\" & sInp) Then
             ' Image.FromFile keeps the file open while the image exists. Labels are placed only
             ' after a picture is shown, because fShowPictureLabels needs the picture's size.
-            Panel_Picture.BackgroundImage = Image.FromFile(gDataPath & "Dokumentation\Bilder\" & sInp)
+            Panel_Picture.BackgroundImage = Image.FromFile((gDataPath & "Dokumentation\Bilder\" & sInp).Replace("\"c, IO.Path.DirectorySeparatorChar))
             fShowPictureLabels(sInp)
         End If
 
@@ -617,5 +617,109 @@ Partial Public Class Automaten_Definition
     End Sub
 
 #End Region
+
+#Region "Mahlwerk Kolben"
+    Private Sub NumericUpDown_par121_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown_par121.ValueChanged
+        ' Written only after init, like the other grinder values. fMahlwerkUpdateLabel runs either
+        ' way.
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_par121.Value), 121)
+        fMahlwerkUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_par122_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown_par122.ValueChanged
+        ' P122 has no label of its own; the call keeps the grinder labels current like its siblings.
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_par122.Value), 122)
+        fMahlwerkUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_par123_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown_par123.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_par123.Value), 123)
+        fMahlwerkUpdateLabel()
+    End Sub
+
+#End Region
+
+#Region "Externe SPI"
+    Private Sub ComboBox_spi1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_spi1.SelectionChangeCommitted
+        ' As for the other combo boxes filled by fLoadExterneSPI, the list index is the stored
+        ' value. SelectionChangeCommitted fires only on user changes, so loading writes nothing.
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_spi1.SelectedIndex, 135)
+    End Sub
+
+    Private Sub ComboBox_spi2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_spi2.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_spi2.SelectedIndex, 136)
+    End Sub
+
+    Private Sub ComboBox_spi3_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_spi3.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_spi3.SelectedIndex, 137)
+    End Sub
+
+    Private Sub ComboBox_schiebetuer_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_schiebetuer.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_schiebetuer.SelectedIndex, 138)
+    End Sub
+
+    Private Sub ComboBox_schiebetuer_led_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_schiebetuer_led.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_schiebetuer_led.SelectedIndex, 139)
+    End Sub
+
+    Private Sub ComboBox_liddispenser1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_liddispenser1.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_liddispenser1.SelectedIndex, 140)
+    End Sub
+
+    Private Sub ComboBox_liddispenser2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_liddispenser2.SelectionChangeCommitted
+        Me.T_ParTableAdapter.UpdateParValByParNb(ComboBox_liddispenser2.SelectedIndex, 141)
+    End Sub
+
+    Private Sub NumericUpDown_position_offen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_position_offen.ValueChanged
+        ' Written only after init, as in the other tabs. fExterneSPIUpdateLabel runs either way.
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_position_offen.Value), 127)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_geschwindigkeit_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_geschwindigkeit.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_geschwindigkeit.Value), 128)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_beschleunigung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_beschleunigung.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_beschleunigung.Value), 129)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_abbremsung_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_abbremsung.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_abbremsung.Value), 130)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_kraft_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_kraft.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_kraft.Value), 131)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_schiebetuer_timeout_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_schiebetuer_timeout.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_schiebetuer_timeout.Value), 132)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+    Private Sub NumericUpDown_liddispenser_timeout_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_liddispenser_timeout.ValueChanged
+        If bInitDone = True Then Me.T_ParTableAdapter.UpdateParValByParNb(Convert.ToInt64(NumericUpDown_liddispenser_timeout.Value), 142)
+        fExterneSPIUpdateLabel()
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' No mixer cell is marked, so every cell keeps the normal or alternating row colour, set back
+    ''' the way the other grids reset a cell they do not mark.
+    ''' </summary>
+    Private Sub DataGrid_Mixer_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGrid_Mixer.CellFormatting
+        If e.RowIndex Mod 2 = 0 Then
+            DataGrid_Mixer.Rows(e.RowIndex).Cells(e.ColumnIndex).Style.BackColor = DataGrid_Mixer.DefaultCellStyle.BackColor
+            DataGrid_Mixer.Rows(e.RowIndex).Cells(e.ColumnIndex).Style.SelectionBackColor = DataGrid_Mixer.DefaultCellStyle.SelectionBackColor
+        Else
+            DataGrid_Mixer.Rows(e.RowIndex).Cells(e.ColumnIndex).Style.BackColor = DataGrid_Mixer.AlternatingRowsDefaultCellStyle.BackColor
+            DataGrid_Mixer.Rows(e.RowIndex).Cells(e.ColumnIndex).Style.SelectionBackColor = DataGrid_Mixer.AlternatingRowsDefaultCellStyle.SelectionBackColor
+        End If
+    End Sub
 
 End Class
