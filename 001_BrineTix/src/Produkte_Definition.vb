@@ -695,7 +695,7 @@ Public Class Produkte_Definition
             If (Me.DataGridUpdateProduktliste.Rows.Count > 0) Then
                 ProdNb = Me.DataGridUpdateProduktliste.CurrentRow.Cells("PROUT_ProdNb").Value
 
-                fInsertOrUpdateProduct(ProdNb, gConnArchiv, gProductAdapter)
+                fInsertOrUpdateProduct(ProdNb, gConnArchiv, gProductArchiv)
             End If
 
         ElseIf Me.RadioButtonNewRecipes.Checked = True Then
@@ -717,7 +717,7 @@ Public Class Produkte_Definition
                 lproductProducktEntryNotFound = lproductArchivEntryFound AndAlso lproductProducktEntryNotFound
 
                 If lproductProducktEntryNotFound Then
-                    fInsertOrUpdateProduct(laddProdNb, gConnArchiv, gProductAdapter)
+                    fInsertOrUpdateProduct(laddProdNb, gConnArchiv, gProductArchiv)
                 End If
             Next
 

@@ -119,43 +119,43 @@ Public Class Texte_Archiv
             End If
 
             ' Char 2
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(1).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char2") = System.Text.Encoding.Default.GetString(SpecCharTable(1).Reference)
             End If
 
             ' Char 3
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(2).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char3") = System.Text.Encoding.Default.GetString(SpecCharTable(2).Reference)
             End If
 
             ' Char 4
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(3).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char4") = System.Text.Encoding.Default.GetString(SpecCharTable(3).Reference)
             End If
 
             ' Char 5
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(4).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char5") = System.Text.Encoding.Default.GetString(SpecCharTable(4).Reference)
             End If
 
             ' Char 6
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(5).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char6") = System.Text.Encoding.Default.GetString(SpecCharTable(5).Reference)
             End If
 
             ' Char 7
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(6).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char7") = System.Text.Encoding.Default.GetString(SpecCharTable(6).Reference)
             End If
 
             ' Char 8
-            If Not IsDBNull(SpecCharTable(0).Reference) Then
+            If Not IsDBNull(SpecCharTable(7).Reference) Then
                 ' Byteliste generieren und Spezialzeichen in Referenz suchen
                 DT.Rows(Loop1)("SC_Char8") = System.Text.Encoding.Default.GetString(SpecCharTable(7).Reference)
             End If

@@ -1,0 +1,361 @@
+' Issue 9: recipes and the product, ingredient and text archives, driven through the screens as
+' Hauptform opens them, on the seeded data folder (four products with two dosages each).
+' Modal windows (message boxes, file dialogs, the import/export popup, the print dialog) are
+' answered by a timer while the click that opens them runs (MitDialogen).
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports BrineTix
+
+Public Class Issue9Tests
+
+    Private Const ProdG3 As String = Datenordner & "Datenbanken/ProdG3.db"
+    Private Const ProdArchiv As String = Datenordner & "Archive/Produkte/Produkte_Archiv.db"
+    Private Const TexteArchiv As String = Datenordner & "Archive/Texte/Texte_Archiv.db"
+    Private Const Konfigurator As String = Datenordner & "Datenbanken/Konfigurator.db"
+
+    <Fact>
+    Public Sub Produkte_Definition_zeigt_Rezepturen_und_ihre_Dosierungen()
+        Dim hf As Hauptform = Starte()
+        Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        Dim liste As DataGridView = seite.DataGrid_Produktliste
+
+        Assert.Equal({"Kaffee", "Milchkaffee", "Schokolade", "Espresso"}, Spalte(liste, "PRO_Produkt"))
+        Assert.Equal({"Kaffee normal", "Kaffee gross"}, Spalte(seite.DataGrid_Dosierungen, "PRBE_Beschreibung"))
+
+        ' The user moves to the third recipe with the arrow key: its dosages follow.
+        liste.CurrentCell = liste.Rows(2).Cells("PRO_Produkt")
+        Taste(liste, Keys.Down)
+        Assert.Equal("Schokolade", seite.Label_ProduktName.Text)
+        Assert.Equal({"Schokolade normal", "Schokolade gross"}, Spalte(seite.DataGrid_Dosierungen, "PRBE_Beschreibung"))
+        Assert.Equal(Sql(ProdG3, "SELECT group_concat(DosNb) FROM T_Dosage WHERE ProdNb = 3"),
+                     String.Join(",", Spalte(seite.DataGrid_Dosierungen, "PRBE_DosNb")))
+    End Sub
+
+    <Fact>
+    Public Sub Produkte_Definition_aktualisiert_Rezepturen_aus_dem_Produkte_Archiv()
+        Dim hf As Hauptform = Starte()
+        ' The archive differs from the configuration: product 2 has another name and other dosage
+        ' texts, product 5 is new.
+        Sql(ProdArchiv, "UPDATE T_Product SET Text_1 = CAST('Latte' AS BLOB) WHERE ProdNb = 2; " &
+                        "UPDATE T_Dosage SET Beschreibung = 'Milchkaffee Archiv' WHERE ProdNb = 2; " &
+                        "INSERT INTO T_Product SELECT 5, 5, Typ, Klasse, CAST('Tee' AS BLOB), Text_2, Text_3, Text_4, Text_5, 0, Text_6 FROM T_Product WHERE ProdNb = 1; " &
+                        "INSERT INTO T_Dosage SELECT Key + 8, 5, DosNb, 'Tee ' || DosNb, Datum, Zeit, Version, Zuckerausgabe, Bechergroesse, Mixer, Locked, ProdSeqStartKey + 42, ProdSeqRowCount, Zutat1, Zutat2, Zutat3, Zutat4, DosTyp FROM T_Dosage WHERE ProdNb = 1; " &
+                        "INSERT INTO T_ProdSequence SELECT Key + 42, 5, DosNb, BID, CID1, CID2, Retry, Delay, Duration, ""Function"", Param1, Param2, Param3, Param4, Param5, Param6 FROM T_ProdSequence WHERE ProdNb = 1;")
+        Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        seite.Label_ListeEnthaeltUpdateTab.SelectedTab = seite.TabPageRezepturenUpdate
+        Dim liste As DataGridView = seite.DataGridUpdateProduktliste
+
+        ' Marked recipe: product 2 takes the archive's name and dosages.
+        liste.CurrentCell = liste.Rows(1).Cells("PROUT_Key")
+        seite.RadioButton_MarkierteRezeptur.Checked = True
+        Assert.Equal({"Update beendet"}, MitDialogen(AddressOf seite.Button_UpdateProdukte.PerformClick))
+        Assert.Equal("Latte|Milchkaffee Archiv|Milchkaffee Archiv", Sql(ProdG3, "SELECT CAST(Text_1 AS TEXT) || '|' || group_concat(Beschreibung, '|') FROM T_Product JOIN T_Dosage USING (ProdNb) WHERE ProdNb = 2"))
+
+        ' New recipes: product 5 comes over with its dosages and steps.
+        seite.RadioButtonNewRecipes.Checked = True
+        Assert.Equal({"Update beendet"}, MitDialogen(AddressOf seite.Button_UpdateProdukte.PerformClick))
+        Assert.Equal("Tee", Sql(ProdG3, "SELECT CAST(Text_1 AS TEXT) FROM T_Product WHERE ProdNb = 5"))
+        Assert.Equal("2|10", Sql(ProdG3, "SELECT (SELECT COUNT(*) FROM T_Dosage WHERE ProdNb = 5), (SELECT COUNT(*) FROM T_ProdSequence WHERE ProdNb = 5)"))
+
+        ' A marked recipe the archive does not hold is refused with its message.
+        Sql(ProdArchiv, "DELETE FROM T_Product WHERE ProdNb = 4")
+        seite.RadioButton_MarkierteRezeptur.Checked = True
+        liste.CurrentCell = liste.Rows(3).Cells("PROUT_Key")
+        Assert.Equal({"Produkt nicht gefunden", "Update beendet"}, MitDialogen(AddressOf seite.Button_UpdateProdukte.PerformClick))
+        Assert.Equal("2", Sql(ProdG3, "SELECT COUNT(*) FROM T_Dosage WHERE ProdNb = 4"))
+
+        ' All recipes: ProdG3.db is backed up, then replaced by the archive.
+        Dim vorher As String = Sql(ProdG3, "SELECT group_concat(ProdNb) FROM T_Product")
+        seite.RadioButton_AlleRezepturen.Checked = True
+        Assert.Equal({"Update beendet"}, MitDialogen(AddressOf seite.Button_UpdateProdukte.PerformClick))
+        Assert.Equal(vorher, Sql(Datenordner & "FTP/Konf_Backup/ProdG3_Backup.db", "SELECT group_concat(ProdNb) FROM T_Product"))
+        Assert.Equal("1,2,3,5", Sql(ProdG3, "SELECT group_concat(ProdNb) FROM T_Product"))
+        ' The keys of the product that is gone are cleared.
+        Assert.Equal("0/0/1,0/0/1", Sql(Datenordner & "Datenbanken/BrauG3.db", "SELECT group_concat(ProdNb || '/' || length(Text_1) || '/' || PriceNb) FROM T_Tastaturen WHERE Key IN (4, 94)"))
+    End Sub
+
+    <Fact>
+    Public Sub Produkte_Definition_exportiert_und_importiert_Rezepturen()
+        Dim hf As Hauptform = Starte()
+        Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        seite.Label_ListeEnthaeltUpdateTab.SelectedTab = seite.TabPageRezepturenUpdate
+        Dim datei As String = Path.Combine(Path.GetTempPath(), "brinetix-export-" & Guid.NewGuid().ToString("N") & ".db")
+
+        ' Export with nothing marked is refused; then recipes 1 and 2 go to a new file.
+        Dim gesehen As List(Of String) = MitDialogen(AddressOf seite.ButtonExport.PerformClick,
+            Sub(f)
+                WaehleUndSpeichere(AlsPopup(f))
+                WaehleUndSpeichere(AlsPopup(f), 0, 1)
+            End Sub,
+            AddressOf Schliessen,
+            Sub(f) DateiWaehlen(f, datei))
+        Assert.Equal("Keine Rezepturen für Export markiert", gesehen(1))
+        Assert.Equal("1,2", Sql(datei, "SELECT group_concat(ProdNb) FROM T_Product"))
+        Assert.Equal("1,2", Sql(datei, "SELECT group_concat(DISTINCT ProdNb) FROM T_Dosage"))
+
+        ' The customer changed recipe 2 in the file; it is imported back.
+        Sql(datei, "UPDATE T_Dosage SET Beschreibung = 'Milchkaffee Kunde' WHERE ProdNb = 2")
+        MitDialogen(AddressOf seite.ButtonImport.PerformClick,
+            Sub(f) DateiWaehlen(f, datei),
+            Sub(f) WaehleUndSpeichere(AlsPopup(f), 1))
+        Assert.Equal("Milchkaffee Kunde|Milchkaffee Kunde", Sql(ProdG3, "SELECT group_concat(Beschreibung, '|') FROM T_Dosage WHERE ProdNb = 2"))
+        Assert.Equal("6", Sql(ProdG3, "SELECT COUNT(*) FROM T_ProdSequence WHERE ProdNb = 2 AND DosNb = 1"))
+        File.Delete(datei)
+    End Sub
+
+    <Fact>
+    Public Sub Rezepturen_drucken_in_der_Druckvorschau()
+        Dim hf As Hauptform = Starte()
+        Dim definition As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        Assert.Single(MitDialogen(Sub() Klick(definition.PictureBox_Print), AddressOf Schliessen))
+        Assert.Equal(1, Vorschauseiten(definition.PrintDialog.Document))
+
+        Dim archiv As Produkte_Archiv = Oeffne(Of Produkte_Archiv)(hf, hf.Button_Archive, hf.MenuButton2)
+        Assert.Single(MitDialogen(Sub() Klick(archiv.PictureBox_Print2), AddressOf Schliessen))
+        Assert.Equal(1, Vorschauseiten(archiv.PrintDialog.Document))
+    End Sub
+
+    <Fact>
+    Public Sub Produkte_Archiv_bearbeitet_Produkte_Namen_und_Dosierungen()
+        Dim hf As Hauptform = Starte()
+        Dim seite As Produkte_Archiv = Oeffne(Of Produkte_Archiv)(hf, hf.Button_Archive, hf.MenuButton2)
+        Dim produkte As DataGridView = seite.DataGrid_PA_Produkte
+        Dim dosierungen As DataGridView = seite.DataGrid_PA_Dosierungen
+
+        ' Copy product 2 (to ProdNb 5, with its dosages and steps), then move it up one place.
+        produkte.CurrentCell = produkte.Rows(1).Cells("PAPR_Produkt")
+        seite.Button_ProduktKopieren.PerformClick()
+        Assert.Equal("2|12", Sql(ProdArchiv, "SELECT (SELECT COUNT(*) FROM T_Dosage WHERE ProdNb = 5), (SELECT COUNT(*) FROM T_ProdSequence WHERE ProdNb = 5)"))
+        seite.Button_ProdRauf.PerformClick()
+        Assert.Equal("1,2,3,5,4", Sql(ProdArchiv, "SELECT group_concat(ProdNb) FROM (SELECT ProdNb FROM T_Product ORDER BY Key)"))
+
+        ' Copy its first dosage, lock the copy: deleting it is refused; unlocked it goes.
+        dosierungen.CurrentCell = dosierungen.Rows(0).Cells("PADO_Nr")
+        seite.Button_DosierungKopieren.PerformClick()
+        Assert.Equal("1,2,3", Sql(ProdArchiv, "SELECT group_concat(DosNb) FROM T_Dosage WHERE ProdNb = 5"))
+        dosierungen.CurrentCell = dosierungen.Rows(2).Cells("PADO_Nr")
+        ZellKlick(dosierungen, 2, "PADO_LockPic")
+        Assert.Equal("1", Sql(ProdArchiv, "SELECT Locked FROM T_Dosage WHERE ProdNb = 5 AND DosNb = 3"))
+        Assert.Equal({"Dosierung ist schreibgeschützt"}, MitDialogen(AddressOf seite.Button_DosierungLoeschen.PerformClick))
+        ZellKlick(dosierungen, 2, "PADO_LockPic")
+        seite.Button_DosierungLoeschen.PerformClick()
+        Assert.Equal("1,2", Sql(ProdArchiv, "SELECT group_concat(DosNb) FROM T_Dosage WHERE ProdNb = 5"))
+
+        ' Move the second dosage up, rename the dosage and the product.
+        dosierungen.CurrentCell = dosierungen.Rows(1).Cells("PADO_Nr")
+        seite.Button_DosRauf.PerformClick()
+        Assert.Equal("2,1", Sql(ProdArchiv, "SELECT group_concat(DosNb) FROM (SELECT DosNb FROM T_Dosage WHERE ProdNb = 5 ORDER BY Key)"))
+        seite.TabControl1.SelectedTab = seite.Tab_Texte
+        Bearbeite(seite.DataGrid_PA_Texte, 3, "PATX_Text_1", "Latte")
+        Assert.Equal("Latte", Sql(ProdArchiv, "SELECT CAST(Text_1 AS TEXT) FROM T_Product WHERE ProdNb = 5"))
+
+        ' Delete product 1.
+        seite.TabControl1.SelectedTab = seite.Tab_Produkte
+        produkte.CurrentCell = produkte.Rows(0).Cells("PAPR_Produkt")
+        seite.Button_ProduktLoeschen.PerformClick()
+        Assert.Equal("2,3,5,4", Sql(ProdArchiv, "SELECT group_concat(ProdNb) FROM (SELECT ProdNb FROM T_Product ORDER BY Key)"))
+        Assert.Equal("0", Sql(ProdArchiv, "SELECT COUNT(*) FROM T_Dosage WHERE ProdNb = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Zutaten_Archiv_bearbeitet_Namen_Massenstrom_und_Reihenfolge()
+        Dim hf As Hauptform = Starte()
+        Dim seite As Zutaten_Archiv = Oeffne(Of Zutaten_Archiv)(hf, hf.Button_Archive, hf.MenuButton4)
+        Dim anzahl As Integer = CInt(Sql(Konfigurator, "SELECT COUNT(*) FROM T_ProdBehaelter"))
+
+        Bearbeite(seite.DataGrid_Archiv, 2, "Text_1", "Vollmilch")
+        Bearbeite(seite.DataGrid_Archiv, 2, "Massenstrom", "120")
+        Assert.Equal("Vollmilch|120", Sql(Konfigurator, "SELECT Text_1 || '|' || Massenstrom FROM T_ProdBehaelter WHERE OrderNb = 3"))
+
+        seite.Button_Hinzufuegen.PerformClick()
+        Assert.Equal(CStr(anzahl + 1), Sql(Konfigurator, "SELECT COUNT(*) FROM T_ProdBehaelter"))
+        Bearbeite(seite.DataGrid_Archiv, anzahl, "Text_1", "Hafermilch")
+
+        seite.Button_Rauf.PerformClick()
+        Assert.Equal("Hafermilch", Sql(Konfigurator, "SELECT Text_1 FROM T_ProdBehaelter WHERE OrderNb = " & anzahl))
+    End Sub
+
+    <Fact>
+    Public Sub Texte_Archiv_bearbeitet_Texte_und_Sonderzeichen()
+        Dim hf As Hauptform = Starte()
+        ' A character without reference leaves only its own cell empty.
+        Sql(TexteArchiv, "UPDATE T_SpecChars SET Reference = NULL WHERE Language = 0 AND Place = 129")
+        Dim seite As Texte_Archiv = Oeffne(Of Texte_Archiv)(hf, hf.Button_Archive, hf.MenuButton3)
+        Dim zeichen As DataGridView = seite.DataGrid_SpecChar
+        Assert.Equal({"ä", "", "ü"}, {zeichen.Rows(0).Cells("SC_Char1").Value.ToString, zeichen.Rows(0).Cells("SC_Char2").Value.ToString, zeichen.Rows(0).Cells("SC_Char3").Value.ToString})
+
+        Bearbeite(seite.DataGrid_Texte, 5, "TX_Text_1", "Bitte warten")
+        Assert.Equal("Bitte warten", Sql(TexteArchiv, "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 5"))
+
+        ' Language 1, third character: new reference and one more pixel.
+        zeichen.CurrentCell = zeichen.Rows(1).Cells("SC_Char3")
+        ZellKlick(zeichen, 1, "SC_Char3")
+        Assert.Equal("ü", seite.TextBox_SpecChar.Text)
+        seite.TextBox_SpecChar.Text = "ß"
+        Bearbeite(seite.DataGrid_SpecCharMatrix, 7, "SC_Byte4", True)
+        Assert.Equal("ß|252", Sql(TexteArchiv, "SELECT CAST(Reference AS TEXT) || '|' || Byte4 FROM T_SpecChars WHERE Language = 1 AND Place = 130"))
+    End Sub
+
+#Region "Popup_Dosierung"
+
+    <Fact>
+    Public Sub Popup_Dosierung_bearbeitet_die_Schritte_einer_Dosierung()
+        Dim hf As Hauptform = Starte()
+        Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        seite.DataGrid_Dosierungen.CurrentCell = seite.DataGrid_Dosierungen.Rows(1).Cells("PRBE_Nr")
+
+        ' Kaffee gross, motor step: a duration beyond the function's 60 s is refused, 2.5 s and
+        ' amount 60 are saved.
+        Dim gesehen As List(Of String) = MitDialogen(AddressOf seite.Button_Dosieren.PerformClick,
+            Sub(f)
+                Dim schritte As DataGridView = DirectCast(f, Popup_Dosierung).DataGrid_Dosierung
+                Bearbeite(schritte, 1, "DOS_Dur", "70")
+                Bearbeite(schritte, 1, "DOS_Dur", Format(2.5, "0.00"))
+                Bearbeite(schritte, 1, "DOS_Par2", "60")
+                DirectCast(f, Popup_Dosierung).Button_OK.PerformClick()
+            End Sub)
+        Assert.StartsWith("Der Wert muss zwischen", gesehen(1))
+        Assert.Equal("2500|60", Sql(ProdG3, "SELECT Duration || '|' || Param2 FROM T_ProdSequence WHERE ProdNb = 1 AND DosNb = 2 AND BID = 2"))
+    End Sub
+
+#End Region
+
+#Region "Helpers"
+
+    ''' <summary>
+    ''' Starts the program behind the login with no screen open and no rows remembered from an
+    ''' earlier test (the program keeps them in globals for the data it had then).
+    ''' </summary>
+    Private Function Starte() As Hauptform
+        gSubMenu = 0
+        gProdDef_MarkedRow = 0 : gProdDefUpdateTab_MarkedRow = 0 : gProdDefDos_MarkedRow = 0
+        gProdArch_MarkedRow = 0 : gProdArchDos_MarkedRow = 0
+        Return StarteHinterLogin()
+    End Function
+
+    ''' <summary>Opens a screen as the user does: the group button, then its menu button.</summary>
+    Private Function Oeffne(Of T As UserControl)(hf As Hauptform, gruppe As Button, menu As Button) As T
+        gruppe.PerformClick()
+        menu.PerformClick()
+        Application.DoEvents()
+        Return hf.Controls.OfType(Of T)().Single()
+    End Function
+
+    Private Function Spalte(grid As DataGridView, name As String) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(name).Value.ToString()).ToArray()
+    End Function
+
+    ''' <summary>Types a value into a cell and leaves it, as the user does.</summary>
+    Private Sub Bearbeite(grid As DataGridView, zeile As Integer, spalte As String, wert As Object)
+        grid.CurrentCell = grid.Rows(zeile).Cells(spalte)
+        grid.BeginEdit(False)
+        If grid.EditingControl IsNot Nothing Then
+            grid.EditingControl.Text = CStr(wert)
+        Else
+            DirectCast(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = wert
+            grid.NotifyCurrentCellDirty(True)
+        End If
+        grid.EndEdit()
+    End Sub
+
+    Private Sub Taste(c As Control, taste As Keys)
+        Geschuetzt(c, "OnKeyUp", New KeyEventArgs(taste))
+    End Sub
+
+    Private Sub Klick(c As Control)
+        Geschuetzt(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Sub ZellKlick(grid As DataGridView, zeile As Integer, spalte As String)
+        Geschuetzt(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns(spalte).Index, zeile))
+    End Sub
+
+    ''' <summary>Raises a control's event the way its own input handling does (the protected On… method).</summary>
+    Private Sub Geschuetzt(c As Control, methode As String, e As EventArgs)
+        c.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>Renders a document through the print preview's controller and returns its page count.</summary>
+    Private Function Vorschauseiten(dokument As PrintDocument) As Integer
+        Dim vorschau As New PreviewPrintController()
+        dokument.PrintController = vorschau
+        dokument.Print()
+        Return vorschau.GetPreviewPageInfo().Length
+    End Function
+
+    Private Function AlsPopup(f As Form) As Popup_RezepturenImportExport
+        Return DirectCast(f, Popup_RezepturenImportExport)
+    End Function
+
+    ''' <summary>Marks the given rows of the import/export popup and clicks its save button.</summary>
+    Private Sub WaehleUndSpeichere(popup As Popup_RezepturenImportExport, ParamArray zeilen As Integer())
+        popup.DataGridProduktlistePopup.ClearSelection()
+        For Each z As Integer In zeilen
+            popup.DataGridProduktlistePopup.Rows(z).Selected = True
+        Next
+        popup.Button_Speichern.PerformClick()
+    End Sub
+
+    ''' <summary>Answers an open or save file dialog with a file name.</summary>
+    Private Sub DateiWaehlen(dialog As Form, name As String)
+        Dim feld As ComboBox = Alle(dialog).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+        feld.Text = name
+        DirectCast(dialog.AcceptButton, Button).PerformClick()
+    End Sub
+
+    Private Function Alle(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
+    End Function
+
+    ''' <summary>
+    ''' Runs aktion; each modal window that opens meanwhile (message box, file dialog, popup) is handed
+    ''' in turn to the next answer (then closed, once the answers run out). Returns the message (or
+    ''' title) of each window seen.
+    ''' </summary>
+    Private Function MitDialogen(aktion As Action, ParamArray antworten As Action(Of Form)()) As List(Of String)
+        Dim gesehen As New List(Of String)
+        Dim bekannt As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim naechste As Integer = 0
+        Dim fehler As Exception = Nothing
+        Dim uhr As New Timer With {.Interval = 50}
+        AddHandler uhr.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Modal AndAlso f.Visible AndAlso Not bekannt.Contains(f) Then
+                        bekannt.Add(f)
+                        Dim meldung As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                        gesehen.Add(If(meldung IsNot Nothing, CStr(meldung.GetValue(f)), f.Text))
+                        Dim antwort As Action(Of Form) = If(naechste < antworten.Length, antworten(naechste), AddressOf Schliessen)
+                        naechste += 1
+                        ' A failing answer closes its window, so the click under test returns.
+                        f.BeginInvoke(New Action(
+                            Sub()
+                                Try
+                                    antwort(f)
+                                Catch ex As Exception
+                                    fehler = If(fehler, ex)
+                                    f.Close()
+                                End Try
+                            End Sub))
+                    End If
+                Next
+            End Sub
+        uhr.Start()
+        Try
+            aktion()
+        Finally
+            uhr.Stop()
+            uhr.Dispose()
+        End Try
+        If fehler IsNot Nothing Then Throw New InvalidOperationException("A dialog answer failed", fehler)
+        Return gesehen
+    End Function
+
+    Private Sub Schliessen(f As Form)
+        f.Close()
+    End Sub
+
+#End Region
+
+End Class
