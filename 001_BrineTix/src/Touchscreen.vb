@@ -188,6 +188,8 @@ Public Class Touchscreen
             ' File names are appended with no separator. A drive root such as E:\ already ends in
             ' a backslash.
             sTargetPath = FolderBrowserDialog_USBSWUpdate.SelectedPath
+            ' Any folder but a drive root (under Linux: any folder) comes without the separator at its end.
+            If Not sTargetPath.EndsWith("\") Then sTargetPath &= "\"
             sConfig = My.Forms.Hauptform.Text & vbNewLine
 
             'Datenbanken in root-Verzeichnis kopieren
@@ -230,6 +232,7 @@ Public Class Touchscreen
             'Pfad zum Kopieren der Daten auf USB Stick
             ProgressBar_USBUpdate.Value = 40
             sTargetPath = FolderBrowserDialog_USBSWUpdate.SelectedPath
+            If Not sTargetPath.EndsWith("\") Then sTargetPath &= "\"
             ' INFO.txt in Touchscreen_Update starts again from the window title and lists only the
             ' selected program.
             sConfig = My.Forms.Hauptform.Text & vbNewLine
