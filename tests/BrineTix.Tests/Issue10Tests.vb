@@ -9,86 +9,6 @@ Public Class Issue10Tests
     Private Const Konfigurator As String = Datenbanken & "Konfigurator.db"
     Private Const Archiv As String = TestDaten.Datenordner & "Archive/"
 
-    ''' <summary>Opens a screen through the main menu and returns the control Hauptform shows.</summary>
-    Private Shared Function Oeffne(Of T As Control)(hf As Hauptform, gruppe As Button, menu As Button) As T
-        gruppe.PerformClick()
-        menu.PerformClick()
-        Application.DoEvents()
-        Return hf.Controls.OfType(Of T)().Single()
-    End Function
-
-    ''' <summary>Text row n of the configurator texts in the current language, as the screens show it.</summary>
-    Private Shared Function KonfText(n As Integer) As String
-        Return Globals.gKonfTexteTable.Rows(n)(Globals.gLangString).ToString()
-    End Function
-
-    ''' <summary>
-    ''' Runs aktion while a timer answers the modal windows it opens: a message box gets the next
-    ''' answer (OK when none is left) and its text is returned; any other dialog goes to dialog.
-    ''' </summary>
-    Private Shared Function Bedienen(aktion As Action, Optional antworten As DialogResult() = Nothing, Optional dialog As Action(Of Form) = Nothing) As List(Of String)
-        Dim meldungen As New List(Of String)
-        Dim offen As New Queue(Of DialogResult)(If(antworten, {}))
-        Dim erledigt As New HashSet(Of Form)
-        Dim uhr As New Timer With {.Interval = 50}
-        AddHandler uhr.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse erledigt.Contains(f) Then Continue For
-                    erledigt.Add(f)
-                    If f.GetType().Name = "MessageBoxForm" Then
-                        meldungen.Add(CStr(Feld(f, "msgbox_text")))
-                        f.DialogResult = If(offen.Count > 0, offen.Dequeue(), DialogResult.OK)
-                    ElseIf dialog IsNot Nothing Then
-                        dialog(f)
-                    End If
-                Next
-            End Sub
-        uhr.Start()
-        Try
-            aktion()
-        Finally
-            uhr.Dispose()
-        End Try
-        Return meldungen
-    End Function
-
-    ''' <summary>Reads a private field of Mono's own dialog classes (message text, file and colour dialog parts).</summary>
-    Private Shared Function Feld(o As Object, name As String) As Object
-        Dim t As Type = o.GetType()
-        Do Until t.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) IsNot Nothing
-            t = t.BaseType
-        Loop
-        Return t.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
-    End Function
-
-    ''' <summary>Answers a modal file dialog with a file name, as typed into its name box.</summary>
-    Private Shared Sub DateiWaehlen(f As Form, datei As String)
-        Dim dlg As Object = Feld(f, "owner")
-        CType(Feld(dlg, "fileNameComboBox"), ComboBox).Text = datei
-        CType(Feld(dlg, "openSaveButton"), Button).PerformClick()
-    End Sub
-
-    ''' <summary>Raises a control's own event where it has no Perform method (PictureBox click, key press).</summary>
-    Private Shared Sub Ausloesen(c As Control, ereignis As String, e As EventArgs)
-        c.GetType().GetMethod(ereignis, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>Edits one cell as a user does: select it, begin the edit, type, pick or tick, end the edit.</summary>
-    Private Shared Sub Bearbeite(grid As DataGridView, zeile As Integer, spalte As String, wert As Object)
-        grid.CurrentCell = grid.Rows(zeile).Cells(spalte)
-        If Not grid.BeginEdit(True) Then Return
-        If TypeOf grid.CurrentCell Is IDataGridViewEditingCell Then
-            CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = wert
-            grid.NotifyCurrentCellDirty(True)
-        ElseIf TypeOf grid.EditingControl Is ComboBox Then
-            CType(grid.EditingControl, ComboBox).SelectedItem = wert
-        Else
-            grid.EditingControl.Text = CStr(wert)
-        End If
-        grid.EndEdit()
-    End Sub
-
     ''' <summary>Edits the texts of the current row in an open Popup_Texte and closes it.</summary>
     Private Shared Sub TextEingeben(f As Form, text As String)
         Dim g As DataGridView = CType(f, Popup_Texte).DataGrid_TexteBearbeiten
@@ -107,9 +27,9 @@ Public Class Issue10Tests
         ' Zehner keyboard: key 6 (grid row 5) gets a product and, through the popup of its text
         ' cell, its own text; key 1 a sugar dose. 250 % milk is refused with message 175.
         Bearbeite(t.DataGrid_Zehner, 5, "Z_Rezeptur", "Schokolade")
-        Bedienen(Sub() Bearbeite(t.DataGrid_Zehner, 5, "Z_Text", Nothing), dialog:=Sub(f) TextEingeben(f, "Heisse Schoggi"))
+        MitDialogen(Sub() Bearbeite(t.DataGrid_Zehner, 5, "Z_Text", Nothing), Sub(f) TextEingeben(f, "Heisse Schoggi"))
         Bearbeite(t.DataGrid_Zehner, 0, "Z_Sugar", "80")
-        Dim meldungen As List(Of String) = Bedienen(Sub() Bearbeite(t.DataGrid_Zehner, 1, "Z_Milk", "250"))
+        Dim meldungen As List(Of String) = MitDialogen(Sub() Bearbeite(t.DataGrid_Zehner, 1, "Z_Milk", "250"))
         t.DataGrid_Zehner.CancelEdit()
         Assert.Equal({String.Format(KonfText(175), "0", "200")}, meldungen)
         Assert.Equal("3|Heisse Schoggi|Chocolat", Sql(BrauG3, "SELECT ProdNb, CAST(Text_1 AS TEXT), CAST(Text_2 AS TEXT) FROM T_Tastaturen WHERE ""Key"" = 6"))
@@ -134,7 +54,7 @@ Public Class Issue10Tests
         Application.DoEvents()
         d.CurrentCell = d.Rows(1).Cells("D_Nr")
         t.Button_DirektLoeschen.PerformClick()
-        Bedienen(Sub() Bearbeite(d, 4, "D_Text", Nothing), dialog:=Sub(f) TextEingeben(f, "Milchkaffee gross"))
+        MitDialogen(Sub() Bearbeite(d, 4, "D_Text", Nothing), Sub(f) TextEingeben(f, "Milchkaffee gross"))
         Assert.Equal("92|0| 95|2|Milchkaffee gross", Sql(BrauG3, "SELECT ""Key"", ProdNb, CAST(Text_1 AS TEXT) FROM T_Tastaturen WHERE ""Key"" IN (92, 95)").Replace(vbLf, " "))
         Bearbeite(t.DataGrid_Vorwahl, 0, "V_Vorwahl", t.V_Vorwahl.Items(1))
         Assert.Equal("1", Sql(BrauG3, "SELECT OptionDir FROM T_KeyConv WHERE ""Key"" = 1"))
@@ -159,31 +79,31 @@ Public Class Issue10Tests
         Bearbeite(seite.DataGrid_Seitentexte, 0, "TXT_Text_1", "Heiss")
         Bearbeite(seite.DataGrid_Produkte, 2, "PRO_Bild", "Kaffee.jpg")
         seite.DataGrid_Produkte.CurrentCell = seite.DataGrid_Produkte.Rows(0).Cells("PRO_PlaceNb")
-        Bedienen(Sub() Bearbeite(seite.DataGrid_Produkte, 0, "PRO_Name", Nothing), dialog:=Sub(f) TextEingeben(f, "Café crème"))
+        MitDialogen(Sub() Bearbeite(seite.DataGrid_Produkte, 0, "PRO_Name", Nothing), Sub(f) TextEingeben(f, "Café crème"))
         Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Rezeptur", "Schokolade")
         Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Direktwahl", "Mild")
         seite.CheckBox_XLBecher.Checked = True
-        Bedienen(Sub() Ausloesen(seite.PictureBox_Farbe, "OnClick", EventArgs.Empty),
-                 dialog:=Sub(f)
-                             Dim farbe As ColorDialog = CType(Feld(f, "owner"), ColorDialog)
-                             farbe.Color = System.Drawing.Color.FromArgb(&H12, &H34, &H56)
-                             CType(Feld(farbe, "okButton"), Button).PerformClick()
-                         End Sub)
+        MitDialogen(Sub() Ausloesen(seite.PictureBox_Farbe, "OnClick", EventArgs.Empty),
+                 Sub(f)
+                     Dim farbe As ColorDialog = CType(Feld(f, "owner"), ColorDialog)
+                     farbe.Color = System.Drawing.Color.FromArgb(&H12, &H34, &H56)
+                     CType(Feld(farbe, "okButton"), Button).PerformClick()
+                 End Sub)
         Assert.Equal("Heiss|#123456", Sql(BrauG3, "SELECT Text_1, Farbe FROM T_Touch_Seiten WHERE SiteNb = 1"))
         Assert.Equal("Café crème|Kaffee.jpg Schokolade|Kaffee.jpg", Sql(BrauG3, "SELECT CAST(Text_1 AS TEXT), Bildname FROM T_Touch_Layout WHERE SiteNb = 1 AND PlaceNb IN (1, 3)").Replace(vbLf, " "))
         Assert.Equal("3|0|2", Sql(BrauG3, "SELECT ProdNb, Muehle, PresetNb FROM T_Touch_Direktwahl WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 3"))
         Assert.Equal("1", Sql(BrauG3, "SELECT [XL En] FROM T_Touch_Vorwahl WHERE SiteNb = 1 AND PlaceNb = 1"))
 
         ' presets: one added and named, the first deleted (the others move up)
-        Bedienen(Sub() seite.Button_Direktwahlen_Bearbeiten.PerformClick(),
-                 dialog:=Sub(f)
-                             Dim p As Popup_Direktwahlen_Bearbeiten = CType(f, Popup_Direktwahlen_Bearbeiten)
-                             p.Button_Hinzufuegen.PerformClick()
-                             Bearbeite(p.DataGrid_Dir_Presets, 2, "PR_Text_1", "Extra")
-                             p.DataGrid_Dir_Presets.CurrentCell = p.DataGrid_Dir_Presets.Rows(0).Cells("PR_PresetNb")
-                             p.Button_Loeschen.PerformClick()
-                             p.Button_Beenden.PerformClick()
-                         End Sub)
+        MitDialogen(Sub() seite.Button_Direktwahlen_Bearbeiten.PerformClick(),
+                 Sub(f)
+                     Dim p As Popup_Direktwahlen_Bearbeiten = CType(f, Popup_Direktwahlen_Bearbeiten)
+                     p.Button_Hinzufuegen.PerformClick()
+                     Bearbeite(p.DataGrid_Dir_Presets, 2, "PR_Text_1", "Extra")
+                     p.DataGrid_Dir_Presets.CurrentCell = p.DataGrid_Dir_Presets.Rows(0).Cells("PR_PresetNb")
+                     p.Button_Loeschen.PerformClick()
+                     p.Button_Beenden.PerformClick()
+                 End Sub)
         Assert.Equal("1|Mild 2|Extra", Sql(Konfigurator, "SELECT ""Key"", Text_1 FROM T_Touch_Presets").Replace(vbLf, " "))
 
         ' touch parameters: a choice (P91 "Video einblenden") and a number (P97, 0..10); 11 is
@@ -199,7 +119,7 @@ Public Class Issue10Tests
         ts.TextBox_Wert.Text = "7"
         Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         ts.TextBox_Wert.Text = "11"
-        Dim meldungen As List(Of String) = Bedienen(Sub() Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
+        Dim meldungen As List(Of String) = MitDialogen(Sub() Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
         Assert.Equal({String.Format(KonfText(175), "0", "10")}, meldungen)
         Assert.Equal("91|1 97|7", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (91, 97)").Replace(vbLf, " "))
 
@@ -211,12 +131,12 @@ Public Class Issue10Tests
         File.WriteAllBytes(neu, {1, 2, 3})
         Dim film As String = Path.Combine(Path.GetTempPath(), "Werbung.mp4")
         File.WriteAllBytes(film, {4, 5, 6})
-        Bedienen(Sub() logo.Button_Hinzufuegen.PerformClick(), dialog:=Sub(f) DateiWaehlen(f, neu))
-        Bedienen(Sub() video.Button_Hinzufuegen.PerformClick(), dialog:=Sub(f) DateiWaehlen(f, film))
+        MitDialogen(Sub() logo.Button_Hinzufuegen.PerformClick(), Sub(f) DateiWaehlen(f, neu))
+        MitDialogen(Sub() video.Button_Hinzufuegen.PerformClick(), Sub(f) DateiWaehlen(f, film))
         Assert.Equal("Firmenlogo.png", logo.SelectedItem)
         Assert.Equal("Werbung.mp4", video.SelectedItem)
         Assert.True(File.Exists(TestDaten.Datenordner & "Touchscreen/Video/Werbung.mp4"))
-        Bedienen(Sub() logo.Button_Loeschen.PerformClick(), dialog:=Sub(f) DateiWaehlen(f, TestDaten.Datenordner & "Touchscreen/Bilder/Logo/Firmenlogo.png"))
+        MitDialogen(Sub() logo.Button_Loeschen.PerformClick(), Sub(f) DateiWaehlen(f, TestDaten.Datenordner & "Touchscreen/Bilder/Logo/Firmenlogo.png"))
         Assert.Empty(Directory.GetFiles(TestDaten.Datenordner & "Touchscreen/Bilder/Logo"))
         Assert.Null(logo.SelectedItem)
     End Sub
@@ -230,7 +150,7 @@ Public Class Issue10Tests
         zs.TabControl.SelectedTab = zs.Tab_Preise
         Bearbeite(zs.DataGrid_Preise, 1, "PR_Bar", "260")
         Bearbeite(zs.DataGrid_PreisProdukt, 0, "PR_PriceNr", "5")
-        Dim meldungen As List(Of String) = Bedienen(Sub() Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "15"))
+        Dim meldungen As List(Of String) = MitDialogen(Sub() Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "15"))
         zs.DataGrid_PreisProdukt.CancelEdit()
         Assert.Equal({String.Format(KonfText(175), "1", "14")}, meldungen)
         ' surcharge large cup, discount small cup, discount without cup (saved on leaving the box)
@@ -296,13 +216,13 @@ Public Class Issue10Tests
         ' the marked text 5 comes back from the archive, text 3 stays
         a.DataGrid_Texte.CurrentCell = a.DataGrid_Texte.Rows(5).Cells("TX_TextNb")
         a.RadioButton_MarkierteTexte.Checked = True
-        Assert.Equal({KonfText(30)}, Bedienen(Sub() a.Button_Update.PerformClick()))
+        Assert.Equal({KonfText(30)}, MitDialogen(Sub() a.Button_Update.PerformClick()))
         Assert.Equal("Texte 5", Sql(textG3, "SELECT CAST(Text_2 AS TEXT) FROM T_Text WHERE TextNb = 5"))
         Assert.Equal("Bitte warten", Sql(textG3, "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 3"))
 
         ' all texts: TextG3.db is the archive again, the old one is kept as backup
         a.RadioButton_AlleTexte.Checked = True
-        Assert.Equal({KonfText(30)}, Bedienen(Sub() a.Button_Update.PerformClick()))
+        Assert.Equal({KonfText(30)}, MitDialogen(Sub() a.Button_Update.PerformClick()))
         Assert.Equal("Text 3", Sql(textG3, "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 3"))
         Assert.Equal("Bitte warten", Sql(TestDaten.Datenordner & "FTP/Konf_Backup/TextG3_Backup.db", "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 3"))
         Assert.Equal("Text 3", a.DataGrid_Texte.Rows(3).Cells("TX_Text_1").Value)
@@ -318,14 +238,14 @@ Public Class Issue10Tests
         ' save the current configuration as a new entry, then overwrite it after the question;
         ' an empty name is refused with message 159
         k.TextBox_Name.Text = "Neu" : k.TextBox_Standort.Text = "Basel" : k.TextBox_Beschreibung.Text = "Probe"
-        Assert.Empty(Bedienen(Sub() k.Button_Speichern.PerformClick()))
+        Assert.Empty(MitDialogen(Sub() k.Button_Speichern.PerformClick()))
         k.TextBox_Beschreibung.Text = "Probe 2"
-        Assert.Equal({KonfText(154)}, Bedienen(Sub() k.Button_Speichern.PerformClick()))
+        Assert.Equal({KonfText(154)}, MitDialogen(Sub() k.Button_Speichern.PerformClick()))
         Assert.Equal("3|Neu|Probe 2|Basel|1", Sql(Konfigurator, "SELECT ""Key"", Name, Beschreibung, Standort, Typ FROM T_Archiv_Konfiguration WHERE ""Key"" = 3"))
         Assert.Equal("Neu|Basel|Probe 2", Sql(konf & "Neu_Basel_BrauG3.db", "SELECT Name, CAST(Standort AS TEXT), Beschreibung FROM T_Database"))
         Assert.True(File.Exists(konf & "Neu_Basel_ProdG3.db") And File.Exists(konf & "Neu_Basel_TextG3.db"))
         k.TextBox_Name.Text = ""
-        Assert.Equal({KonfText(159)}, Bedienen(Sub() k.Button_Speichern.PerformClick()))
+        Assert.Equal({KonfText(159)}, MitDialogen(Sub() k.Button_Speichern.PerformClick()))
 
         ' rename, describe and retype the customer entry (row 2) in the grid
         Bearbeite(g, 1, "AL_Name", "Kunde2")
@@ -340,7 +260,7 @@ Public Class Issue10Tests
         g.CurrentCell = g.Rows(0).Cells("AL_Name")
         Ausloesen(g, "OnCellClick", sperre)
         Assert.Equal("1|1", Sql(Konfigurator, "SELECT Locked FROM T_Archiv_Konfiguration WHERE ""Key"" = 1") & "|" & Sql(konf & "Demo_Werk_BrauG3.db", "SELECT Locked FROM T_Database"))
-        Assert.Equal({KonfText(173)}, Bedienen(Sub() k.Button_Loeschen.PerformClick()))
+        Assert.Equal({KonfText(173)}, MitDialogen(Sub() k.Button_Loeschen.PerformClick()))
         Assert.True(File.Exists(konf & "Demo_Werk_BrauG3.db"))
         Ausloesen(g, "OnCellClick", sperre)
         Assert.Equal("0", Sql(Konfigurator, "SELECT Locked FROM T_Archiv_Konfiguration WHERE ""Key"" = 1"))
@@ -355,10 +275,10 @@ Public Class Issue10Tests
         ' preview of the renamed entry
         g.CurrentCell = g.Rows(1).Cells("AL_Name")
         Dim titel As String = Nothing
-        Bedienen(Sub() k.Button_Vorschau.PerformClick(), dialog:=Sub(f)
-                                                                   titel = f.Text
-                                                                   f.Close()
-                                                               End Sub)
+        MitDialogen(Sub() k.Button_Vorschau.PerformClick(), Sub(f)
+                                                               titel = f.Text
+                                                               f.Close()
+                                                           End Sub)
         Assert.Equal("Kunde2 / Bern / Umbenannt / 01.01.24 / 12:00:00", titel)
     End Sub
 
@@ -370,9 +290,9 @@ Public Class Issue10Tests
 
         ' the question answered with Cancel changes nothing, with OK the customer entry is loaded
         g.CurrentCell = g.Rows(1).Cells("AL_Name")
-        Assert.Equal({KonfText(218)}, Bedienen(Sub() k.Button_Laden.PerformClick(), {DialogResult.Cancel}))
+        Assert.Equal({KonfText(218)}, MitDialogen(Sub() k.Button_Laden.PerformClick(), Antwort(DialogResult.Cancel)))
         Assert.Equal("Demo|Werk", Sql(BrauG3, "SELECT Name, CAST(Standort AS TEXT) FROM T_Database"))
-        Assert.Equal({KonfText(218), KonfText(136)}, Bedienen(Sub() k.Button_Laden.PerformClick()))
+        Assert.Equal({KonfText(218), KonfText(136)}, MitDialogen(Sub() k.Button_Laden.PerformClick()))
         Assert.Equal("Kunde|Bern", Sql(BrauG3, "SELECT Name, CAST(Standort AS TEXT) FROM T_Database"))
         Assert.Equal("Demo|Werk", Sql(Archiv & "Backups/BrauG3_Backup.db", "SELECT Name, CAST(Standort AS TEXT) FROM T_Database"))
         Assert.Equal("Kunde", hf.StatusLabel_Konf.Text)
@@ -381,7 +301,7 @@ Public Class Issue10Tests
         Sql(Konfigurator, "UPDATE T_Archiv_Konfiguration SET Version = 'C9.99 C1.00 C1.00' WHERE ""Key"" = 1")
         k.fLoadKonfArchivDataGrid()
         g.CurrentCell = g.Rows(0).Cells("AL_Name")
-        Assert.Equal({KonfText(265) & vbCrLf & String.Format(KonfText(266), "C9.99")}, Bedienen(Sub() k.Button_Laden.PerformClick()))
+        Assert.Equal({KonfText(265) & vbCrLf & String.Format(KonfText(266), "C9.99")}, MitDialogen(Sub() k.Button_Laden.PerformClick()))
         Assert.Equal("Kunde", Sql(BrauG3, "SELECT Name FROM T_Database"))
     End Sub
 
@@ -396,7 +316,7 @@ Public Class Issue10Tests
         k.ComboBox_Typ.SelectedIndex = 1
         k.CheckBox_Rezepturen.Checked = True
         k.CheckBox_Texte.Checked = True
-        Assert.Equal({KonfText(30)}, Bedienen(Sub() k.Button_Update.PerformClick()))
+        Assert.Equal({KonfText(30)}, MitDialogen(Sub() k.Button_Update.PerformClick()))
         Dim kunde As String = Archiv & "Konfiguration/Kunde_Bern_"
         Assert.Equal("Neu im Archiv", Sql(kunde & "TextG3.db", "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 7"))
         Assert.Equal("3", Sql(kunde & "ProdG3.db", "SELECT COUNT(*) FROM T_Product"))
@@ -411,12 +331,12 @@ Public Class Issue10Tests
     Public Sub Menu_Pfade_zeigt_Programm_und_Datenpfad()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim gezeigt As String() = Nothing
-        Bedienen(Sub() hf.MenuItem_Pfade.PerformClick(),
-                 dialog:=Sub(f)
-                             Dim pfade As Menu_Pfade = CType(f, Menu_Pfade)
-                             gezeigt = {pfade.Text, pfade.TextBox_Applikationspfad.Text, pfade.TextBox_Datenpfad.Text, CStr(pfade.TextBox_Datenpfad.ReadOnly)}
-                             f.Close()
-                         End Sub)
+        MitDialogen(Sub() hf.MenuItem_Pfade.PerformClick(),
+                 Sub(f)
+                     Dim pfade As Menu_Pfade = CType(f, Menu_Pfade)
+                     gezeigt = {pfade.Text, pfade.TextBox_Applikationspfad.Text, pfade.TextBox_Datenpfad.Text, CStr(pfade.TextBox_Datenpfad.ReadOnly)}
+                     f.Close()
+                 End Sub)
         Assert.Equal({KonfText(164), Globals.gWorkPath, Globals.gDataPath, "True"}, gezeigt)
         Assert.EndsWith("\Valrivan\Konfigurator\", Globals.gDataPath)
     End Sub

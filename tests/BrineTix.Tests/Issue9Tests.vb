@@ -4,7 +4,6 @@
 ' answered by a timer while the click that opens them runs (MitDialogen).
 Imports System.Drawing
 Imports System.Drawing.Printing
-Imports System.Reflection
 Imports BrineTix
 
 Public Class Issue9Tests
@@ -16,7 +15,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Produkte_Definition_zeigt_Rezepturen_und_ihre_Dosierungen()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
         Dim liste As DataGridView = seite.DataGrid_Produktliste
 
@@ -34,7 +33,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Produkte_Definition_aktualisiert_Rezepturen_aus_dem_Produkte_Archiv()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         ' The archive differs from the configuration: product 2 has another name and other dosage
         ' texts, product 5 is new.
         Sql(ProdArchiv, "UPDATE T_Product SET Text_1 = CAST('Latte' AS BLOB) WHERE ProdNb = 2; " &
@@ -77,7 +76,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Produkte_Definition_exportiert_und_importiert_Rezepturen()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
         seite.Label_ListeEnthaeltUpdateTab.SelectedTab = seite.TabPageRezepturenUpdate
         Dim datei As String = Path.Combine(Path.GetTempPath(), "brinetix-export-" & Guid.NewGuid().ToString("N") & ".db")
@@ -106,7 +105,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Rezepturen_drucken_in_der_Druckvorschau()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim definition As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
         Assert.Single(MitDialogen(Sub() Klick(definition.PictureBox_Print), AddressOf Schliessen))
         Assert.Equal(1, Vorschauseiten(definition.PrintDialog.Document))
@@ -118,7 +117,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Produkte_Archiv_bearbeitet_Produkte_Namen_und_Dosierungen()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim seite As Produkte_Archiv = Oeffne(Of Produkte_Archiv)(hf, hf.Button_Archive, hf.MenuButton2)
         Dim produkte As DataGridView = seite.DataGrid_PA_Produkte
         Dim dosierungen As DataGridView = seite.DataGrid_PA_Dosierungen
@@ -160,7 +159,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Zutaten_Archiv_bearbeitet_Namen_Massenstrom_und_Reihenfolge()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim seite As Zutaten_Archiv = Oeffne(Of Zutaten_Archiv)(hf, hf.Button_Archive, hf.MenuButton4)
         Dim anzahl As Integer = CInt(Sql(Konfigurator, "SELECT COUNT(*) FROM T_ProdBehaelter"))
 
@@ -178,7 +177,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Texte_Archiv_bearbeitet_Texte_und_Sonderzeichen()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         ' A character without reference leaves only its own cell empty.
         Sql(TexteArchiv, "UPDATE T_SpecChars SET Reference = NULL WHERE Language = 0 AND Place = 129")
         Dim seite As Texte_Archiv = Oeffne(Of Texte_Archiv)(hf, hf.Button_Archive, hf.MenuButton3)
@@ -201,7 +200,7 @@ Public Class Issue9Tests
 
     <Fact>
     Public Sub Popup_Dosierung_bearbeitet_die_Schritte_einer_Dosierung()
-        Dim hf As Hauptform = Starte()
+        Dim hf As Hauptform = StarteHinterLogin()
         Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
         seite.DataGrid_Dosierungen.CurrentCell = seite.DataGrid_Dosierungen.Rows(1).Cells("PRBE_Nr")
 
@@ -223,59 +222,6 @@ Public Class Issue9Tests
 
 #Region "Helpers"
 
-    ''' <summary>
-    ''' Starts the program behind the login with no screen open and no rows remembered from an
-    ''' earlier test (the program keeps them in globals for the data it had then).
-    ''' </summary>
-    Private Function Starte() As Hauptform
-        gSubMenu = 0
-        gProdDef_MarkedRow = 0 : gProdDefUpdateTab_MarkedRow = 0 : gProdDefDos_MarkedRow = 0
-        gProdArch_MarkedRow = 0 : gProdArchDos_MarkedRow = 0
-        Return StarteHinterLogin()
-    End Function
-
-    ''' <summary>Opens a screen as the user does: the group button, then its menu button.</summary>
-    Private Function Oeffne(Of T As UserControl)(hf As Hauptform, gruppe As Button, menu As Button) As T
-        gruppe.PerformClick()
-        menu.PerformClick()
-        Application.DoEvents()
-        Return hf.Controls.OfType(Of T)().Single()
-    End Function
-
-    Private Function Spalte(grid As DataGridView, name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(name).Value.ToString()).ToArray()
-    End Function
-
-    ''' <summary>Types a value into a cell and leaves it, as the user does.</summary>
-    Private Sub Bearbeite(grid As DataGridView, zeile As Integer, spalte As String, wert As Object)
-        grid.CurrentCell = grid.Rows(zeile).Cells(spalte)
-        grid.BeginEdit(False)
-        If grid.EditingControl IsNot Nothing Then
-            grid.EditingControl.Text = CStr(wert)
-        Else
-            DirectCast(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = wert
-            grid.NotifyCurrentCellDirty(True)
-        End If
-        grid.EndEdit()
-    End Sub
-
-    Private Sub Taste(c As Control, taste As Keys)
-        Geschuetzt(c, "OnKeyUp", New KeyEventArgs(taste))
-    End Sub
-
-    Private Sub Klick(c As Control)
-        Geschuetzt(c, "OnClick", EventArgs.Empty)
-    End Sub
-
-    Private Sub ZellKlick(grid As DataGridView, zeile As Integer, spalte As String)
-        Geschuetzt(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns(spalte).Index, zeile))
-    End Sub
-
-    ''' <summary>Raises a control's event the way its own input handling does (the protected On… method).</summary>
-    Private Sub Geschuetzt(c As Control, methode As String, e As EventArgs)
-        c.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     ''' <summary>Renders a document through the print preview's controller and returns its page count.</summary>
     Private Function Vorschauseiten(dokument As PrintDocument) As Integer
         Dim vorschau As New PreviewPrintController()
@@ -295,65 +241,6 @@ Public Class Issue9Tests
             popup.DataGridProduktlistePopup.Rows(z).Selected = True
         Next
         popup.Button_Speichern.PerformClick()
-    End Sub
-
-    ''' <summary>Answers an open or save file dialog with a file name.</summary>
-    Private Sub DateiWaehlen(dialog As Form, name As String)
-        Dim feld As ComboBox = Alle(dialog).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-        feld.Text = name
-        DirectCast(dialog.AcceptButton, Button).PerformClick()
-    End Sub
-
-    Private Function Alle(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
-    End Function
-
-    ''' <summary>
-    ''' Runs aktion; each modal window that opens meanwhile (message box, file dialog, popup) is handed
-    ''' in turn to the next answer (then closed, once the answers run out). Returns the message (or
-    ''' title) of each window seen.
-    ''' </summary>
-    Private Function MitDialogen(aktion As Action, ParamArray antworten As Action(Of Form)()) As List(Of String)
-        Dim gesehen As New List(Of String)
-        Dim bekannt As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim naechste As Integer = 0
-        Dim fehler As Exception = Nothing
-        Dim uhr As New Timer With {.Interval = 50}
-        AddHandler uhr.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso f.Visible AndAlso Not bekannt.Contains(f) Then
-                        bekannt.Add(f)
-                        Dim meldung As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                        gesehen.Add(If(meldung IsNot Nothing, CStr(meldung.GetValue(f)), f.Text))
-                        Dim antwort As Action(Of Form) = If(naechste < antworten.Length, antworten(naechste), AddressOf Schliessen)
-                        naechste += 1
-                        ' A failing answer closes its window, so the click under test returns.
-                        f.BeginInvoke(New Action(
-                            Sub()
-                                Try
-                                    antwort(f)
-                                Catch ex As Exception
-                                    fehler = If(fehler, ex)
-                                    f.Close()
-                                End Try
-                            End Sub))
-                    End If
-                Next
-            End Sub
-        uhr.Start()
-        Try
-            aktion()
-        Finally
-            uhr.Stop()
-            uhr.Dispose()
-        End Try
-        If fehler IsNot Nothing Then Throw New InvalidOperationException("A dialog answer failed", fehler)
-        Return gesehen
-    End Function
-
-    Private Sub Schliessen(f As Form)
-        f.Close()
     End Sub
 
 #End Region

@@ -54,8 +54,16 @@ Module TestDaten
         End Using
     End Sub
 
-    ''' <summary>Starts the program as it starts itself, with a login stored in Konfigurator.db, and returns the main form.</summary>
+    ''' <summary>
+    ''' Starts the program as it starts itself, with a login stored in Konfigurator.db, and returns the
+    ''' main form: no screen open, and no menu, open tab or marked row remembered from an earlier test
+    ''' (the program keeps them in globals for the data it had then).
+    ''' </summary>
     Function StarteHinterLogin(Optional login As Defines.eLogin = Defines.eLogin.Administrator) As Hauptform
+        Globals.gMainMenu = 0 : Globals.gSubMenu = 0
+        Globals.gProdDef_MarkedRow = 0 : Globals.gProdDefUpdateTab_MarkedRow = 0 : Globals.gProdDefDos_MarkedRow = 0
+        Globals.gProdArch_MarkedRow = 0 : Globals.gProdArchDos_MarkedRow = 0
+        Globals.gAutDef_OpenTab = 0 : Globals.gTast_OpenTab = 0 : Globals.gZahlungssyst_OpenTab = 0
         FrischeDaten()
         Sql(Datenordner & "Datenbanken/Konfigurator.db", "UPDATE T_Konfigurator_Property SET Login = " & CInt(login))
         ' The machine is the stand-in on this computer, never the address the program defaults to.
