@@ -2,7 +2,6 @@
 ' Hauptform opens them, on the seeded data folder (four products with two dosages each).
 ' Modal windows (message boxes, file dialogs, the import/export popup, the print dialog) are
 ' answered by a timer while the click that opens them runs (MitDialogen).
-Imports System.Drawing
 Imports System.Drawing.Printing
 Imports BrineTix
 
