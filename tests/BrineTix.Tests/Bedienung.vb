@@ -58,6 +58,13 @@ Module Bedienung
         Ausloesen(c, "OnKeyUp", New KeyEventArgs(taste))
     End Sub
 
+    ''' <summary>Edits the texts of the current row in an open Popup_Texte and closes it.</summary>
+    Sub TextEingeben(f As Form, text As String)
+        Dim g As DataGridView = CType(f, Popup_Texte).DataGrid_TexteBearbeiten
+        Bearbeite(g, g.CurrentRow.Index, "TXT_Text_1", text)
+        f.Close()
+    End Sub
+
     Sub Klick(c As Control)
         Ausloesen(c, "OnClick", EventArgs.Empty)
     End Sub

@@ -1,4 +1,4 @@
-' The start behind the login and the language switch, as the program joins them (issue 7).
+' The start behind the login, the language switch, the path window and the start-up updates, as the program joins them.
 Imports BrineTix
 
 Public Class StartTests
@@ -40,6 +40,39 @@ Public Class StartTests
         Assert.False(File.Exists(alt))
         Assert.Equal("Text_2", Globals.gLangString)
         Assert.Equal("1|" & CInt(Defines.eLogin.Kunde), Sql(Datenordner & "Datenbanken/Konfigurator.db", "SELECT Language, Login FROM T_Konfigurator_Property"))
+        anmeldung.Dispose()
+    End Sub
+
+
+    <Fact>
+    Public Sub Menu_Pfade_zeigt_Programm_und_Datenpfad()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim gezeigt As String() = Nothing
+        MitDialogen(Sub() hf.MenuItem_Pfade.PerformClick(),
+                 Sub(f)
+                     Dim pfade As Menu_Pfade = CType(f, Menu_Pfade)
+                     gezeigt = {pfade.Text, pfade.TextBox_Applikationspfad.Text, pfade.TextBox_Datenpfad.Text, CStr(pfade.TextBox_Datenpfad.ReadOnly)}
+                     f.Close()
+                 End Sub)
+        Assert.Equal({KonfText(164), Globals.gWorkPath, Globals.gDataPath, "True"}, gezeigt)
+        Assert.EndsWith("\Valrivan\Konfigurator\", Globals.gDataPath)
+    End Sub
+
+    <Fact>
+    Public Sub Start_aktualisiert_Datenbanken_und_Archiv_mit_T_Update_und_baut_den_Archivindex()
+        TestDaten.StarteHinterLogin()
+        ' the seeded start lists both archived configurations
+        Assert.Equal("1|Demo|0 2|Kunde|1", Sql(Konfigurator, "SELECT ""Key"", Name, Typ FROM T_Archiv_Konfiguration").Replace(vbLf, " "))
+
+        ' a program of version C1.01 with one update script starts on the C1.00 data
+        Sql(Konfigurator, "UPDATE T_Konfigurator_Property SET Version = 'C1.01'")
+        Sql(Konfigurator, "INSERT INTO T_Update (""Key"", Version, Nr, ""Database"", Command) VALUES (1, '1.01', 1, 'BrauG3.db', 'UPDATE T_Par SET ParVal = 5 WHERE ParNb = 97')")
+        BrineTix.My.MyProject.Forms.Hauptform.Dispose()
+        Dim anmeldung As New Popup_Login()
+        For Each db As String In {BrauG3, Archiv & "Konfiguration/Demo_Werk_BrauG3.db", Archiv & "Konfiguration/Kunde_Bern_BrauG3.db"}
+            Assert.Equal("5|C1.01", Sql(db, "SELECT ParVal FROM T_Par WHERE ParNb = 97") & "|" & Sql(db, "SELECT Version FROM T_Database"))
+        Next
+        Assert.Equal("C1.01 C1.00 C1.00", Sql(Konfigurator, "SELECT Version FROM T_Archiv_Konfiguration WHERE Name = 'Kunde'"))
         anmeldung.Dispose()
     End Sub
 

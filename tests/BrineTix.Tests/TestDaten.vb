@@ -44,6 +44,10 @@ Module TestDaten
 
     ''' <summary>The data folder the program uses under Mono (CommonDocuments is empty there).</summary>
     Public Const Datenordner As String = "/Valrivan/Konfigurator/"
+    Public Const Datenbanken As String = Datenordner & "Datenbanken/"
+    Public Const BrauG3 As String = Datenbanken & "BrauG3.db"
+    Public Const Konfigurator As String = Datenbanken & "Konfigurator.db"
+    Public Const Archiv As String = Datenordner & "Archive/"
 
     ''' <summary>Lays the data folder down anew from the shipped scripts.</summary>
     Sub FrischeDaten()

@@ -1,11 +1,11 @@
-' Issue 9: recipes and the product, ingredient and text archives, driven through the screens as
+' Recipes and the product, ingredient and text archives, driven through the screens as
 ' Hauptform opens them, on the seeded data folder (four products with two dosages each).
 ' Modal windows (message boxes, file dialogs, the import/export popup, the print dialog) are
 ' answered by a timer while the click that opens them runs (MitDialogen).
 Imports System.Drawing.Printing
 Imports BrineTix
 
-Public Class Issue9Tests
+Public Class RezepturenUndArchiveTests
 
     Private Const ProdG3 As String = Datenordner & "Datenbanken/ProdG3.db"
     Private Const ProdArchiv As String = Datenordner & "Archive/Produkte/Produkte_Archiv.db"

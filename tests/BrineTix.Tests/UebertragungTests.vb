@@ -1,4 +1,4 @@
-' Issue 11: the transfer jobs of the Uebertragung screen (and the touchscreen's USB package), run through the screens
+' The transfer jobs of the Uebertragung screen (and the touchscreen's USB package), run through the screens
 ' as Hauptform opens them, against the machine's stand-ins (stubs/Maschine): the Telnet side (Maschine.exe under mono)
 ' and the FTP side (ftp-server.sh), both started here on free local ports with My.Settings pointed at them.
 ' The modal dialogs the jobs open (MsgBox, FolderBrowserDialog, Popup_Uebertragung, Popup_Warten) are answered as a
@@ -8,7 +8,7 @@ Imports System.Net.Sockets
 Imports System.Threading
 Imports BrineTix
 
-Public Class Issue11Tests
+Public Class UebertragungTests
     Implements IDisposable
 
     Private ReadOnly FtpOrdner As String = Path.Combine(Path.GetTempPath(), "brinetix-ftp-" & Guid.NewGuid().ToString("N"))

@@ -1,12 +1,9 @@
-' Issue 8: the machine definition (Automaten_Definition) as Hauptform opens it behind the login, on
+' The machine definition (Automaten_Definition) as Hauptform opens it behind the login, on
 ' the seeded data folder: each change is in BrauG3.db afterwards and shows again when the screen is
 ' opened anew (another screen, then the machine definition again).
 Imports BrineTix
 
-Public Class Issue8Tests
-
-    Private Const BrauG3 As String = Datenordner & "Datenbanken/BrauG3.db"
-    Private Const Konfigurator As String = Datenordner & "Datenbanken/Konfigurator.db"
+Public Class AutomatendefinitionTests
 
     <Fact>
     Public Sub Automatentyp_und_Ausstattung_Auswahlen_und_Zahlenfelder_speichern()
