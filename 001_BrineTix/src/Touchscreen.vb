@@ -148,7 +148,7 @@ Public Class Touchscreen
         TabControl_Seiten.TabPages.Add(sTitel)
         ' Each tab holds exactly one control, a Touchscreen_Seite. ReloadTouchPage and
         ' ReloadDirektwahlen reach it as Controls(0).
-        TabControl_Seiten.TabPages(SiteNb - 1).Controls.Add(New Touchscreen_Seite(SiteNb, AddressOf ReloadDirektwahlen))
+        TabControl_Seiten.TabPages(SiteNb - 1).Controls.Add(New Touchscreen_Seite(SiteNb, AddressOf ReloadDirektwahlen) With {.Dock = DockStyle.Fill})
 
     End Sub
 

@@ -28,6 +28,7 @@ Public Class Touchscreen_Seite
         InitializeComponent()
 
         vSiteNb = SiteNb
+        fReloadDirektwahlCallback = ReloadDirektwahlCallback
         ' This connection is only used for the product and dosage adapters.
         gConn.ConnectionString = "DataSource=" & gDataPath & "Datenbanken\ProdG3.db"
         gProductAdapter.Connection = gConn
@@ -1209,6 +1210,7 @@ Public Class Touchscreen_Seite
 
         Dim Direktwahlen As New Popup_Direktwahlen_Bearbeiten
         Direktwahlen.ShowDialog()
+        fReloadDirektwahlCallback()
     End Sub
 
     ''' <summary>

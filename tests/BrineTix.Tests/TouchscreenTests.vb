@@ -84,4 +84,33 @@ Public Class TouchscreenTests
         Assert.Null(logo.SelectedItem)
     End Sub
 
+    <Fact>
+    Public Sub Touchscreen_Seiten_beim_Oeffnen_passen_in_ihre_Registerkarte()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+
+        For Each seite As TabPage In ts.TabControl_Seiten.TabPages
+            Assert.True(seite.ClientRectangle.Contains(seite.Controls(0).Bounds), seite.Text & ": " & seite.Controls(0).Bounds.ToString())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Direktwahlen_Bearbeiten_neues_Preset_auf_der_anderen_offenen_Seite_waehlbar()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim seite1 As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
+        Dim seite2 As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(1).Controls(0), Touchscreen_Seite)
+
+        MitDialogen(Sub() seite1.Button_Direktwahlen_Bearbeiten.PerformClick(),
+                 Sub(f)
+                     Dim p As Popup_Direktwahlen_Bearbeiten = CType(f, Popup_Direktwahlen_Bearbeiten)
+                     p.Button_Hinzufuegen.PerformClick()
+                     Bearbeite(p.DataGrid_Dir_Presets, 2, "PR_Text_1", "Extra")
+                     p.Button_Beenden.PerformClick()
+                 End Sub)
+        ts.TabControl_Seiten.SelectedIndex = 1
+        Bearbeite(seite2.DataGrid_Direktwahl, 0, "DIR_Direktwahl", "Extra")
+        Assert.Equal("3", Sql(BrauG3, "SELECT PresetNb FROM T_Touch_Direktwahl WHERE SiteNb = 2 AND PlaceNb = 1 AND WahlNb = 1"))
+    End Sub
+
 End Class
