@@ -44,13 +44,13 @@ Friend Module Szenario
         If Environment.GetEnvironmentVariable("MONO_IOMAP") <> "all" Then
             Fehler.Add("MONO_IOMAP=all is not set (without it Install copies and deletes the parent of HOME).")
         End If
-        Dim Registry As String = Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH")
-        If String.IsNullOrEmpty(Registry) OrElse Path.GetFullPath(Registry).TrimEnd("/"c) = "/etc/mono/registry" Then
+        Dim Registrierung As String = Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH")
+        If String.IsNullOrEmpty(Registrierung) OrElse Path.GetFullPath(Registrierung).TrimEnd("/"c) = "/etc/mono/registry" Then
             Fehler.Add("MONO_REGISTRY_PATH is not set to a scratch folder (the test writes HKLM component records).")
         End If
-        Dim Home As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal).TrimEnd("/"c)
-        If Home = "" OrElse PasswdHomes().Contains(Home) Then
-            Fehler.Add("HOME (" & Home & ") is not a scratch folder; Mono reads HOME once at start-up, so set it before the test process starts.")
+        Dim Heim As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal).TrimEnd("/"c)
+        If Heim = "" OrElse Heimordner().Contains(Heim) Then
+            Fehler.Add("HOME (" & Heim & ") is not a scratch folder; Mono reads HOME once at start-up, so set it before the test process starts.")
         End If
         If Not File.ReadAllLines("/proc/self/mountinfo").Any(Function(z) z.Split(" "c)(4) = "/Valrivan") Then
             Fehler.Add("/Valrivan is not a private mount (the data folder /Valrivan/Konfigurator is shared with BrineTix here).")
@@ -61,13 +61,13 @@ Friend Module Szenario
         End If
     End Sub
 
-    Private Function PasswdHomes() As HashSet(Of String)
-        Dim Homes As New HashSet(Of String)
+    Private Function Heimordner() As HashSet(Of String)
+        Dim Ordner As New HashSet(Of String)
         For Each Zeile As String In File.ReadAllLines("/etc/passwd")
             Dim Felder() As String = Zeile.Split(":"c)
-            If Felder.Length > 5 Then Homes.Add(Felder(5).TrimEnd("/"c))
+            If Felder.Length > 5 Then Ordner.Add(Felder(5).TrimEnd("/"c))
         Next
-        Return Homes
+        Return Ordner
     End Function
 
     ''' <summary>Removes everything the scenario and the installer leave behind.</summary>
@@ -145,8 +145,8 @@ Friend Module Szenario
     End Sub
 
     Private Sub Komponente(Komponente As String, Pfad As String)
-        Using Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(cKEY_USERDATA & "\S-1-5-18\Components\" & Komponente)
-            Key.SetValue(cPRODUKT, cPFAD_INSTALLIERT & Pfad)
+        Using Schluessel As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(cKEY_USERDATA & "\S-1-5-18\Components\" & Komponente)
+            Schluessel.SetValue(cPRODUKT, cPFAD_INSTALLIERT & Pfad)
         End Using
     End Sub
 

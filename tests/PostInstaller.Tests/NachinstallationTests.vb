@@ -3,7 +3,7 @@
 ''' Install(New Hashtable) and Commit(the same Hashtable). Both tests share this class, so xunit runs
 ''' them one after the other on the one data folder.
 ''' </summary>
-Public Class InstallerTests
+Public Class NachinstallationTests
     Implements IDisposable
 
     Public Sub New()
@@ -16,11 +16,11 @@ Public Class InstallerTests
     End Sub
 
     <Fact>
-    Public Sub Install_KeepsKonfiguratorDbAsAlt_MovesUserFolder_ReplacesDatabasesArchivesAndPictures()
-        Dim Installer As New Global.PostInstaller.Installer()
-        Dim State As New Hashtable()
+    Public Sub Installieren_behaelt_Konfigurator_alt_verschiebt_Benutzerordner_ersetzt_Datenbanken_Archive_und_Bilder()
+        Dim Nachinstallation As New Global.PostInstaller.Installer()
+        Dim Zustand As New Hashtable()
 
-        Installer.Install(State)
+        Nachinstallation.Install(Zustand)
 
         Dim D As String = DatenOrdner()
         Dim DB As String = Path.Combine(D, "Datenbanken")
@@ -62,12 +62,12 @@ Public Class InstallerTests
     End Sub
 
     <Fact>
-    Public Sub Commit_ReplacesArchivedBasisConfigurations_KeepsKunde_CopiesListedManualPictures()
-        Dim Installer As New Global.PostInstaller.Installer()
-        Dim State As New Hashtable()
-        Installer.Install(State)
+    Public Sub Abschliessen_ersetzt_archivierte_Basiskonfigurationen_behaelt_Kunde_kopiert_gelistete_Anleitungsbilder()
+        Dim Nachinstallation As New Global.PostInstaller.Installer()
+        Dim Zustand As New Hashtable()
+        Nachinstallation.Install(Zustand)
 
-        Installer.Commit(State)
+        Nachinstallation.Commit(Zustand)
 
         Dim D As String = DatenOrdner()
         Dim K As String = Path.Combine(D, "Archive", "Konfiguration")
