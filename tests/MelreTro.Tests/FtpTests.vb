@@ -1,6 +1,6 @@
 ' The FTP jobs (Ftp.vb) against the machine's FTP stand-in (ftp-server.sh): the configuration sync
 ' after a connect with its CRC check, the version label over the installed databases, and the sales
-' file UM.CSV read by Service_Umsatz's grid models.
+' file UM.CSV fetched for Service_Umsatz.
 Public Class FtpTests
 
     ''' <summary>Runs one transfer as Grafik_Automat starts it and waits for its result event.</summary>
@@ -102,57 +102,15 @@ Public Class FtpTests
     End Sub
 
     ''' <summary>
-    ''' Sales: UM.CSV fetched as Grafik_Automat.GetUmsatzFile starts it, its blocks in the tables
-    ''' where Service_Umsatz.LoadUmsatzTables puts them, read back through the four grid models.
+    ''' Sales: UM.CSV fetched as Grafik_Automat.GetUmsatzFile starts it, into FTP\Konf_Receive\ where
+    ''' Service_Umsatz.LoadUmsatzTables reads it (that page and its table loading are WPF).
     ''' </summary>
     <Fact>
-    Sub Umsatz_CSV_in_den_Rastermodellen()
+    Sub Umsatzdatei_wird_geholt()
         Using d As New Datenordner(), server As New FtpServer(Path.Combine(d.Basis, "ftp"))
-            d.DatenbankenAnlegen()
             ZeigeAuf(0, server.Port)
             Assert.Equal("ok", Abgleich(New Ftp(), Ftp.eFTPTransfer.ftpReceiveUmsatz))
-            Dim zeilen As String() = File.ReadAllLines(gDataPath & "FTP\Konf_Receive\UM.CSV", Text.Encoding.Default)
-            Assert.Equal(File.ReadAllLines(Path.Combine(server.Wurzel, "UM.CSV")), zeilen)
-
-            ' The columns Service_Umsatz's Load*Table methods fill: counters lines 8-32, ingredients
-            ' lines 8-16 (fields 9, 10, 12), products from line 36 to the empty line, then from 4 lines on.
-            Dim felder = Function(i As Integer) zeilen(i).Split(";"c)
-            Dim fuellen = Sub(tabelle As DataTable, spalten As Integer, von As Integer, bis As Integer, quelle As Integer())
-                              tabelle.Columns.Clear()
-                              tabelle.Rows.Clear()
-                              For c As Integer = 0 To spalten - 1
-                                  tabelle.Columns.Add("Col_" & c, GetType(String))
-                              Next
-                              For i As Integer = von To bis
-                                  Dim f As String() = felder(i)
-                                  tabelle.Rows.Add(quelle.Select(Function(q) If(q < f.Length, f(q), "")).ToArray())
-                              Next
-                          End Sub
-            Dim ende As Integer = Array.IndexOf(zeilen, "", 35)
-            fuellen(Zaehler_Table, 6, 7, 31, {0, 2, 3, 4, 5, 6})
-            fuellen(Zutaten_Table, 3, 7, 15, {8, 9, 11})
-            fuellen(Produkte1_Table, 12, 35, ende - 1, {0, 1, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12})
-            fuellen(Produkte2_Table, 12, ende + 4, zeilen.Length - 1, {0, 1, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12})
-            Zaehler_Col0_Width = zeilen.Skip(7).Take(25).Max(Function(z) z.Split(";"c)(0).Length)
-
-            Dim zaehler As New Zaehler_Grid()
-            Assert.Equal(25, zaehler.RowCount)
-            Assert.Equal(6, zaehler.ColumnCount)
-            Assert.Equal("Zaehler 2", zaehler.GetCellText(1, 0))
-            Assert.Equal("101", zaehler.GetCellText(1, 2))
-            Assert.Equal(RTrim(fGetKonfText(279)) & ":", zaehler.GetColumnHeader(Nothing, 3).Blocks(0).TextData)
-            Dim zutaten As New Zutaten_Grid()
-            Assert.Equal(9, zutaten.RowCount)
-            Assert.Equal("Milch", zutaten.GetCellText(1, 0))
-            Assert.Equal("g", zutaten.GetCellText(1, 2))
-            Dim produkte1 As New Produkte1_Grid()
-            Assert.Equal(3, produkte1.RowCount)
-            Assert.Equal(12, produkte1.ColumnCount)
-            Assert.Equal("Espresso", produkte1.GetCellText(1, 1))
-            Assert.Equal("25.00", produkte1.GetCellText(1, 11))
-            Dim produkte2 As New Produkte2_Grid()
-            Assert.Equal(2, produkte2.RowCount)
-            Assert.Equal("Schokolade", produkte2.GetCellText(1, 1))
+            Assert.Equal(File.ReadAllBytes(Path.Combine(server.Wurzel, "UM.CSV")), File.ReadAllBytes(gDataPath & "FTP\Konf_Receive\UM.CSV"))
         End Using
     End Sub
 

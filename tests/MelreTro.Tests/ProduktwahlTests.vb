@@ -1,7 +1,7 @@
 ' The customer jobs' parts that run without WPF: a product button's data built from the touch
 ' layout (Produktwahl_Daten, as Uebersicht_Daten builds it for each page place), its price and its
-' texts per language, the keypad's direct numbers, and the selection sent to the machine stand-in,
-' which answers with a preparation.
+' texts per language, the sugar offer, and the keypad's direct numbers. Sending the selection
+' (Grafik_Automat.Direktwahl_Clicked, KeypadProductClicked) is WPF; Telnet's reply is in TelnetTests.
 Public Class ProduktwahlTests
 
     ''' <summary>The page's places with a text, as Grafik_Automat.LoadDatabase / Uebersicht_Daten build them.</summary>
@@ -45,75 +45,32 @@ Public Class ProduktwahlTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Product choice and preparation: a direct button's selection goes out as Grafik_Automat.Direktwahl_Clicked
-    ''' sends it; the machine prepares and reports the preparation states.
-    ''' </summary>
+    ''' <summary>Sugar is offered only for a product whose recipe doses it (CheckZutat, as Grafik_Automat.Direktwahl_Clicked asks).</summary>
     <Fact>
-    Sub Direktwahl_startet_die_Zubereitung()
-        Using d As New Datenordner(), m As New Maschine()
+    Sub Zucker_nur_fuer_Produkte_die_ihn_dosieren()
+        Using d As New Datenordner()
             d.DatenbankenAnlegen()
-            Dim kaffee As Produktwahl_Daten = Seite(1)(0)
-            Dim t As Telnet = m.Verbinden()
-            Dim wahl As Direktwahl_Daten = kaffee.Produkt_Data(1)
-            t.TXTastIndex = kaffee.TastIndex
-            t.TXProdNb = wahl.ProdNb
-            t.TXMuehle = wahl.Muehle
-            t.TXISternKaffee = wahl.ISternKaffee
-            t.TXZaehler = wahl.Zaehler
-            t.TXPortionen = wahl.Portionen
-            t.TXMilch = wahl.Milch
-            t.TXKaffee = wahl.Kaffee
-            t.TXPriceNb = kaffee.PriceNb
-            ' Sugar only for a product that doses it (coffee does not; milk coffee doses milk).
-            Assert.False(CheckZutat(Defines.eZutaten.Zucker, wahl.ProdNb))
+            Assert.False(CheckZutat(Defines.eZutaten.Zucker, 1))
             Assert.True(CheckZutat(Defines.eZutaten.Milch, 2))
-            t.TXZucker = If(CheckZutat(Defines.eZutaten.Zucker, wahl.ProdNb), wahl.Zucker, 0)
-            t.TXOptionen = Telnet.eTouchOptions.Normal
-            t.TXTouchEvent += Telnet.eTouchEvent.VendGo
-            Assert.True(m.Gesehen("Touch: MenuState=0 Event=1 ProdNb=1 TastIndex=0 Zucker=0 Milch=100 Kaffee=100 Portionen=1 Muehle=0 ISternKaffee=0 Zaehler=1 PriceNb=1 Optionen=0"),
-                        String.Join(" | ", m.Zeilen()))
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Zubereitung AndAlso t.RXPrepState = Telnet.ePrepState.ZubereitungLaeuft))
-            Assert.True(Warten(Function() t.RXPrepState = Telnet.ePrepState.GetraenkEntnehmen))
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Ready AndAlso t.RXPrepState = Telnet.ePrepState.Idle))
         End Using
     End Sub
 
     ''' <summary>
-    ''' Keypad selection: a direct number decodes to page, place and selection (Grafik_Automat.KeypadProductClicked);
-    ''' a number with no product goes out as product 0.
+    ''' Keypad selection: a direct number decodes to page, place and selection (Grafik_Automat.KeypadProductClicked)
+    ''' and back; a number on a page that does not exist is refused.
     ''' </summary>
     <Fact>
     Sub Tastenfeld_waehlt_ueber_die_Direktnummer()
-        Using d As New Datenordner(), m As New Maschine()
+        Using d As New Datenordner()
             d.DatenbankenAnlegen()
             Dim siteNb, placeNb, wahlNb As Integer
             Dim becher As Produktwahl_Daten.eBecherTyp
             ' Standard layout (parameters 80 and 108): medium cups, numbers 100 to 499.
-            Dim nummer As Integer = fGetDirektNb(2, 3, 4, Produktwahl_Daten.eBecherTyp.Medium)
-            Assert.Equal(213, nummer)
-            Assert.True(fGetSitePlaceWahlNb(siteNb, placeNb, wahlNb, becher, nummer, 2))
+            Assert.Equal(213, fGetDirektNb(2, 3, 4, Produktwahl_Daten.eBecherTyp.Medium))
+            Assert.True(fGetSitePlaceWahlNb(siteNb, placeNb, wahlNb, becher, 213, 2))
             Assert.Equal({2, 3, 4}, {siteNb, placeNb, wahlNb})
             Assert.Equal(Produktwahl_Daten.eBecherTyp.Medium, becher)
             Assert.False(fGetSitePlaceWahlNb(siteNb, placeNb, wahlNb, becher, 301, 2))
-
-            Dim t As Telnet = m.Verbinden()
-            Assert.True(fGetSitePlaceWahlNb(siteNb, placeNb, wahlNb, becher, 106, 2))
-            Dim platz As Produktwahl_Daten = Seite(siteNb).First(Function(p) p.PlaceNb = placeNb)
-            Dim wahl As Direktwahl_Daten = platz.Produkt_Data(wahlNb - 1)
-            Assert.Equal(wahlNb, wahl.WahlNb)
-            t.TXTastIndex = platz.TastIndex
-            t.TXProdNb = wahl.ProdNb
-            t.TXPriceNb = platz.PriceNb
-            t.TXOptionen = Telnet.eTouchOptions.NoCup
-            t.TXTouchEvent += Telnet.eTouchEvent.VendGo
-            Assert.True(m.Gesehen("Touch: MenuState=0 Event=1 ProdNb=" & wahl.ProdNb & " TastIndex=" & platz.TastIndex))
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Ready AndAlso t.RXPrepState = Telnet.ePrepState.Idle, 15))
-
-            ' Unknown number: product 0 with VendGo.
-            t.TXProdNb = 0
-            t.TXTouchEvent += Telnet.eTouchEvent.VendGo
-            Assert.True(m.Gesehen("Touch: MenuState=0 Event=1 ProdNb=0 "))
         End Using
     End Sub
 

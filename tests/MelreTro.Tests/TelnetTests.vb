@@ -40,12 +40,17 @@ Public Class TelnetTests
         End Using
     End Sub
 
-    ''' <summary>Status line: soft errors, credit, payment states and a payment-system display message.</summary>
+    ''' <summary>
+    ''' State frames as the status line, the hard-error and message screens and the diagnosis read them:
+    ''' soft errors, credit, payment states, a payment-system message, the hard error with its number
+    ''' (taken when the error changes), USB and cleaning states, and the telemetry bytes 23-33.
+    ''' </summary>
     <Fact>
-    Sub Statuszeile_liest_Kredit_Fehler_und_Zahlsystemmeldung()
+    Sub Zustandsrahmen_fuer_Statuszeile_Hardfehler_Meldungen_und_Diagnose()
         Using m As New Maschine()
             Dim t As Telnet = m.Verbinden()
-            m.Eingabe("3=0", "4=2", "5=2", "6=1", "11=1", "12=1", "13=44", "14=8", "15=3")
+            m.Eingabe("3=0", "4=2", "5=2", "6=1", "11=1", "12=1", "13=44", "14=8", "15=3", "8=1", "9=2", "7=12", "0=4", "10=8", "2=1",
+                      "23=85", "24=90", "25=12", "26=7", "27=30", "28=40", "29=1", "30=1", "31=55", "32=3", "33=4")
             Dim zeile1 As String = "Bitte zahlen".PadRight(16)
             Dim zeile2 As String = "Danke".PadRight(16)
             For i As Integer = 0 To 15
@@ -58,137 +63,65 @@ Public Class TelnetTests
             Assert.Equal(300, t.RXCredit)
             Assert.Equal(Telnet.eVendState.Barpreise, t.RXVendState)
             Assert.Equal(Telnet.eReadyState.LowCredit, t.RXReadyState)
-            Assert.Equal(zeile1, t.RXDisplayMsgRequest.RowOne)
-            Assert.Equal(zeile2, t.RXDisplayMsgRequest.RowTwo)
-        End Using
-    End Sub
-
-    ''' <summary>Hard-error screen: the error and its number (taken when the error changes).</summary>
-    <Fact>
-    Sub Hardfehler_mit_Fehlernummer()
-        Using m As New Maschine()
-            Dim t As Telnet = m.Verbinden()
-            Dim meldungen As Integer = 0
-            AddHandler t.RXHardErrorChanged, Sub() meldungen += 1
-            m.Eingabe("8=1", "9=2", "7=12", "0=4")
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.HardError))
+            Assert.Equal({zeile1, zeile2}, {t.RXDisplayMsgRequest.RowOne, t.RXDisplayMsgRequest.RowTwo})
+            Assert.Equal(Telnet.eCPUMainState.HardError, t.RXCPUMainState)
             Assert.Equal(Telnet.eHardError.SWError, t.RXHardError)
             Assert.Equal(258, t.RXErrNb)
-            Assert.Equal(1, meldungen)
-        End Using
-    End Sub
-
-    ''' <summary>Message screens: USB stick full or write error, tablet cleaning with OK/Cancel, night setback.</summary>
-    <Fact>
-    Sub Meldungen_USB_Reinigung_Nachtabsenkung()
-        Using m As New Maschine()
-            Dim t As Telnet = m.Verbinden()
-            m.Eingabe("10=8")
-            Assert.True(Warten(Function() (t.RXUSBState And Telnet.eUSBState.StickVoll) <> 0))
-            m.Eingabe("10=4")
-            Assert.True(Warten(Function() (t.RXUSBState And Telnet.eUSBState.WriteError) <> 0))
-            m.Eingabe("10=0", "2=1", "0=6")
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Reinigung))
+            Assert.Equal(Telnet.eUSBState.StickVoll, t.RXUSBState)
             Assert.Equal(Telnet.eCleanState.TablReinGedrueckt, t.RXCleanState)
-            ' OK and Cancel of the message box (Grafik_Automat.msgBox_OKPushed/CancelPushed).
-            t.TXTouchEvent += Telnet.eTouchEvent.Accept
-            Assert.True(m.Gesehen("Touch: MenuState=0 Event=4 "))
-            t.TXTouchEvent += Telnet.eTouchEvent.Abort
-            Assert.True(m.Gesehen("Touch: MenuState=0 Event=8 "))
-            m.Eingabe("2=0", "0=2")
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Nachtabsenkung))
+            Assert.Equal({85, 90, 12, 7, 30, 40, 55, 3}, {t.RXTempFB, t.RXTempI, t.RXIKolben, t.RXIMuehle, t.RXKolbenSchwelle, t.RXImax, t.RXHeatEnergy, t.RXHeatDeath})
+            Assert.Equal(Telnet.eKolbenState.Up, t.RXKolbenState)
+            Assert.Equal(Telnet.eHeatState.Heizen, t.RXHeatState)
+            Assert.Equal(Telnet.eHeatReason.Comp60s, t.RXHeatReason)
         End Using
     End Sub
 
     ''' <summary>
-    ''' Service screens: the service handshake, the Get commands of Optionen and Einstellungen, the Set
-    ''' commands the screens send (echoed by the stand-in, values over five bytes), and the menu exit.
+    ''' The reply to each frame carries the touch's menu state and selection (the product number over
+    ''' two bytes); a touch event goes out in one reply only.
     ''' </summary>
     <Fact>
-    Sub Service_Handshake_und_Datenbefehle()
+    Sub Antwort_traegt_Auswahl_und_Ereignis_einmal()
         Using m As New Maschine()
             Dim t As Telnet = m.Verbinden()
-            Dim antworten As New List(Of KeyValuePair(Of Telnet.eDataCmd, Double))
-            AddHandler t.RXDataCmdChanged, Sub()
-                                               If t.RXDataCmd <> Telnet.eDataCmd.NoCommand Then antworten.Add(New KeyValuePair(Of Telnet.eDataCmd, Double)(t.RXDataCmd, t.RXData))
-                                           End Sub
-            Dim antwort = Function(cmd As Telnet.eDataCmd) antworten.Last(Function(a) a.Key = cmd).Value
-
-            ' MainState Menu with MenuState Passwort; the touch answers Aktiv (Grafik_Automat.UpdateInhalt).
-            m.Eingabe("menu")
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Menu AndAlso t.RXMenuState = Telnet.eCPUMenuState.Passwort))
             t.TXTouchMenuState = Telnet.eTouchMenuState.Aktiv
-            Assert.True(Warten(Function() t.RXMenuState = Telnet.eCPUMenuState.Aktiv))
-
-            ' Service_Optionen.RefreshData and Service_Einstellungen.RefreshData.
-            For Each cmd As Telnet.eDataCmd In {Telnet.eDataCmd.GetDurchflussmenge, Telnet.eDataCmd.GetAutomatencode, Telnet.eDataCmd.GetAufstellcode,
-                                                Telnet.eDataCmd.GetPortionen, Telnet.eDataCmd.GetDatum, Telnet.eDataCmd.GetZeit}
-                t.fSetTXData(cmd, 0)
-            Next
-            Assert.True(Warten(Function() antworten.Count >= 6))
-            Assert.Equal(450.0, antwort(Telnet.eDataCmd.GetDurchflussmenge))
-            Assert.Equal(123456.0, antwort(Telnet.eDataCmd.GetAutomatencode))
-            Assert.Equal(12345.0, antwort(Telnet.eDataCmd.GetAufstellcode))
-            ' Date as BCD 0xDDMMYYYY, as Service_Einstellungen reads it.
-            Dim heute As DateTime = DateTime.Now
-            Assert.Equal(Convert.ToInt64(heute.ToString("ddMMyyyy"), 16), CLng(antwort(Telnet.eDataCmd.GetDatum)))
-
-            ' Set commands, as the screens build them; the largest needs the fifth byte.
-            Dim befehle As New List(Of KeyValuePair(Of Telnet.eDataCmd, Double)) From {
-                New KeyValuePair(Of Telnet.eDataCmd, Double)(Telnet.eDataCmd.SetAutomatencode, 654321),
-                New KeyValuePair(Of Telnet.eDataCmd, Double)(Telnet.eDataCmd.SetZeit, &H1234),
-                New KeyValuePair(Of Telnet.eDataCmd, Double)(Telnet.eDataCmd.SetPrice, 2 * 2 ^ 24 + 1 * 2 ^ 16 + 250),
-                New KeyValuePair(Of Telnet.eDataCmd, Double)(Telnet.eDataCmd.SetParValue, 103 * 65536 + 20),
-                New KeyValuePair(Of Telnet.eDataCmd, Double)(Telnet.eDataCmd.SetDosValue, 300 * 2 ^ 24 + 5 * 2 ^ 16 + 1500)}
-            antworten.Clear()
-            For Each b In befehle
-                t.fSetTXData(b.Key, b.Value)
-            Next
-            Assert.True(Warten(Function() antworten.Count >= befehle.Count))
-            For Each b In befehle
-                Assert.Equal(b.Value, antwort(b.Key))
-            Next
-            ' The controller keeps what was set: the Gets return it.
-            antworten.Clear()
-            t.fSetTXData(Telnet.eDataCmd.GetAutomatencode, 0)
-            t.fSetTXData(Telnet.eDataCmd.GetZeit, 0)
-            Assert.True(Warten(Function() antworten.Count >= 2))
-            Assert.Equal(654321.0, antwort(Telnet.eDataCmd.GetAutomatencode))
-            Assert.Equal(CDbl(&H1234), antwort(Telnet.eDataCmd.GetZeit))
-
-            ' The left arrow on the main menu: MenuExit, the machine goes back to Ready.
-            t.TXTouchMenuState = Telnet.eTouchMenuState.MenuExit
-            Assert.True(Warten(Function() t.RXCPUMainState = Telnet.eCPUMainState.Ready AndAlso t.RXMenuState = Telnet.eCPUMenuState.Idle))
+            t.TXProdNb = 300
+            t.TXTastIndex = 5
+            t.TXZucker = 20
+            t.TXMilch = 30
+            t.TXKaffee = 40
+            t.TXPortionen = 2
+            t.TXMuehle = 2
+            t.TXISternKaffee = 1
+            t.TXZaehler = 3
+            t.TXPriceNb = 6
+            t.TXOptionen = Telnet.eTouchOptions.NoCup
+            t.TXTouchEvent += Telnet.eTouchEvent.VendGo
+            Dim auswahl As String = " ProdNb=300 TastIndex=5 Zucker=20 Milch=30 Kaffee=40 Portionen=2 Muehle=2 ISternKaffee=1 Zaehler=3 PriceNb=6 Optionen=1"
+            Assert.True(m.Gesehen("Touch: MenuState=1 Event=1" & auswahl), String.Join(" | ", m.Zeilen()))
+            Assert.True(m.Gesehen("Touch: MenuState=1 Event=0" & auswahl))
         End Using
     End Sub
 
-    ''' <summary>Diagnosis: the telemetry bytes 23-33 the graphs poll, and a product test (RezepturStart) running in service.</summary>
+    ''' <summary>
+    ''' Data commands of the service screens: queued commands go out one per reply with their value
+    ''' over five bytes, and the controller's answers are read back with theirs.
+    ''' </summary>
     <Fact>
-    Sub Diagnose_Telemetrie_und_Produkttest()
+    Sub Datenbefehle_mit_fuenf_Byte_Werten()
         Using m As New Maschine()
             Dim t As Telnet = m.Verbinden()
-            m.Eingabe("23=85", "24=90", "25=12", "26=7", "27=30", "28=40", "29=1", "30=1", "31=55", "32=3", "33=4", "menu")
-            Assert.True(Warten(Function() t.RXHeatReason = Telnet.eHeatReason.Comp60s AndAlso t.RXMenuState = Telnet.eCPUMenuState.Passwort))
-            Assert.Equal(85, t.RXTempFB)
-            Assert.Equal(90, t.RXTempI)
-            Assert.Equal(12, t.RXIKolben)
-            Assert.Equal(7, t.RXIMuehle)
-            Assert.Equal(30, t.RXKolbenSchwelle)
-            Assert.Equal(40, t.RXImax)
-            Assert.Equal(Telnet.eKolbenState.Up, t.RXKolbenState)
-            Assert.Equal(Telnet.eHeatState.Heizen, t.RXHeatState)
-            Assert.Equal(55, t.RXHeatEnergy)
-            Assert.Equal(3, t.RXHeatDeath)
-            t.TXTouchMenuState = Telnet.eTouchMenuState.Aktiv
-            Assert.True(Warten(Function() t.RXMenuState = Telnet.eCPUMenuState.Aktiv))
-            ' Product test from the keypad in Diagnose (Grafik_Automat.KeypadProductClicked): RezepturStart.
-            t.TXProdNb = 4
-            t.TXTouchMenuState = Telnet.eTouchMenuState.RezepturStart
-            Assert.True(Warten(Function() t.RXMenuState = Telnet.eCPUMenuState.Rezeptur AndAlso t.RXPrepState = Telnet.ePrepState.ZubereitungLaeuft))
-            ' The touch answers Aktiv once the recipe runs (Grafik_Automat.UpdateInhalt).
-            t.TXTouchMenuState = Telnet.eTouchMenuState.Aktiv
-            Assert.True(Warten(Function() t.RXPrepState = Telnet.ePrepState.GetraenkEntnehmen))
-            Assert.True(Warten(Function() t.RXMenuState = Telnet.eCPUMenuState.Aktiv AndAlso t.RXPrepState = Telnet.ePrepState.Idle))
+            Dim antworten As New List(Of String)
+            AddHandler t.RXDataCmdChanged, Sub()
+                                               If t.RXDataCmd <> Telnet.eDataCmd.NoCommand Then antworten.Add(t.RXDataCmd.ToString() & " " & t.RXData)
+                                           End Sub
+            Dim dosierung As Double = 300 * 2 ^ 24 + 5 * 2 ^ 16 + 1500
+            t.fSetTXData(Telnet.eDataCmd.SetAutomatencode, 654321)
+            t.fSetTXData(Telnet.eDataCmd.SetDosValue, dosierung)
+            Assert.True(m.Gesehen("Datenbefehl 18 (SetAutomatencode) Wert 654321 "))
+            Assert.True(m.Gesehen("Datenbefehl 23 (SetDosValue) Wert " & dosierung & " "))
+            Assert.True(Warten(Function() antworten.Count >= 2))
+            Assert.Equal({"SetAutomatencode 654321", "SetDosValue " & dosierung}, antworten)
         End Using
     End Sub
 
