@@ -171,7 +171,7 @@ Public Class RezepturenUndArchiveTests
         Bearbeite(seite.DataGrid_Archiv, anzahl, "Text_1", "Hafermilch")
 
         seite.Button_Rauf.PerformClick()
-        Assert.Equal("Hafermilch", Sql(Konfigurator, "SELECT Text_1 FROM T_ProdBehaelter WHERE OrderNb = " & anzahl))
+        Assert.Equal("Hafermilch", Sql(Konfigurator, "SELECT Text_1 FROM T_ProdBehaelter WHERE OrderNb = ?1", anzahl))
     End Sub
 
     <Fact>

@@ -21,10 +21,10 @@ Public Class StartTests
         Dim konf As String = Datenordner & "Datenbanken/Konfigurator.db"
         hf.Button_English.PerformClick()
         Assert.Equal("Text_3", Globals.gLangString)
-        Assert.Equal(Sql(konf, "SELECT Text_3 FROM T_KonfTexte WHERE TextNb = " & Defines.cTEXT_KONFIGURATION), hf.Button_Konfiguration.Text)
+        Assert.Equal(Sql(konf, "SELECT Text_3 FROM T_KonfTexte WHERE TextNb = ?1", Defines.cTEXT_KONFIGURATION), hf.Button_Konfiguration.Text)
         Assert.Equal("2", Sql(konf, "SELECT Language FROM T_Konfigurator_Property"))
         hf.Button_French.PerformClick()
-        Assert.Equal(Sql(konf, "SELECT Text_2 FROM T_KonfTexte WHERE TextNb = " & Defines.cTEXT_KONFIGURATION), hf.Button_Konfiguration.Text)
+        Assert.Equal(Sql(konf, "SELECT Text_2 FROM T_KonfTexte WHERE TextNb = ?1", Defines.cTEXT_KONFIGURATION), hf.Button_Konfiguration.Text)
         Assert.Equal("1", Sql(konf, "SELECT Language FROM T_Konfigurator_Property"))
         hf.Dispose()
     End Sub
@@ -34,7 +34,7 @@ Public Class StartTests
         FrischeDaten()
         Dim alt As String = Datenordner & "Datenbanken/Konfigurator_alt.db"
         File.Copy(Datenordner & "Datenbanken/Konfigurator.db", alt)
-        Sql(alt, "UPDATE T_Konfigurator_Property SET Language = 1, Login = " & CInt(Defines.eLogin.Kunde))
+        Sql(alt, "UPDATE T_Konfigurator_Property SET Language = 1, Login = ?1", CInt(Defines.eLogin.Kunde))
         BrineTix.My.MyProject.Forms.Popup_Login.Dispose()
         Dim anmeldung As Popup_Login = BrineTix.My.MyProject.Forms.Popup_Login
         Assert.False(File.Exists(alt))

@@ -33,8 +33,10 @@ Module TestDaten
         Return New SQLiteConnection With {.ConnectionString = "DataSource=" & db}
     End Function
 
-    Function Sql(db As String, query As String) As String
-        Dim p As New ProcessStartInfo("sqlite3", """" & db & """ """ & query & """") With {.RedirectStandardOutput = True, .UseShellExecute = False}
+    ''' <summary>sqlite3 on a database file; the werte are bound to ?1, ?2 ... (sqlite3's .parameter set).</summary>
+    Function Sql(db As String, query As String, ParamArray werte() As Object) As String
+        Dim parameter As String = String.Concat(werte.Select(Function(w, i) "-cmd "".parameter set ?" & (i + 1) & " " & CStr(w) & """ "))
+        Dim p As New ProcessStartInfo("sqlite3", parameter & """" & db & """ """ & query & """") With {.RedirectStandardOutput = True, .UseShellExecute = False}
         Using proc As Process = Process.Start(p)
             Dim out As String = proc.StandardOutput.ReadToEnd().Trim()
             proc.WaitForExit()
@@ -69,7 +71,7 @@ Module TestDaten
         Globals.gProdArch_MarkedRow = 0 : Globals.gProdArchDos_MarkedRow = 0
         Globals.gAutDef_OpenTab = 0 : Globals.gTast_OpenTab = 0 : Globals.gZahlungssyst_OpenTab = 0
         FrischeDaten()
-        Sql(Datenordner & "Datenbanken/Konfigurator.db", "UPDATE T_Konfigurator_Property SET Login = " & CInt(login))
+        Sql(Datenordner & "Datenbanken/Konfigurator.db", "UPDATE T_Konfigurator_Property SET Login = ?1", CInt(login))
         ' The machine is the stand-in on this computer, never the address the program defaults to.
         BrineTix.My.MySettings.Default.Item("Maschine_Adresse") = "127.0.0.1"
         Dim formulare = BrineTix.My.MyProject.Forms
