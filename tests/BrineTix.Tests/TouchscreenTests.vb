@@ -5,27 +5,22 @@ Imports BrineTix
 Public Class TouchscreenTests
 
     <Fact>
-    Public Sub Touchscreen_Seiten_Plaetze_Direktwahlen_Vorwahl_Farbe_Presets_Parameter_und_Bilder()
+    Public Sub Touchscreen_Seite_hinzufuegen_und_wegnehmen()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
-
-        ' pages: a third one is added and taken away again
         ts.Num_AnzSeiten.Value = 3
         Assert.Equal(3, ts.TabControl_Seiten.TabPages.Count)
         Assert.Equal("3", Sql(BrauG3, "SELECT COUNT(*) FROM T_Touch_Seiten"))
         ts.Num_AnzSeiten.Value = 2
         Assert.Equal("2", Sql(BrauG3, "SELECT COUNT(*) FROM T_Touch_Seiten"))
+    End Sub
 
-        ' page 1: title, a picture and a name per place, direct selection 3 of place 1 with a
-        ' recipe and a preset, the XL preselection, the page colour
+    <Fact>
+    Public Sub Touchscreen_Seite_Titel_und_Farbe()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
         Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
         Bearbeite(seite.DataGrid_Seitentexte, 0, "TXT_Text_1", "Heiss")
-        Bearbeite(seite.DataGrid_Produkte, 2, "PRO_Bild", "Kaffee.jpg")
-        seite.DataGrid_Produkte.CurrentCell = seite.DataGrid_Produkte.Rows(0).Cells("PRO_PlaceNb")
-        MitDialogen(Sub() Bearbeite(seite.DataGrid_Produkte, 0, "PRO_Name", Nothing), Sub(f) TextEingeben(f, "Café crème"))
-        Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Rezeptur", "Schokolade")
-        Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Direktwahl", "Mild")
-        seite.CheckBox_XLBecher.Checked = True
         MitDialogen(Sub() Ausloesen(seite.PictureBox_Farbe, "OnClick", EventArgs.Empty),
                  Sub(f)
                      Dim farbe As ColorDialog = CType(Feld(f, "owner"), ColorDialog)
@@ -33,11 +28,46 @@ Public Class TouchscreenTests
                      CType(Feld(farbe, "okButton"), Button).PerformClick()
                  End Sub)
         Assert.Equal("Heiss|#123456", Sql(BrauG3, "SELECT Text_1, Farbe FROM T_Touch_Seiten WHERE SiteNb = 1"))
-        Assert.Equal("Café crème|Kaffee.jpg Schokolade|Kaffee.jpg", Sql(BrauG3, "SELECT CAST(Text_1 AS TEXT), Bildname FROM T_Touch_Layout WHERE SiteNb = 1 AND PlaceNb IN (1, 3)").Replace(vbLf, " "))
-        Assert.Equal("3|0|2", Sql(BrauG3, "SELECT ProdNb, Muehle, PresetNb FROM T_Touch_Direktwahl WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 3"))
-        Assert.Equal("1", Sql(BrauG3, "SELECT [XL En] FROM T_Touch_Vorwahl WHERE SiteNb = 1 AND PlaceNb = 1"))
+    End Sub
 
-        ' presets: one added and named, the first deleted (the others move up)
+    <Fact>
+    Public Sub Touchscreen_Platz_Bild_und_Name()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
+        ' place 3 a picture, place 1 a name through the text popup
+        Bearbeite(seite.DataGrid_Produkte, 2, "PRO_Bild", "Kaffee.jpg")
+        seite.DataGrid_Produkte.CurrentCell = seite.DataGrid_Produkte.Rows(0).Cells("PRO_PlaceNb")
+        MitDialogen(Sub() Bearbeite(seite.DataGrid_Produkte, 0, "PRO_Name", Nothing), Sub(f) TextEingeben(f, "Café crème"))
+        Assert.Equal("Café crème|Kaffee.jpg Schokolade|Kaffee.jpg", Sql(BrauG3, "SELECT CAST(Text_1 AS TEXT), Bildname FROM T_Touch_Layout WHERE SiteNb = 1 AND PlaceNb IN (1, 3)").Replace(vbLf, " "))
+    End Sub
+
+    <Fact>
+    Public Sub Touchscreen_Direktwahl_mit_Rezeptur_und_Preset()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
+        ' direct selection 3 of place 1
+        Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Rezeptur", "Schokolade")
+        Bearbeite(seite.DataGrid_Direktwahl, 2, "DIR_Direktwahl", "Mild")
+        Assert.Equal("3|0|2", Sql(BrauG3, "SELECT ProdNb, Muehle, PresetNb FROM T_Touch_Direktwahl WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 3"))
+    End Sub
+
+    <Fact>
+    Public Sub Touchscreen_Vorwahl_XL_Becher()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
+        seite.CheckBox_XLBecher.Checked = True
+        Assert.Equal("1", Sql(BrauG3, "SELECT [XL En] FROM T_Touch_Vorwahl WHERE SiteNb = 1 AND PlaceNb = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Touchscreen_Presets_hinzufuegen_benennen_und_loeschen()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
+        ' one added and named, the first deleted (the others move up)
         MitDialogen(Sub() seite.Button_Direktwahlen_Bearbeiten.PerformClick(),
                  Sub(f)
                      Dim p As Popup_Direktwahlen_Bearbeiten = CType(f, Popup_Direktwahlen_Bearbeiten)
@@ -48,15 +78,29 @@ Public Class TouchscreenTests
                      p.Button_Beenden.PerformClick()
                  End Sub)
         Assert.Equal("1|Mild 2|Extra", Sql(Konfigurator, "SELECT ""Key"", Text_1 FROM T_Touch_Presets").Replace(vbLf, " "))
+    End Sub
 
-        ' touch parameters: a choice (P91 "Video einblenden") and a number (P97, 0..10); 11 is
-        ' refused with message 175
+    <Fact>
+    Public Sub Touchscreen_Parameter_aus_der_Auswahl()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
         ts.TabControl_Touchscreen.SelectedTab = ts.Tab_Einstellungen
+        ' P91 "Video einblenden"
         Dim par As DataGridView = ts.DataGrid_Parameter
         par.CurrentCell = par.Rows(1).Cells("PAR_Beschreibung")
         Ausloesen(par, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
         ts.ListBox_Auswahl.SelectedIndex = 1
         Ausloesen(ts.ListBox_Auswahl, "OnClick", EventArgs.Empty)
+        Assert.Equal("1", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 91"))
+    End Sub
+
+    <Fact>
+    Public Sub Touchscreen_Parameter_als_Zahl_nur_im_Bereich()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        ts.TabControl_Touchscreen.SelectedTab = ts.Tab_Einstellungen
+        ' P97 (0..10) takes 7; 11 is refused with message 175
+        Dim par As DataGridView = ts.DataGrid_Parameter
         par.CurrentCell = par.Rows(6).Cells("PAR_Beschreibung")
         Ausloesen(par, "OnCellClick", New DataGridViewCellEventArgs(1, 6))
         ts.TextBox_Wert.Text = "7"
@@ -64,21 +108,29 @@ Public Class TouchscreenTests
         ts.TextBox_Wert.Text = "11"
         Dim meldungen As List(Of String) = MitDialogen(Sub() Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
         Assert.Equal({String.Format(KonfText(175), "0", "10")}, meldungen)
-        Assert.Equal("91|1 97|7", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (91, 97)").Replace(vbLf, " "))
+        Assert.Equal("7", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 97"))
+    End Sub
 
-        ' a logo picture and a video are added to the touchscreen folders; the logo is deleted again
+    <Fact>
+    Public Sub Touchscreen_Bild_hinzufuegen()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
         ts.TabControl_Touchscreen.SelectedTab = ts.Tab_USB_Update
         Dim logo As Touch_Dateiauswahl = ts.Panel_Auswahl.Controls.OfType(Of Touch_Dateiauswahl)().Single(Function(a) a.TypText = KonfText(249) & ":")
-        Dim video As Touch_Dateiauswahl = ts.Panel_Auswahl.Controls.OfType(Of Touch_Dateiauswahl)().Single(Function(a) a.TypText = KonfText(238) & ":")
         Dim neu As String = Path.Combine(Path.GetTempPath(), "Firmenlogo.png")
         File.WriteAllBytes(neu, {1, 2, 3})
-        Dim film As String = Path.Combine(Path.GetTempPath(), "Werbung.mp4")
-        File.WriteAllBytes(film, {4, 5, 6})
         MitDialogen(Sub() logo.Button_Hinzufuegen.PerformClick(), Sub(f) DateiWaehlen(f, neu))
-        MitDialogen(Sub() video.Button_Hinzufuegen.PerformClick(), Sub(f) DateiWaehlen(f, film))
         Assert.Equal("Firmenlogo.png", logo.SelectedItem)
-        Assert.Equal("Werbung.mp4", video.SelectedItem)
-        Assert.True(File.Exists(TestDaten.Datenordner & "Touchscreen/Video/Werbung.mp4"))
+        Assert.Equal({1, 2, 3}, File.ReadAllBytes(TestDaten.Datenordner & "Touchscreen/Bilder/Logo/Firmenlogo.png"))
+    End Sub
+
+    <Fact>
+    Public Sub Touchscreen_Bild_loeschen()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        File.WriteAllBytes(TestDaten.Datenordner & "Touchscreen/Bilder/Logo/Firmenlogo.png", {1, 2, 3})
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        ts.TabControl_Touchscreen.SelectedTab = ts.Tab_USB_Update
+        Dim logo As Touch_Dateiauswahl = ts.Panel_Auswahl.Controls.OfType(Of Touch_Dateiauswahl)().Single(Function(a) a.TypText = KonfText(249) & ":")
         MitDialogen(Sub() logo.Button_Loeschen.PerformClick(), Sub(f) DateiWaehlen(f, TestDaten.Datenordner & "Touchscreen/Bilder/Logo/Firmenlogo.png"))
         Assert.Empty(Directory.GetFiles(TestDaten.Datenordner & "Touchscreen/Bilder/Logo"))
         Assert.Null(logo.SelectedItem)

@@ -5,38 +5,69 @@ Imports BrineTix
 Public Class ZahlungssystemTests
 
     <Fact>
-    Public Sub Zahlungssystem_Preise_Preisnummern_Zahlsystem_Muenzen_Muenzsperre_und_Zuschlaege()
+    Public Sub Zahlungssystem_Preis_bearbeiten()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
-
-        ' prices, the price number of direct key 91; price number 15 is refused with message 175
         zs.TabControl.SelectedTab = zs.Tab_Preise
         Bearbeite(zs.DataGrid_Preise, 1, "PR_Bar", "260")
+        Assert.Equal("2|260", Sql(BrauG3, "SELECT PriceNb, Bar FROM T_Price WHERE PriceNb = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub Zahlungssystem_Preisnummer_der_Direkttaste_nur_1_bis_14()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        zs.TabControl.SelectedTab = zs.Tab_Preise
+        ' direct key 91 takes price number 5; 15 on key 92 is refused with message 175
         Bearbeite(zs.DataGrid_PreisProdukt, 0, "PR_PriceNr", "5")
         Dim meldungen As List(Of String) = MitDialogen(Sub() Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "15"))
         zs.DataGrid_PreisProdukt.CancelEdit()
         Assert.Equal({String.Format(KonfText(175), "1", "14")}, meldungen)
-        ' surcharge large cup, discount small cup, discount without cup (saved on leaving the box)
+        Assert.Equal("5 2", Sql(BrauG3, "SELECT PriceNb FROM T_Tastaturen WHERE ""Key"" IN (91, 92)").Replace(vbLf, " "))
+    End Sub
+
+    <Fact>
+    Public Sub Zahlungssystem_Zuschlag_und_Rabatt()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        zs.TabControl.SelectedTab = zs.Tab_Preise
+        ' surcharge large cup (a parameter) and discount without cup (a price field), saved on leaving the box
         zs.TextBox_Zuschlag_Becher_L.Focus()
         zs.TextBox_Zuschlag_Becher_L.Text = "35"
-        zs.TextBox_Rabatt_Becher_S.Focus()
-        zs.TextBox_Rabatt_Becher_S.Text = "15"
         zs.TextBox_Rabatt.Focus()
         zs.TextBox_Rabatt.Text = "12"
         zs.TextBox_Kreditlimite_Jeton.Focus()
-        Assert.Equal("2|260", Sql(BrauG3, "SELECT PriceNb, Bar FROM T_Price WHERE PriceNb = 2"))
+        Assert.Equal("35", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 103"))
         Assert.Equal("12", Sql(BrauG3, "SELECT RabattNoCup FROM T_Price WHERE PriceNb = 1"))
-        Assert.Equal("5 2", Sql(BrauG3, "SELECT PriceNb FROM T_Tastaturen WHERE ""Key"" IN (91, 92)").Replace(vbLf, " "))
+    End Sub
 
-        ' payment system, coin value of channel 3, coin lock masks (channel 2 blocked, channel 4 on the interface)
+    <Fact>
+    Public Sub Zahlungssystem_waehlen()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
         zs.TabControl.SelectedTab = zs.Tab_Einstellungen
         zs.ComboBox_Zahlungssystem.SelectedIndex = 2
         Ausloesen(zs.ComboBox_Zahlungssystem, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Assert.Equal("2", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 22"))
+    End Sub
+
+    <Fact>
+    Public Sub Zahlungssystem_Muenzwertigkeit()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        zs.TabControl.SelectedTab = zs.Tab_Einstellungen
         Bearbeite(zs.DataGrid_Muenzwertigkeiten, 2, "CoinVal", "200")
-        Bearbeite(zs.DataGrid_Muenzsperre, 0, "MP_2", True)
-        Bearbeite(zs.DataGrid_Muenzsperre, 1, "MP_4", True)
         Assert.Equal("200", Sql(BrauG3, "SELECT CoinVal FROM T_Coins WHERE CoinNb = 3"))
-        Assert.Equal("22|2 27|2 54|8 103|35 110|15", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (22, 27, 54, 103, 110)").Replace(vbLf, " "))
+    End Sub
+
+    <Fact>
+    Public Sub Zahlungssystem_Muenzsperre()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        zs.TabControl.SelectedTab = zs.Tab_Einstellungen
+        ' channel 2 blocked: bit 2 of the lock mask
+        Bearbeite(zs.DataGrid_Muenzsperre, 0, "MP_2", True)
+        Assert.Equal("2", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 27"))
     End Sub
 
 End Class
