@@ -357,7 +357,7 @@ Public Class Produkte_Archiv
     Private Sub DataGrid_PA_Produkte_SelectionChanged(sender As Object, e As EventArgs) Handles DataGrid_PA_Produkte.SelectionChanged
         ' Only selection changes made with the left button reload dosages. Selections set by code
         ' during a reload do not, and arrow keys are handled in KeyUp.
-        If Control.MouseButtons = MouseButtons.Left Then
+        If Control.MouseButtons = MouseButtons.Left AndAlso DataGrid_PA_Produkte.CurrentRow IsNot Nothing Then
             gProdArchDos_MarkedRow = 0
             ' Markierte Zeile speichern
             gProdArch_MarkedRow = DataGrid_PA_Produkte.CurrentRow.Index
@@ -1028,7 +1028,7 @@ Public Class Produkte_Archiv
     Private Sub DataGrid_PA_Dosierungen_SelectionChanged(sender As Object, e As EventArgs) Handles DataGrid_PA_Dosierungen.SelectionChanged
         ' Stores the dosage row to restore after reloads; as with the product grid, only mouse
         ' selections count.
-        If Control.MouseButtons = MouseButtons.Left Then
+        If Control.MouseButtons = MouseButtons.Left AndAlso DataGrid_PA_Dosierungen.CurrentRow IsNot Nothing Then
             ' Markierte Zeile speichern
             gProdArchDos_MarkedRow = DataGrid_PA_Dosierungen.CurrentRow.Index
 

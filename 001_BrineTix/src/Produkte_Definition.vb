@@ -879,7 +879,7 @@ Public Class Produkte_Definition
 
     Private Sub DataGridUpdateProduktliste_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridUpdateProduktliste.SelectionChanged
 
-        If (Control.MouseButtons = Windows.Forms.MouseButtons.Left) Then
+        If (Control.MouseButtons = Windows.Forms.MouseButtons.Left) AndAlso Me.DataGridUpdateProduktliste.CurrentRow IsNot Nothing Then
             gProdDefUpdateTab_MarkedRow = Me.DataGridUpdateProduktliste.CurrentRow.Index
         End If
 
