@@ -244,4 +244,73 @@ Public Class RezepturenUndArchiveTests
 
 #End Region
 
+#Region "Mausklicks"
+
+    ' A left-button click raises SelectionChanged while the button is down, and Mono also raises it
+    ' when a grid is (re)bound, before it has a current row. The clicks are made with the real
+    ' pointer, as the handlers act only while Control.MouseButtons is Left.
+
+    <Fact>
+    Public Sub Produkte_Archiv_waehlt_Produkt_und_Reiter_mit_der_Maus()
+        Dim hf As Hauptform = StarteHinterLogin()
+        Dim seite As Produkte_Archiv = Oeffne(Of Produkte_Archiv)(hf, hf.Button_Archive, hf.MenuButton2)
+        Dim produkte As DataGridView = seite.DataGrid_PA_Produkte
+
+        ' A click on Milchkaffee reloads the dosage grid: its dosages show.
+        MausKlick(produkte, produkte.GetCellDisplayRectangle(produkte.Columns("PAPR_Produkt").Index, 1, False))
+        Assert.Equal({"Milchkaffee normal", "Milchkaffee gross"}, Spalte(seite.DataGrid_PA_Dosierungen, "PADO_Beschreibung"))
+
+        ' Texte and back to Produkte: the product grid is reloaded while the button is down.
+        MausKlick(seite.TabControl1, seite.TabControl1.GetTabRect(1))
+        MausKlick(seite.TabControl1, seite.TabControl1.GetTabRect(0))
+        Assert.Same(seite.Tab_Produkte, seite.TabControl1.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub Produkte_Definition_oeffnet_den_Reiter_Update_mit_der_Maus()
+        Dim hf As Hauptform = StarteHinterLogin()
+        Dim seite As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
+        Dim reiter As TabControl = seite.Label_ListeEnthaeltUpdateTab
+
+        ' The update list is bound when its page first shows; then a click marks a recipe.
+        MausKlick(reiter, reiter.GetTabRect(1))
+        Assert.Same(seite.TabPageRezepturenUpdate, reiter.SelectedTab)
+        Dim liste As DataGridView = seite.DataGridUpdateProduktliste
+        MausKlick(liste, liste.GetCellDisplayRectangle(liste.Columns("PROUT_Key").Index, 2, False))
+        Assert.Equal(2, Globals.gProdDefUpdateTab_MarkedRow)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the middle of an area of a control with the real pointer (xdotool on the test's X
+    ''' display): Mono's Control.MouseButtons follows the button only through the X events the
+    ''' program reads. An exception raised meanwhile, which would end the program, is rethrown.
+    ''' </summary>
+    Private Sub MausKlick(c As Control, bereich As Rectangle)
+        Dim p As Point = c.PointToScreen(New Point(bereich.X + bereich.Width \ 2, bereich.Y + bereich.Height \ 2))
+        Dim fehler As Exception = Nothing
+        Dim merke As Threading.ThreadExceptionEventHandler = Sub(s, e) fehler = If(fehler, e.Exception)
+        AddHandler Application.ThreadException, merke
+        Try
+            Process.Start("xdotool", "mousemove " & p.X & " " & p.Y & " mousedown 1").WaitForExit()
+            WarteAufTaste(MouseButtons.Left)
+            Process.Start("xdotool", "mouseup 1").WaitForExit()
+            WarteAufTaste(MouseButtons.None)
+        Finally
+            RemoveHandler Application.ThreadException, merke
+        End Try
+        If fehler IsNot Nothing Then Throw New InvalidOperationException("The click ended the program", fehler)
+    End Sub
+
+    Private Sub WarteAufTaste(taste As MouseButtons)
+        Dim bis As Date = Now.AddSeconds(5)
+        Do
+            Application.DoEvents()
+            If Control.MouseButtons = taste Then Return
+            Threading.Thread.Sleep(20)
+        Loop While Now < bis
+        Assert.Fail("The mouse button did not become " & taste.ToString())
+    End Sub
+
+#End Region
+
 End Class
