@@ -152,9 +152,9 @@ Public Class Ftp
             End If
             If vSuccess = True Then
                 Thread.Sleep(4000)
+                SetTransferStatus(eFTPTransferStatus.Software)
+                vSuccess = fFTPSendFile("APPL.BIN", gWorkPath & "Software\" & vSWFile, False)
             End If
-            SetTransferStatus(eFTPTransferStatus.Software)
-            vSuccess = fFTPSendFile("APPL.BIN", gWorkPath & "Software\" & vSWFile, False)
             If vSuccess = True Then
                 Thread.Sleep(5000)
             End If

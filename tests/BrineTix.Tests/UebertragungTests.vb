@@ -163,6 +163,17 @@ Public Class UebertragungTests
         PruefeUsbPaket()
     End Sub
 
+    <Fact>
+    Public Sub Konfiguration_und_Software_senden_ohne_Software_nach_abgelehnter_Datenbank()
+        ' The machine refuses BRAUG3.DB (a folder stands in its place): the software must not follow.
+        Dim seite As Uebertragung = OeffneUebertragung(Defines.eLogin.Techniker)
+        File.Delete(Path.Combine(FtpOrdner, "BRAUG3.DB"))
+        Directory.CreateDirectory(Path.Combine(FtpOrdner, "BRAUG3.DB"))
+        Klicke(seite.Button_SWUpdate)
+        Assert.True(File.Exists(Path.Combine(FtpOrdner, "INFO.BIN")))
+        Assert.False(File.Exists(Path.Combine(FtpOrdner, "APPL.BIN")))
+    End Sub
+
 #Region "Hilfen"
 
     ''' <summary>What both USB jobs write: the machine's files at the top, the touchscreen's in Touchscreen_Update.</summary>
