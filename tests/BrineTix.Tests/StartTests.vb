@@ -12,6 +12,7 @@ Public Class StartTests
         Assert.Equal(Sql(db, "SELECT CAST(Standort AS TEXT) FROM T_Database WHERE ""Key"" = 1"), hf.StatusLabel_Standort.Text)
         Assert.Equal(Sql(db, "SELECT Datum FROM T_Database WHERE ""Key"" = 1"), hf.StatusLabel_Date.Text)
         Assert.NotEqual("", hf.StatusLabel_Version.Text)
+        Assert.Equal("Valrivan Konfigurator C1.00", hf.Text)
         hf.Dispose()
     End Sub
 
