@@ -647,7 +647,7 @@ Module Drucken
         gDosNb = DosNb
         gbAll = bAll
         gConn = conn
-        ' ConnTyp arrives as an Integer and is stored as eConnTyp. eConnTyp.Virtual replaces the
+        ' ConnTyp arrives as an Integer and is stored as eConnTyp. eConnTyp.Archiv replaces the
         ' site line in the header with a fixed text.
         gConnTyp = ConnTyp
 

@@ -569,7 +569,7 @@ Public Class Konfigurations_Archiv
         If (e.ColumnIndex = DataGrid_Archiv.Columns("AL_LockPic").Index And e.RowIndex >= 0) Then
 
             ' In Visual Basic And binds tighter than Or, so this reads: Administrator always, or
-            ' Techniker/Techniker_Leomat only for entries whose type number is 1.
+            ' Techniker/Techniker_Midanor only for entries whose type number is 1.
             If (gLogin = eLogin.Administrator) Or (gLogin = eLogin.Techniker Or gLogin = eLogin.Techniker_Midanor) And fGetAuswahlNbByText(eAuswahl.KonfTyp, DataGrid_Archiv.Rows(e.RowIndex).Cells("AL_Typ").Value) = 1 Then
 
                 If DataGrid_Archiv.Rows(e.RowIndex).Cells("AL_Locked").Value = True Then

@@ -196,7 +196,7 @@ Public Class Popup_Texte
 
         lIndex = 0
 
-        ' TastRegul lists table rows 0 to 89. Every other keyboard type lists rows 90 to 185.
+        ' TastNumerisch lists table rows 0 to 89. Every other keyboard type lists rows 90 to 185.
         If gPopupTyp = Defines.eTextPopup.TastNumerisch Then
             lIndexNb = 0
             lIndexMaxNb = 89

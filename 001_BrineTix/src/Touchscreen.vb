@@ -185,8 +185,8 @@ Public Class Touchscreen
 
             'Pfad zum Kopieren der Daten auf USB Stick
             ProgressBar_USBUpdate.Value = 0
-            ' File names are appended with no separator. A drive root such as E:\ already ends in
-            ' a backslash.
+            ' File names are appended directly, so the path must end in a separator. A drive root
+            ' such as E:\ already ends in a backslash.
             sTargetPath = FolderBrowserDialog_USBSWUpdate.SelectedPath
             ' Any folder but a drive root (under Linux: any folder) comes without the separator at its end.
             If Not sTargetPath.EndsWith("\") Then sTargetPath &= "\"
