@@ -265,15 +265,7 @@ Public Class Produktwahl_Daten
     ''' <summary>
     ''' The index is the array slot, from 0 to 5. An empty slot returns Nothing.
     ''' </summary>
-    Default Public ReadOnly Property Item(ByVal index As Integer) As Direktwahl_Daten
-        Get
-            Return vDirektwahl_Daten(index)
-        End Get
-    End Property
-    ''' <summary>
-    ''' The same slot as Item, under the name Grafik_Automat reads it by.
-    ''' </summary>
-    Public ReadOnly Property Produkt_Data(ByVal index As Integer) As Direktwahl_Daten
+    Default Public ReadOnly Property Produkt_Data(ByVal index As Integer) As Direktwahl_Daten
         Get
             Return vDirektwahl_Daten(index)
         End Get

@@ -377,15 +377,15 @@ Public Class Produktwahl_Grafik
 
     Private Sub LoadDirektwahlen()
 
-        ' Buttons are created only where Item(index) is set, at most five (indices 0 to 4), while
+        ' Buttons are created only where Produkt_Data(index) is set, at most five (indices 0 to 4), while
         ' vDirektwahl_Button has six slots.
         Direktwahl_Panel.Children.Clear()
 
         For index As Integer = 0 To 4
 
-            If IsNothing(vProduktwahl_Daten.Item(index)) = False Then
+            If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) = False Then
 
-                vDirektwahl_Button(index) = New Direktwahl_Button(vProduktwahl_Daten.Item(index), AddressOf Direktwahl_Clicked)
+                vDirektwahl_Button(index) = New Direktwahl_Button(vProduktwahl_Daten.Produkt_Data(index), AddressOf Direktwahl_Clicked)
                 vDirektwahl_Button(index).UpdateDirektwahlNb(fGetDirektNb(vProduktwahl_Daten.SiteNb,
                                                                           vProduktwahl_Daten.PlaceNb,
                                                                           index + 1,
@@ -396,7 +396,7 @@ Public Class Produktwahl_Grafik
                 Direktwahl_Panel.Children.Add(vDirektwahl_Button(index))
 
                 'Preis err#r
-                If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Item(index).ProdNb) Then
+                If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) Then
                     ' All buttons are priced from the same vProduktwahl_Daten. Only the sugar flag
                     ' differs per button.
                     vDirektwahl_Button(index).UpdatePreis(fGetPreisString(vProduktwahl_Daten, True))
@@ -479,8 +479,8 @@ Public Class Produktwahl_Grafik
                 ' The sugar slider is only offered if at least one direct selection contains sugar
                 ' with Zucker = 100. Sugar is always checked first while vSlidCount is 0, so
                 ' vZuckerSliderNb becomes 0 here.
-                If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Item(index).ProdNb) And
-                   vProduktwahl_Daten.Item(index).Zucker = 100 Then
+                If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) And
+                   vProduktwahl_Daten.Produkt_Data(index).Zucker = 100 Then
                     enabled = True
                     vZuckerSliderNb = vSlidCount
                 End If
@@ -504,10 +504,10 @@ Public Class Produktwahl_Grafik
 
             'v0.78; start
             For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
-                ' Uses And, not AndAlso, so Item(index) must exist for every index below
+                ' Uses And, not AndAlso, so Produkt_Data(index) must exist for every index below
                 ' Anzahl_Direktwahl.
-                If CheckZutat(eZutaten.Milch, vProduktwahl_Daten.Item(index).ProdNb) And
-                   vProduktwahl_Daten.Item(index).Milch = 100 Then
+                If CheckZutat(eZutaten.Milch, vProduktwahl_Daten.Produkt_Data(index).ProdNb) And
+                   vProduktwahl_Daten.Produkt_Data(index).Milch = 100 Then
                     enabled = True
                 End If
             Next
@@ -649,8 +649,8 @@ Public Class Produktwahl_Grafik
                 'slider wert > minimum
 
                 For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
-                    If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Item(index).ProdNb) And
-                      vProduktwahl_Daten.Item(index).Zucker = 100 Then
+                    If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) And
+                      vProduktwahl_Daten.Produkt_Data(index).Zucker = 100 Then
 
                         vWahlNb = index + 1
                         ' Setting the loop variable past the upper bound ends the For loop after
@@ -663,7 +663,7 @@ Public Class Produktwahl_Grafik
             Else
 
                 For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
-                    If Not CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Item(index).ProdNb) Then
+                    If Not CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) Then
                         vWahlNb = index + 1
                         index = vProduktwahl_Daten.Anzahl_Direktwahl
                     End If
@@ -739,7 +739,7 @@ Public Class Produktwahl_Grafik
                 For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
 
                     'Preis err#r
-                    If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Item(index).ProdNb) Then
+                    If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) Then
                         vDirektwahl_Button(index).UpdatePreis(fGetPreisString(vProduktwahl_Daten, True))
                     Else
                         vDirektwahl_Button(index).UpdatePreis(fGetPreisString(vProduktwahl_Daten, False))
