@@ -151,7 +151,7 @@ Public Class Popup_Login
 
     Public Function fLoadLoginTexte() As Integer
 
-        ' 116:Anmeldung; 190:Benutzeranmeldung
+        ' 116:Valrivan Konfigurator; 190:Anmeldung
         Me.Text = gKonfTexteTable.Rows(116).Item(gLangString).ToString() + " - " + gKonfTexteTable.Rows(190).Item(gLangString).ToString()
         ' 188:Benutzername:; 189:Passwort:
         Me.Label_Benutzer.Text = gKonfTexteTable.Rows(188).Item(gLangString).ToString()
