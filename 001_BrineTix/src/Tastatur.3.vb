@@ -426,6 +426,9 @@ Partial Public Class Tastatur
             ' 175 takes the two bounds as {0} and {1}.
             If (e.FormattedValue < 0) Or (e.FormattedValue > 200) Then
                 MsgBox(String.Format(gKonfTexteTable.Rows(175)(gLangString).ToString, "0", "200"), MsgBoxStyle.Critical, gKonfTexteTable.Rows(158)(gLangString).ToString)
+                ' Mono validates the cell again once the form is active after the box, so the
+                ' stored value is put back and the message comes once.
+                DataGrid_Zehner.CancelEdit()
                 e.Cancel = True
             End If
         End If

@@ -236,6 +236,9 @@ Partial Public Class Zahlungssystem
                 ' Text 175 is used as a format string with {0} as the minimum and {1} as the
                 ' maximum.
                 MsgBox(String.Format(gKonfTexteTable.Rows(175).Item(gLangString).ToString(), MinValue.ToString(), MaxValue.ToString()), MsgBoxStyle.Critical, gKonfTexteTable.Rows(158).Item(gLangString).ToString())
+                ' Mono validates the cell again once the form is active after the box, so the
+                ' stored value is put back and the message comes once.
+                DataGrid_PreisProdukt.CancelEdit()
                 e.Cancel = True
             End If
         End If
@@ -327,9 +330,10 @@ Partial Public Class Zahlungssystem
         Zustand.DataType = System.Type.GetType("System.String")
         Zustand.ColumnName = "MP_Zustand"
         Tabelle.Columns.Add(Zustand)
-        ' Columns MP_1 to MP_14 stand for bits 0 to 13 of the stored masks.
+        ' Columns MP_1 to MP_14 stand for bits 0 to 13 of the stored masks. They are Boolean, the
+        ' 0 and 1 below become False and True: Mono's checkbox cell ignores FalseValue and TrueValue.
         For Bit = 1 To 14
-            Tabelle.Columns.Add("MP_" & Bit, System.Type.GetType("System.Int32"))
+            Tabelle.Columns.Add("MP_" & Bit, System.Type.GetType("System.Boolean"))
         Next
         'zeilen anlegen
         Tabelle.Rows.Add(0)
@@ -372,10 +376,10 @@ Partial Public Class Zahlungssystem
     Private Sub DataGrid_Muenzsperre_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid_Muenzsperre.CellEndEdit
         Dim Bit, State2 As Integer
         State2 = 0
-        ' The whole mask is rebuilt from all 14 cells of the edited row, and any value other than
-        ' 1 counts as cleared. For example, 1 in MP_1 and MP_3 gives 5.
+        ' The whole mask is rebuilt from all 14 cells of the edited row. For example, ticks in
+        ' MP_1 and MP_3 give 5.
         For Bit = 0 To 13
-            If DataGrid_Muenzsperre.CurrentRow.Cells("MP_" & Bit + 1).Value = 1 Then
+            If DataGrid_Muenzsperre.CurrentRow.Cells("MP_" & Bit + 1).Value = True Then
                 State2 = State2 + (2 ^ (Bit))
             End If
         Next

@@ -63,12 +63,13 @@ Public Class Zeitsteuerung
         mTimeControlDataTable = Me.T_TimeControlTableAdapter.GetData
 
         mSpuelungDataTable.Columns.Add("SpuelungTag", Type.GetType("System.String"))
-        mSpuelungDataTable.Columns.Add("SpuelungOnOff", GetType(Integer))
+        mSpuelungDataTable.Columns.Add("SpuelungOnOff", GetType(Boolean))
 
         For i As Integer = 0 To 6
             mSpuelungDataTable.Rows.Add()
             mSpuelungDataTable.Rows(i).Item("SpuelungTag") = gKonfTexteTable.Rows(49 + i).Item(gLangString).ToString
-            ' Holds 0 or 1, matching the FalseValue and TrueValue of the checkbox column.
+            ' The stored 0 or 1 becomes False or True: Mono's checkbox cell ignores the column's
+            ' FalseValue and TrueValue, and draws and toggles only Boolean values.
             mSpuelungDataTable.Rows(i).Item("SpuelungOnOff") = mTimeControlDataTable.Rows(i).Item("SpuelungOn")
         Next
         mSpuelungDataTable.TableName = "Spuelung"
@@ -148,7 +149,7 @@ Public Class Zeitsteuerung
         ' The grid row index plus one is used as the day number, so rows must stay in day order 1
         ' to 7.
         Row = DataGrid_Spuelung.CurrentRow.Index + 1
-        hWert = DataGrid_Spuelung.CurrentRow.Cells("SpuelungOnOff").Value
+        hWert = If(DataGrid_Spuelung.CurrentRow.Cells("SpuelungOnOff").Value, 1, 0)
         Me.T_TimeControlTableAdapter.UpdateSpuelungOnByDayNb(hWert, Row)
     End Sub
 
