@@ -49,4 +49,21 @@ Public Class TastaturTests
         Assert.Equal("91|0 115|0", Sql(BrauG3, "SELECT ""Key"", ProdNb FROM T_Tastaturen WHERE ""Key"" IN (91, 115)").Replace(vbLf, " "))
     End Sub
 
+    <Fact>
+    Public Sub Tastatur_Zehner_Prozent_ausser_Bereich_meldet_einmal()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim t As Tastatur = Oeffne(Of Tastatur)(hf, hf.Button_Konfiguration, hf.MenuButton3)
+        t.TabControl.SelectedTab = t.Tab_ZehnerTastatur
+
+        ' Zucker 100150 on key 1: after the box Mono activates the form again, and the grid's Leave
+        ' ends the edit once more. The message comes once and 100 stays stored.
+        Dim meldungen As List(Of String) = MitDialogen(
+            Sub()
+                Bearbeite(t.DataGrid_Zehner, 0, "Z_Sugar", "100150")
+                Ausloesen(t.DataGrid_Zehner, "OnLeave", EventArgs.Empty)
+            End Sub)
+        Assert.Single(meldungen)
+        Assert.Equal("100", Sql(BrauG3, "SELECT Sugar FROM T_Tastaturen WHERE ""Key"" = 1"))
+    End Sub
+
 End Class

@@ -39,4 +39,43 @@ Public Class ZahlungssystemTests
         Assert.Equal("22|2 27|2 54|8 103|35 110|15", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (22, 27, 54, 103, 110)").Replace(vbLf, " "))
     End Sub
 
+    <Fact>
+    Public Sub Zahlungssystem_Preisnummer_ausser_Bereich_meldet_einmal()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        zs.TabControl.SelectedTab = zs.Tab_Preise
+
+        ' price number 20 for direct key 92: after the box Mono activates the form again, and the
+        ' grid's Leave ends the edit once more. The message comes once and 2 stays stored.
+        Dim meldungen As List(Of String) = MitDialogen(
+            Sub()
+                Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "20")
+                Ausloesen(zs.DataGrid_PreisProdukt, "OnLeave", EventArgs.Empty)
+            End Sub)
+        Assert.Single(meldungen)
+        Assert.Equal("2", Sql(BrauG3, "SELECT PriceNb FROM T_Tastaturen WHERE ""Key"" = 92"))
+    End Sub
+
+    <Fact>
+    Public Sub Zahlungssystem_Muenzsperre_Haekchen_ein_und_aus()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
+        Dim g As DataGridView = zs.DataGrid_Muenzsperre
+        Dim r As Rectangle = g.GetCellDisplayRectangle(g.Columns("MP_2").Index, 0, False)
+        Dim klick As Action = Sub()
+                                  For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                                      Ausloesen(g, m, New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+                                  Next
+                              End Sub
+
+        ' channel 2 of the first row clicked on, then off, each ended by a click on the row's text
+        klick()
+        g.CurrentCell = g.Rows(0).Cells("MP_Zustand")
+        Assert.Equal("2", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 27"))
+        Assert.Equal(True, g.Rows(0).Cells("MP_2").FormattedValue)
+        klick()
+        g.CurrentCell = g.Rows(0).Cells("MP_Zustand")
+        Assert.Equal("0", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 27"))
+    End Sub
+
 End Class

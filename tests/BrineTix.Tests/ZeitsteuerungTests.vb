@@ -31,4 +31,20 @@ Public Class ZeitsteuerungTests
         Assert.Equal("700", Sql(BrauG3, "SELECT TimeOn FROM T_TimeControl WHERE DayNb = 4"))
     End Sub
 
+    <Fact>
+    Public Sub Zeitsteuerung_Spuelung_gespeicherte_1_angehakt_und_ausschaltbar()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Dim z As Zeitsteuerung = Oeffne(Of Zeitsteuerung)(hf, hf.Button_Konfiguration, hf.MenuButton6)
+        Dim g As DataGridView = z.DataGrid_Spuelung
+
+        ' Monday, stored 1, is shown ticked; a click on its box, ended by a click on another row, stores 0
+        Assert.Equal(True, g.Rows(0).Cells("SpuelungOnOff").FormattedValue)
+        Dim r As Rectangle = g.GetCellDisplayRectangle(g.Columns("SpuelungOnOff").Index, 0, False)
+        For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Ausloesen(g, m, New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+        Next
+        g.CurrentCell = g.Rows(3).Cells("SpuelungTag")
+        Assert.Equal("0", Sql(BrauG3, "SELECT SpuelungOn FROM T_TimeControl WHERE DayNb = 1"))
+    End Sub
+
 End Class
