@@ -69,6 +69,14 @@ Module Bedienung
         Ausloesen(c, "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>Clicks the middle of a grid cell as the mouse's own events arrive: down, up, click.</summary>
+    Sub ZellMausklick(grid As DataGridView, zeile As Integer, spalte As String)
+        Dim r As Rectangle = grid.GetCellDisplayRectangle(grid.Columns(spalte).Index, zeile, False)
+        For Each m As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Ausloesen(grid, m, New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+        Next
+    End Sub
+
     Sub ZellKlick(grid As DataGridView, zeile As Integer, spalte As String)
         Ausloesen(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns(spalte).Index, zeile))
     End Sub

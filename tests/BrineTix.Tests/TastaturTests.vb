@@ -20,10 +20,14 @@ Public Class TastaturTests
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim t As Tastatur = Oeffne(Of Tastatur)(hf, hf.Button_Konfiguration, hf.MenuButton3)
         t.TabControl.SelectedTab = t.Tab_ZehnerTastatur
-        ' key 1 takes a sugar dose of 80; 250 % milk on key 2 is refused with message 175
+        ' key 1 takes a sugar dose of 80; 250 % milk on key 2 is refused with message 175, once: after
+        ' the box Mono activates the form again, and the grid's Leave ends the edit once more
         Bearbeite(t.DataGrid_Zehner, 0, "Z_Sugar", "80")
-        Dim meldungen As List(Of String) = MitDialogen(Sub() Bearbeite(t.DataGrid_Zehner, 1, "Z_Milk", "250"))
-        t.DataGrid_Zehner.CancelEdit()
+        Dim meldungen As List(Of String) = MitDialogen(
+            Sub()
+                Bearbeite(t.DataGrid_Zehner, 1, "Z_Milk", "250")
+                Ausloesen(t.DataGrid_Zehner, "OnLeave", EventArgs.Empty)
+            End Sub)
         Assert.Equal({String.Format(KonfText(175), "0", "200")}, meldungen)
         Assert.Equal("80", Sql(BrauG3, "SELECT Sugar FROM T_Tastaturen WHERE ""Key"" = 1"))
         Assert.Equal("100", Sql(BrauG3, "SELECT Milk FROM T_Tastaturen WHERE ""Key"" = 2"))

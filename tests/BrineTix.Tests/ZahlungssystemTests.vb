@@ -18,10 +18,14 @@ Public Class ZahlungssystemTests
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
         zs.TabControl.SelectedTab = zs.Tab_Preise
-        ' direct key 91 takes price number 5; 15 on key 92 is refused with message 175
+        ' direct key 91 takes price number 5; 20 on key 92 is refused with message 175, once: after
+        ' the box Mono activates the form again, and the grid's Leave ends the edit once more
         Bearbeite(zs.DataGrid_PreisProdukt, 0, "PR_PriceNr", "5")
-        Dim meldungen As List(Of String) = MitDialogen(Sub() Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "15"))
-        zs.DataGrid_PreisProdukt.CancelEdit()
+        Dim meldungen As List(Of String) = MitDialogen(
+            Sub()
+                Bearbeite(zs.DataGrid_PreisProdukt, 1, "PR_PriceNr", "20")
+                Ausloesen(zs.DataGrid_PreisProdukt, "OnLeave", EventArgs.Empty)
+            End Sub)
         Assert.Equal({String.Format(KonfText(175), "1", "14")}, meldungen)
         Assert.Equal("5 2", Sql(BrauG3, "SELECT PriceNb FROM T_Tastaturen WHERE ""Key"" IN (91, 92)").Replace(vbLf, " "))
     End Sub
@@ -64,10 +68,16 @@ Public Class ZahlungssystemTests
     Public Sub Zahlungssystem_Muenzsperre()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim zs As Zahlungssystem = Oeffne(Of Zahlungssystem)(hf, hf.Button_Konfiguration, hf.MenuButton5)
-        zs.TabControl.SelectedTab = zs.Tab_Einstellungen
-        ' channel 2 blocked: bit 2 of the lock mask
-        Bearbeite(zs.DataGrid_Muenzsperre, 0, "MP_2", True)
+        Dim g As DataGridView = zs.DataGrid_Muenzsperre
+
+        ' channel 2 of the first row clicked on, then off, each ended by a click on the row's text
+        ZellMausklick(g, 0, "MP_2")
+        g.CurrentCell = g.Rows(0).Cells("MP_Zustand")
         Assert.Equal("2", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 27"))
+        Assert.Equal(True, g.Rows(0).Cells("MP_2").FormattedValue)
+        ZellMausklick(g, 0, "MP_2")
+        g.CurrentCell = g.Rows(0).Cells("MP_Zustand")
+        Assert.Equal("0", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 27"))
     End Sub
 
 End Class

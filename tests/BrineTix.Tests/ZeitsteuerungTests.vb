@@ -28,11 +28,16 @@ Public Class ZeitsteuerungTests
     End Sub
 
     <Fact>
-    Public Sub Zeitsteuerung_Spuelung_am_Tag_einschalten()
+    Public Sub Zeitsteuerung_Spuelung_gespeicherte_1_angehakt_und_ausschaltbar()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
         Dim z As Zeitsteuerung = Oeffne(Of Zeitsteuerung)(hf, hf.Button_Konfiguration, hf.MenuButton6)
-        Bearbeite(z.DataGrid_Spuelung, 5, "SpuelungOnOff", True)
-        Assert.Equal("1", Sql(BrauG3, "SELECT SpuelungOn FROM T_TimeControl WHERE DayNb = 6"))
+        Dim g As DataGridView = z.DataGrid_Spuelung
+
+        ' Monday, stored 1, is shown ticked; a click on its box, ended by a click on another row, stores 0
+        Assert.Equal(True, g.Rows(0).Cells("SpuelungOnOff").FormattedValue)
+        ZellMausklick(g, 0, "SpuelungOnOff")
+        g.CurrentCell = g.Rows(3).Cells("SpuelungTag")
+        Assert.Equal("0", Sql(BrauG3, "SELECT SpuelungOn FROM T_TimeControl WHERE DayNb = 1"))
     End Sub
 
     <Fact>
