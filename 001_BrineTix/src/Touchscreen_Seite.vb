@@ -242,7 +242,10 @@ Public Class Touchscreen_Seite
         direktTable.Columns.Add("DIR_Direktwahl", Type.GetType("System.String"))
         direktTable.Columns.Add("DIR_Muehle", Type.GetType("System.String"))
         direktTable.Columns.Add("DIR_Rezeptur", Type.GetType("System.String"))
-        direktTable.Columns.Add("DIR_ISternKaffee", GetType(Integer))
+        ' Boolean, as Mono's checkbox cell ignores the column's TrueValue "1" and FalseValue "0" and
+        ' draws and toggles only Boolean values; the stored 0 or 1 becomes False or True.
+        direktTable.Columns.Add("DIR_ISternKaffee", GetType(Boolean))
+        DIR_ISternKaffee.TrueValue = True : DIR_ISternKaffee.FalseValue = False
         direktTable.Columns.Add("DIR_Sugar", GetType(Integer))
         direktTable.Columns.Add("DIR_Milk", GetType(Integer))
         direktTable.Columns.Add("DIR_Coffee", GetType(Integer))
@@ -565,7 +568,7 @@ Public Class Touchscreen_Seite
         Dim Coffee As Integer = DataGrid_Direktwahl.CurrentRow.Cells("DIR_Coffee").Value
         Dim PresetNb As Integer
         Dim Portionen As Integer
-        Dim ISternKaffee As Integer = DataGrid_Direktwahl.CurrentRow.Cells("DIR_ISternKaffee").Value
+        Dim ISternKaffee As Integer = If(DataGrid_Direktwahl.CurrentRow.Cells("DIR_ISternKaffee").Value, 1, 0)
 
         ' An empty preset means 0. Otherwise the key is looked up by its text in the current
         ' language.
@@ -666,7 +669,7 @@ Public Class Touchscreen_Seite
         If e.ColumnIndex = DataGrid_Direktwahl.Columns("DIR_Rezeptur").Index Then
             prodNb = DataGrid_Direktwahl.Rows(e.RowIndex).Cells("DIR_ProdNb").Value
             If prodNb > 0 Then
-                Dim ISternKaffee As Integer = DataGrid_Direktwahl.Rows(e.RowIndex).Cells("DIR_ISternKaffee").Value
+                Dim ISternKaffee As Integer = If(DataGrid_Direktwahl.Rows(e.RowIndex).Cells("DIR_ISternKaffee").Value, 1, 0)
                 If fSearchDosage(prodNb, ISternKaffee) = False Then
                     DataGrid_Direktwahl.Rows(e.RowIndex).Cells("DIR_Rezeptur").Style.BackColor = Color.IndianRed
                     DataGrid_Direktwahl.Rows(e.RowIndex).Cells("DIR_Rezeptur").Style.SelectionBackColor = Color.IndianRed

@@ -165,4 +165,19 @@ Public Class TouchscreenTests
         Assert.Equal("3", Sql(BrauG3, "SELECT PresetNb FROM T_Touch_Direktwahl WHERE SiteNb = 2 AND PlaceNb = 1 AND WahlNb = 1"))
     End Sub
 
+    <Fact>
+    Public Sub Touchscreen_Direktwahl_Kaffee_Instant_gespeicherte_1_angehakt_und_ausschaltbar()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Sql(BrauG3, "UPDATE T_Touch_Direktwahl SET ISternKaffee = ?1 WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 1", 1)
+        Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
+        Dim g As DataGridView = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite).DataGrid_Direktwahl
+
+        ' direct selection 1 of place 1 (instant coffee), stored 1, is shown ticked; a click on its
+        ' box, ended by a click on another row, stores 0
+        Assert.Equal(True, g.Rows(0).Cells("DIR_ISternKaffee").FormattedValue)
+        ZellMausklick(g, 0, "DIR_ISternKaffee")
+        g.CurrentCell = g.Rows(3).Cells("DIR_Nb")
+        Assert.Equal("0", Sql(BrauG3, "SELECT ISternKaffee FROM T_Touch_Direktwahl WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 1"))
+    End Sub
+
 End Class
