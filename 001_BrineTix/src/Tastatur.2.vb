@@ -200,7 +200,10 @@ Partial Public Class Tastatur
         ZehnerTastTable.Columns.Add("Z_ProdNb", GetType(Integer))
         ZehnerTastTable.Columns.Add("Z_Muehle", Type.GetType("System.String"))
         ZehnerTastTable.Columns.Add("Z_Rezeptur", Type.GetType("System.String"))
-        ZehnerTastTable.Columns.Add("Z_ISternKaffee", GetType(Integer))
+        ' Boolean, so Mono's checkbox cell (it ignores TrueValue and FalseValue) draws and toggles
+        ' the stored 0 or 1; the column takes True and False as its values too.
+        ZehnerTastTable.Columns.Add("Z_ISternKaffee", GetType(Boolean))
+        Z_ISternKaffee.TrueValue = True : Z_ISternKaffee.FalseValue = False
         ZehnerTastTable.Columns.Add("Z_Sugar", GetType(Integer))
         ZehnerTastTable.Columns.Add("Z_Milk", GetType(Integer))
         ZehnerTastTable.Columns.Add("Z_Coffee", GetType(Integer))

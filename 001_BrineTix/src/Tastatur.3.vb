@@ -38,12 +38,15 @@ Partial Public Class Tastatur
         xDirektTab.Columns.Add("D_Key", GetType(Integer))
         xDirektTab.Columns.Add("D_Nr", GetType(Integer))
         xDirektTab.Columns.Add("D_PRL", GetType(Integer))
-        xDirektTab.Columns.Add("D_OptionEn", GetType(Integer))
+        ' The two checkbox columns are Boolean, as Z_ISternKaffee in the ten-key table.
+        xDirektTab.Columns.Add("D_OptionEn", GetType(Boolean))
         xDirektTab.Columns.Add("D_Text", GetType(System.String))
         xDirektTab.Columns.Add("D_ProdNb", GetType(Integer))
         xDirektTab.Columns.Add("D_Muehle", GetType(System.String))
         xDirektTab.Columns.Add("D_Rezeptur", GetType(System.String))
-        xDirektTab.Columns.Add("D_ISternKaffee", GetType(Integer))
+        xDirektTab.Columns.Add("D_ISternKaffee", GetType(Boolean))
+        D_OptionEn.TrueValue = True : D_OptionEn.FalseValue = False
+        D_ISternKaffee.TrueValue = True : D_ISternKaffee.FalseValue = False
         xDirektTab.Columns.Add("D_Portionen", GetType(System.String))
         xDirektTab.Columns.Add("D_Zaehler", GetType(System.String))
         xDirektTab.Columns.Add("D_Becher", GetType(System.String))
@@ -319,7 +322,7 @@ Partial Public Class Tastatur
         nPortionen = fGetAuswahlNbByText(eAuswahl.Portionen, DataGrid_Zehner.CurrentRow.Cells("Z_Portionen").Value)
         nZaehler = fGetAuswahlNbByText(eAuswahl.Zaehler, DataGrid_Zehner.CurrentRow.Cells("Z_Zaehler").Value)
         nMuehle = fGetAuswahlNbByText(eAuswahl.Muehle, DataGrid_Zehner.CurrentRow.Cells("Z_Muehle").Value.ToString())
-        nISternKaffee = CInt(DataGrid_Zehner.CurrentRow.Cells("Z_ISternKaffee").Value)
+        nISternKaffee = If(DataGrid_Zehner.CurrentRow.Cells("Z_ISternKaffee").Value, 1, 0)
         nBecher = fGetCupSize(DataGrid_Zehner.CurrentRow.Cells("Z_Becher").Value.ToString())
 
         If nProdNb > 0 Then
@@ -384,7 +387,7 @@ Partial Public Class Tastatur
 
             'Mixervder Dosis überprüfen
             If xProdNb > 0 Then
-                Dim xISternKaffee As Integer = CInt(DataGrid_Zehner.Rows(e.RowIndex).Cells("Z_ISternKaffee").Value)
+                Dim xISternKaffee As Integer = If(DataGrid_Zehner.Rows(e.RowIndex).Cells("Z_ISternKaffee").Value, 1, 0)
 
                 ' Red marks a recipe whose dosing cannot work with the row's cup and intensity.
                 If (fSearchDosage(xProdNb, xISternKaffee) = False) Then

@@ -265,11 +265,11 @@ Partial Public Class Tastatur
                 'T-Schritte -B:
                 lPortion = Functions.fGetAuswahlNbByText(Defines.eAuswahl.Portionen, DataGrid_DirTastatur.CurrentRow.Cells("D_Portionen").Value)
                 lCounter = Functions.fGetAuswahlNbByText(Defines.eAuswahl.Zaehler, DataGrid_DirTastatur.CurrentRow.Cells("D_Zaehler").Value)
-                lOptionEn = DataGrid_DirTastatur.CurrentRow.Cells("D_OptionEn").Value
+                lOptionEn = If(DataGrid_DirTastatur.CurrentRow.Cells("D_OptionEn").Value, 1, 0)
                 ' iStern is kept only for instant products. For every other class it is forced to
                 ' 0 in both the database and the grid cell.
                 If gProductAdapter.GetRowByProdNb(lAuswahl).Rows(0).Item("Klasse") = Defines.eProdClass.Instant Then
-                    liStern = DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value
+                    liStern = If(DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value, 1, 0)
                 Else
                     liStern = 0
                     DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value = 0
@@ -307,7 +307,7 @@ Partial Public Class Tastatur
                     lPortion = Functions.fGetAuswahlNbByText(Defines.eAuswahl.Portionen, DataGrid_DirTastatur.CurrentRow.Cells("D_Portionen").Value)
                     lCounter = Functions.fGetAuswahlNbByText(Defines.eAuswahl.Zaehler, DataGrid_DirTastatur.CurrentRow.Cells("D_Zaehler").Value)
                     'iStern und Becher von Grundtaste übernehmen
-                    liStern = DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value
+                    liStern = If(DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value, 1, 0)
                     lCups = Functions.fGetCupSize(DataGrid_DirTastatur.CurrentRow.Cells("D_Becher").Value)
 
                     ' The option key is always written with the option flag 1, regardless of
@@ -351,8 +351,8 @@ Partial Public Class Tastatur
             lCups = Functions.fGetCupSize(DataGrid_DirTastatur.CurrentRow.Cells("D_Becher").Value)
 
             lProdukt = DataGrid_DirTastatur.CurrentRow.Cells("D_ProdNb").Value
-            lOptionEn = DataGrid_DirTastatur.CurrentRow.Cells("D_OptionEn").Value
-            liStern = DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value
+            lOptionEn = If(DataGrid_DirTastatur.CurrentRow.Cells("D_OptionEn").Value, 1, 0)
+            liStern = If(DataGrid_DirTastatur.CurrentRow.Cells("D_ISternKaffee").Value, 1, 0)
             T_TastaturenTableAdapter.UpdateDirTast(lProdukt, lCounter, lPortion, lOptionEn, lCups, liStern, lKey)
         End If
 
@@ -414,7 +414,7 @@ Partial Public Class Tastatur
             ' so it holds the cup of the row formatted last.
             gBecher = Functions.fGetAuswahlNbByText(Defines.eAuswahl.Becher, DataGrid_DirTastatur.Rows(e.RowIndex).Cells("D_Becher").Value)
             If lProdukt > 0 Then
-                Dim iStern As Integer = DataGrid_DirTastatur.Rows(e.RowIndex).Cells("D_ISternKaffee").Value
+                Dim iStern As Integer = If(DataGrid_DirTastatur.Rows(e.RowIndex).Cells("D_ISternKaffee").Value, 1, 0)
                 ' A product with no dosage for this iStern value is marked red.
                 If Not fSearchDosage(lProdukt, iStern) Then
                     'Farbe auf rot setzen

@@ -82,4 +82,18 @@ Public Class TastaturTests
         Assert.Equal("91|0 115|0", Sql(BrauG3, "SELECT ""Key"", ProdNb FROM T_Tastaturen WHERE ""Key"" IN (91, 115)").Replace(vbLf, " "))
     End Sub
 
+    <Fact>
+    Public Sub Zehnertastatur_ISternKaffee_gespeicherte_1_angehakt_und_ausschaltbar()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Sql(BrauG3, "UPDATE T_Tastaturen SET ISternKaffee = 1 WHERE ""Key"" = ?1", 1)
+        Dim t As Tastatur = Oeffne(Of Tastatur)(hf, hf.Button_Konfiguration, hf.MenuButton3)
+        t.TabControl.SelectedTab = t.Tab_ZehnerTastatur
+        Dim g As DataGridView = t.DataGrid_Zehner
+        ' key 1 (instant Kaffee), stored 1, is shown ticked; a click on its box, ended by a click on another row, stores 0
+        Assert.Equal(True, g.Rows(0).Cells("Z_ISternKaffee").FormattedValue)
+        ZellMausklick(g, 0, "Z_ISternKaffee")
+        g.CurrentCell = g.Rows(3).Cells("Z_KeyCode")
+        Assert.Equal("0", Sql(BrauG3, "SELECT ISternKaffee FROM T_Tastaturen WHERE ""Key"" = 1"))
+    End Sub
+
 End Class
