@@ -1300,6 +1300,8 @@ Module Drucken
         ' The loader receives the layout flag as well, so its rows can differ between the two
         ' printouts.
         adapter = ZehnerTast.fLoad_ZehnerTabelle(bProdUnterlagen)
+        ' The I* Kaffee column is the editor grid's; the printout's headers have none.
+        adapter.Table.Columns.Remove("Z_ISternKaffee")
         YPoint = fPrintDataGrid_ZehnerTast(g, gZehnerView, adapter.Table, XPoint, YPoint, gColumnWidth, gBold_8, gRegular_8, gRowNb)
         ' More pages follow while rows remain after the one the grid printer stopped at.
         If gRowNb < adapter.Table.Rows.Count Then MorePages = True Else MorePages = False

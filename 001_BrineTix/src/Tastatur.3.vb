@@ -102,8 +102,8 @@ Partial Public Class Tastatur
                     xDirektTab.Rows(nRowNo)("D_Rezeptur") = ""
                 End If
 
-                ' The stored OptionEn is shown only for slots above 48; all others show 0.
-                If nKey > 48 Then
+                ' The stored OptionEn is shown only for slots 48 and above (key 139 on); all others show 0.
+                If nKey > 47 Then
                     xDirektTab.Rows(nRowNo)("D_OptionEn") = xTastaturen_Table.Rows(nKey + 90)("OptionEn")
                 Else
                     xDirektTab.Rows(nRowNo)("D_OptionEn") = 0

@@ -90,7 +90,6 @@ Partial Public Class Tastatur
         dirtable.Columns.Add("D_ProdNb", GetType(Integer))
         dirtable.Columns.Add("D_Muehle", Type.GetType("System.String"))
         dirtable.Columns.Add("D_Rezeptur", Type.GetType("System.String"))
-        dirtable.Columns.Add("D_ISternKaffee", GetType(Integer))
         dirtable.Columns.Add("D_Becher", Type.GetType("System.String"))
         dirtable.Columns.Add("D_Portionen", Type.GetType("System.String"))
         dirtable.Columns.Add("D_Zaehler", Type.GetType("System.String"))
@@ -138,7 +137,7 @@ Partial Public Class Tastatur
                         dirtable.Rows(lTblRow).Item("D_Rezeptur") = ""
                     End If
 
-                    If lKey > 48 Then 'Produkte und optionen
+                    If lKey > 47 Then 'Produkte und optionen
                         dirtable.Rows(lTblRow).Item("D_OptionEn") = DT_Tastaturen.Rows(lKey + 90).Item("OptionEn")
                     Else
                         dirtable.Rows(lTblRow).Item("D_OptionEn") = 0
@@ -147,7 +146,7 @@ Partial Public Class Tastatur
                     dirtable.Rows(lTblRow).Item("D_Muehle") = Functions.fGetAuswahlText(Defines.eAuswahl.Muehle, DT_Tastaturen.Rows(90 + lKey).Item("Muehle"))
                     dirtable.Rows(lTblRow).Item("D_Portionen") = Functions.fGetAuswahlText(Defines.eAuswahl.Portionen, DT_Tastaturen.Rows(90 + lKey).Item("Portionen"))
                     dirtable.Rows(lTblRow).Item("D_Zaehler") = Functions.fGetAuswahlText(Defines.eAuswahl.Zaehler, DT_Tastaturen.Rows(90 + lKey).Item("Zaehler"))
-                    dirtable.Rows(lTblRow).Item("D_Becher") = Functions.fGetCupSize(DT_Tastaturen.Rows(90 + lKey).Item("Becher"))
+                    dirtable.Rows(lTblRow).Item("D_Becher") = Functions.fGetBecherText(DT_Tastaturen.Rows(90 + lKey).Item("Becher"))
 
                     ' lTblRow always indexes the row just appended, because Rows.Add puts it at
                     ' the end.
@@ -164,7 +163,6 @@ Partial Public Class Tastatur
                     dirtable.Rows(lTblRow).Item("D_ProdNb") = 0
                     dirtable.Rows(lTblRow).Item("D_Text") = Functions.fGetAuswahlText(Defines.eAuswahl.Options, DTKeyConv.Rows(lKey).Item("OptionDir"))
                     dirtable.Rows(lTblRow).Item("D_Rezeptur") = ""
-                    dirtable.Rows(lTblRow).Item("D_ISternKaffee") = 0
                     dirtable.Rows(lTblRow).Item("D_OptionEn") = 0
                     dirtable.Rows(lTblRow).Item("D_Muehle") = Functions.fGetAuswahlText(Defines.eAuswahl.Muehle, 0)
                     dirtable.Rows(lTblRow).Item("D_Portionen") = ""

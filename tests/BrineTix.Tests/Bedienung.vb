@@ -129,6 +129,14 @@ Module Bedienung
         Return Sub(f) f.DialogResult = ergebnis
     End Function
 
+    ''' <summary>Renders a document through the print preview's controller and returns its pages.</summary>
+    Function Vorschauseiten(dokument As Printing.PrintDocument) As Printing.PreviewPageInfo()
+        Dim vorschau As New Printing.PreviewPrintController()
+        dokument.PrintController = vorschau
+        dokument.Print()
+        Return vorschau.GetPreviewPageInfo()
+    End Function
+
     Sub Schliessen(f As Form)
         f.Close()
     End Sub

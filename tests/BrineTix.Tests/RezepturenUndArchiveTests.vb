@@ -2,7 +2,6 @@
 ' Hauptform opens them, on the seeded data folder (four products with two dosages each).
 ' Modal windows (message boxes, file dialogs, the import/export popup, the print dialog) are
 ' answered by a timer while the click that opens them runs (MitDialogen).
-Imports System.Drawing.Printing
 Imports BrineTix
 
 Public Class RezepturenUndArchiveTests
@@ -107,11 +106,11 @@ Public Class RezepturenUndArchiveTests
         Dim hf As Hauptform = StarteHinterLogin()
         Dim definition As Produkte_Definition = Oeffne(Of Produkte_Definition)(hf, hf.Button_Konfiguration, hf.MenuButton2)
         Assert.Single(MitDialogen(Sub() Klick(definition.PictureBox_Print), AddressOf Schliessen))
-        Assert.Equal(1, Vorschauseiten(definition.PrintDialog.Document))
+        Assert.Single(Vorschauseiten(definition.PrintDialog.Document))
 
         Dim archiv As Produkte_Archiv = Oeffne(Of Produkte_Archiv)(hf, hf.Button_Archive, hf.MenuButton2)
         Assert.Single(MitDialogen(Sub() Klick(archiv.PictureBox_Print2), AddressOf Schliessen))
-        Assert.Equal(1, Vorschauseiten(archiv.PrintDialog.Document))
+        Assert.Single(Vorschauseiten(archiv.PrintDialog.Document))
     End Sub
 
     <Fact>
@@ -220,14 +219,6 @@ Public Class RezepturenUndArchiveTests
 #End Region
 
 #Region "Helpers"
-
-    ''' <summary>Renders a document through the print preview's controller and returns its page count.</summary>
-    Private Function Vorschauseiten(dokument As PrintDocument) As Integer
-        Dim vorschau As New PreviewPrintController()
-        dokument.PrintController = vorschau
-        dokument.Print()
-        Return vorschau.GetPreviewPageInfo().Length
-    End Function
 
     Private Function AlsPopup(f As Form) As Popup_RezepturenImportExport
         Return DirectCast(f, Popup_RezepturenImportExport)

@@ -83,17 +83,60 @@ Public Class TastaturTests
     End Sub
 
     <Fact>
-    Public Sub Zehnertastatur_ISternKaffee_gespeicherte_1_angehakt_und_ausschaltbar()
+    Public Sub Tastatur_Haekchen_gespeicherte_1_angehakt_und_ausschaltbar()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
-        Sql(BrauG3, "UPDATE T_Tastaturen SET ISternKaffee = 1 WHERE ""Key"" = ?1", 1)
+        Sql(BrauG3, "UPDATE T_Tastaturen SET ISternKaffee = ?1 WHERE ""Key"" = 1", 1)
+        ' option key 139 (slot 48, the first option key) holds Espresso, listed as position 24 has the espresso option
+        Sql(BrauG3, "UPDATE T_KeyConv SET OptionDir = ?1 WHERE ""Key"" = 24", 2)
+        Sql(BrauG3, "UPDATE T_Tastaturen SET ProdNb = 4, OptionEn = ?1 WHERE ""Key"" = 139", 1)
         Dim t As Tastatur = Oeffne(Of Tastatur)(hf, hf.Button_Konfiguration, hf.MenuButton3)
+
+        ' key 139's Option ein, stored 1, is shown ticked; a click on its box, ended by a click on another row, stores 0
+        Dim d As DataGridView = t.DataGrid_DirTastatur
+        Dim z As Integer = Array.IndexOf(Spalte(d, "D_Key"), "139")
+        d.CurrentCell = d.Rows(z).Cells("D_Nr")
+        Assert.Equal(True, d.Rows(z).Cells("D_OptionEn").FormattedValue)
+        ZellMausklick(d, z, "D_OptionEn")
+        d.CurrentCell = d.Rows(0).Cells("D_Nr")
+        Assert.Equal("0", Sql(BrauG3, "SELECT OptionEn FROM T_Tastaturen WHERE ""Key"" = 139"))
+
+        ' ten-key 1's I* Kaffee (instant Kaffee) likewise
         t.TabControl.SelectedTab = t.Tab_ZehnerTastatur
         Dim g As DataGridView = t.DataGrid_Zehner
-        ' key 1 (instant Kaffee), stored 1, is shown ticked; a click on its box, ended by a click on another row, stores 0
         Assert.Equal(True, g.Rows(0).Cells("Z_ISternKaffee").FormattedValue)
         ZellMausklick(g, 0, "Z_ISternKaffee")
         g.CurrentCell = g.Rows(3).Cells("Z_KeyCode")
         Assert.Equal("0", Sql(BrauG3, "SELECT ISternKaffee FROM T_Tastaturen WHERE ""Key"" = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub Tastaturausdrucke_Werte_unter_ihren_Kopfzeilen()
+        Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Sql(BrauG3, "UPDATE T_Tastaturen SET Becher = ?1 WHERE ""Key"" = 95", CInt(Defines.eCupSize.Large))
+        Sql(BrauG3, "UPDATE T_Tastaturen SET Sugar = ?1 WHERE ""Key"" = 1", 150)
+        Dim drucken As Type = GetType(Hauptform).Assembly.GetType("BrineTix.Drucken")
+
+        ' Direkttastatur: the table printed has the header list's columns, and key 95's cup as its text
+        MitDialogen(AddressOf hf.MenuItem_Druck_Direkttastatur.PerformClick, AddressOf Schliessen)
+        Vorschauseiten(hf.PrintPreviewDialog.Document)
+        Dim kopf As DataGridView = CType(drucken.GetField("gDirektView", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), DataGridView)
+        Dim tabelle As DataTable = New Tastatur().fLoad_DirTabelleForPrint().Table
+        Assert.Equal(kopf.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name), tabelle.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
+        Assert.Equal("2.0 dl", tabelle.Select("D_Key = 95")(0)("D_Becher"))
+
+        ' Dezimaltastatur: only key 1's sugar (150, not 100) is shaded, in the column under "Zucker",
+        ' the fifth printed (widths 30, 140, 60, 140 before it, 50 wide, from the margin at 60)
+        MitDialogen(AddressOf hf.MenuItem_Druck_Zehnertastatur.PerformClick, AddressOf Schliessen)
+        Dim seite As Bitmap = CType(Vorschauseiten(hf.PrintPreviewDialog.Document)(0).Image, Bitmap)
+        Dim gruen As New List(Of Point)
+        For x As Integer = 0 To seite.Width - 1
+            For y As Integer = 0 To seite.Height - 1
+                If seite.GetPixel(x, y).ToArgb() = Color.LightGreen.ToArgb() Then gruen.Add(New Point(x, y))
+            Next
+        Next
+        Assert.NotEmpty(gruen)
+        Assert.All(gruen, Sub(p) Assert.InRange(p.X, 60 + 370 - 2, 60 + 420 - 2))
+        Assert.InRange(gruen.Max(Function(p) p.Y) - gruen.Min(Function(p) p.Y), 0, 30)
     End Sub
 
 End Class
