@@ -315,6 +315,7 @@ Partial Class Anzeigetexte
         '
         Me.TX_Text_6.DataPropertyName = "TX_Text_6"
         Me.TX_Text_6.HeaderText = "Schwedisch"
+        Me.TX_Text_6.MaxInputLength = 20
         Me.TX_Text_6.Name = "TX_Text_6"
         '
         'Anzeigetexte
