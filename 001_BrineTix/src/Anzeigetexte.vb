@@ -53,7 +53,7 @@ Public Class Anzeigetexte
         'Tabelle, Spalten und Zeilen erzeugen.
         mTextTable.TableName = "TextTable"
         ' All columns are strings. TX_Length is converted back to Integer when a cell edit ends,
-        ' so a non-numeric length throws there.
+        ' so a non-numeric length is not saved there.
         mTextTable.Columns.Add("TX_TextNb", System.Type.GetType("System.String"))
         mTextTable.Columns.Add("TX_Length", System.Type.GetType("System.String"))
         mTextTable.Columns.Add("TX_Text_1", System.Type.GetType("System.String"))
@@ -170,7 +170,7 @@ Public Class Anzeigetexte
         mTextNb = DataGrid_Texte.CurrentRow.Cells("TX_TextNb").Value
 
         'Länge auslesen
-        mLen = DataGrid_Texte.CurrentRow.Cells("TX_Length").Value
+        If Not Integer.TryParse(Convert.ToString(DataGrid_Texte.CurrentRow.Cells("TX_Length").Value), mLen) Then Exit Sub
 
         'konvertiere Text zu Bytestream
         mText1 = System.Text.Encoding.Default.GetBytes(DataGrid_Texte.CurrentRow.Cells("TX_Text_1").Value.ToString())
@@ -192,7 +192,7 @@ Public Class Anzeigetexte
     ''' nothing if the archive lacks that number. All mode first clears the pools so no pooled
     ''' connection holds TextG3.db open. It then deletes the old backup, because File.Move fails
     ''' when the target exists, moves the live file aside and copies the archive in. If that copy
-    ''' fails, no TextG3.db is left.
+    ''' fails, the moved file is put back.
     ''' </summary>
     Private Sub Button_Update_Click(sender As System.Object, e As System.EventArgs) Handles Button_Update.Click
 
@@ -217,14 +217,14 @@ Public Class Anzeigetexte
             If gArchivAdapter.GetRowByTextNb(mTextNb).Rows.Count > 0 Then
 
                 'Daten aus dem Archiv auslesen
-                mText1 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_1"), Byte())
+                mText1 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_1"), Byte())
                 ' Each of these lines queries the archive again, and a NULL text in the archive
-                ' row makes the cast throw.
-                mText2 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_2"), Byte())
-                mText3 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_3"), Byte())
-                mText4 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_4"), Byte())
-                mText5 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_5"), Byte())
-                mText6 = CType(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_6"), Byte())
+                ' row gives Nothing, which the update writes as NULL.
+                mText2 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_2"), Byte())
+                mText3 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_3"), Byte())
+                mText4 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_4"), Byte())
+                mText5 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_5"), Byte())
+                mText6 = TryCast(gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Text_6"), Byte())
                 mLen = gArchivAdapter.GetRowByTextNb(mTextNb).Rows(0)("Length")
 
                 'Daten in Textedtabelle schreiben
@@ -244,7 +244,14 @@ Public Class Anzeigetexte
             System.IO.File.Move(gDataPath & "Datenbanken\TextG3.db", gDataPath & "FTP\Konf_Backup\TextG3_Backup.db")
 
             'Archivdatenbank kopieren
-            System.IO.File.Copy(gDataPath & "Archive\Texte\Texte_Archiv.db", gDataPath & "Datenbanken\TextG3.db")
+            Try
+                System.IO.File.Copy(gDataPath & "Archive\Texte\Texte_Archiv.db", gDataPath & "Datenbanken\TextG3.db")
+            Catch ex As Exception
+                If System.IO.File.Exists(gDataPath & "Datenbanken\TextG3.db") Then System.IO.File.Delete(gDataPath & "Datenbanken\TextG3.db")
+                System.IO.File.Move(gDataPath & "FTP\Konf_Backup\TextG3_Backup.db", gDataPath & "Datenbanken\TextG3.db")
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
 
         End If
 
@@ -252,12 +259,11 @@ Public Class Anzeigetexte
         'Tabelle neu laden um Update anzuzeigen
         'Aktuell eingestellte Zeile merken und Tabelle neu laden
         Dim cCurrentRow As Integer = DataGrid_Texte.CurrentRow.Index
-        ' The saved index is reused after reloading, so the reloaded table must have more than
-        ' cCurrentRow rows. A full restore from an archive with fewer rows does not meet this.
+        ' The saved index is reused after reloading only if the reloaded table still has that row.
         DataGrid_Texte.DataSource = fLoadTextTabelle()
 
         'zu vor eingestellte Zeile wieder einstellen
-        DataGrid_Texte.CurrentCell = DataGrid_Texte.Rows(cCurrentRow).Cells("TX_TextNb")
+        If cCurrentRow < DataGrid_Texte.Rows.Count Then DataGrid_Texte.CurrentCell = DataGrid_Texte.Rows(cCurrentRow).Cells("TX_TextNb")
 
         'Meldung
         MsgBox(gKonfTexteTable.Rows(30)(gLangString).ToString, MsgBoxStyle.Information, gKonfTexteTable.Rows(152)(gLangString).ToString)
