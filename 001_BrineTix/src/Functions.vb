@@ -418,7 +418,7 @@ Module Functions
     Dim index As Integer
 
     ' A 1×1 bitmap supplies a Graphics object for measuring text without drawing on the control.
-    Using gr As Graphics = Graphics.FromImage(New Bitmap(1, 1))
+    Using bmp As New Bitmap(1, 1), gr As Graphics = Graphics.FromImage(bmp)
       For index = 0 To listBox.Items.Count - 1
         ListBoxText = CStr(listBox.Items(index))
         size = gr.MeasureString(ListBoxText, listBox.Font)
@@ -553,6 +553,7 @@ Module Functions
     If ((e.State And DrawItemState.Selected) = DrawItemState.Selected) Then
       e.Graphics.FillRectangle(backgroundBrush, e.Bounds)
     End If
+    backgroundBrush.Dispose()
     Using foreBrush As SolidBrush = New SolidBrush(e.ForeColor)
       e.Graphics.DrawString(listBox.GetItemText(listBox.Items.Item(e.Index)),
                 e.Font, foreBrush, e.Bounds)
@@ -1387,11 +1388,15 @@ Module Functions
 
 
     ' This is the result when no table point lies below rs: the hottest point, 125 °C. A reading
-    ' of 0 gives this (rs = 0). Readings of 251 and above give it too, because ADwert then exceeds
-    ' 256 and rs turns negative.
+    ' of 0 gives this (rs = 0). Readings of 251 and above, where ADwert reaches 256, are taken as
+    ' the highest resistance and end at the cold end.
     Temperature = NTCArray(COUNT_OF_NTC_POINT - 1).Temperature
     ADwert = (Bitvalue * 4800) / 4700
-    rs = 10000 * ADwert / (256.0 - ADwert)
+    If (ADwert < 256.0) Then
+      rs = 10000 * ADwert / (256.0 - ADwert)
+    Else
+      rs = Double.MaxValue
+    End If
     For i = 0 To COUNT_OF_NTC_POINT - 1
       ' The search relies on Rnominal falling with each index. The first point below rs is the hot
       ' end of the interval.
@@ -1507,9 +1512,9 @@ Module Functions
       Checksumme = Checksumme And &H7F
       Checksumme = Checksumme Or &H40
       i = i + 1
-      ' The sum is stored in a Byte, so it must stay at or below 255. A masked value (at most 127)
-      ' plus a character code above 128 can exceed that.
-      Checksumme = Checksumme + Asc(Mid(S, i, 1))
+      ' The sum is stored in a Byte, so it is kept to its low 8 bits. A masked value (at most 127)
+      ' plus a character code above 128 can exceed 255.
+      Checksumme = CByte((Checksumme + Asc(Mid(S, i, 1))) And &HFF)
     Loop
 
     CalcChecksum = Checksumme
