@@ -215,9 +215,14 @@ Public Class Konfigurations_Archiv
                                 For viKey_Aux2 = (viKey_Aux + 1) To (T_Archiv_KonfigurationTableAdapter.GetCountOfRows() + 1)
                                     T_Archiv_KonfigurationTableAdapter.UpdateKeyByKey((viKey_Aux2 - 1), viKey_Aux2)
                                 Next
+                                ' The grid still holds the deleted row and the old keys; it is
+                                ' rebuilt once this edit has finished.
+                                Me.BeginInvoke(New MethodInvoker(Sub() fLoadKonfArchivDataGrid()))
 
                             End If
                         Else
+                            DataGrid_Archiv.CurrentRow.Cells("AL_Name").Value = gsOldName
+                            DataGrid_Archiv.CurrentRow.Cells("AL_Standort").Value = gsOldStandort
                             vbError = True
                         End If
                     End If
@@ -446,6 +451,11 @@ Public Class Konfigurations_Archiv
             Exit Sub
         End If
 
+        If (System.Text.RegularExpressions.Regex.IsMatch(vsName, "[\\/:?*""<>|]") = True) Or (System.Text.RegularExpressions.Regex.IsMatch(TextBox_Standort.Text, "[\\/:?*""<>|]") = True) Then
+            MsgBox(gKonfTexteTable.Rows(120).Item(gLangString).ToString, MsgBoxStyle.Critical, gKonfTexteTable.Rows(158).Item(gLangString).ToString())
+            Exit Sub
+        End If
+
         ' 1 to 8 characters, matching MaxLength of TextBox_Name and MaxInputLength of the grid's
         ' name column.
         If (vsName.Length <= 8 And vsName.Length > 0) Then
@@ -498,7 +508,7 @@ Public Class Konfigurations_Archiv
                     'alten Archiv Prozess wahlen, sonst neue wenn versionsnr geandert ist.
                     viAuswahlNb = T_Archiv_KonfigurationTableAdapter.GetRowByNameAndStandort(vsName, vsStandort).Rows(0)("Typ")
                     Call T_Archiv_KonfigurationTableAdapter.UpdateRowByNameAndStandort(vsBeschreibung, vsDatum, vsTime, vsVersion, False, viAuswahlNb, vsName, vsStandort)
-                    viNbRows = DataGrid_Archiv.CurrentRow.Index
+                    viNbRows = T_Archiv_KonfigurationTableAdapter.GetRowByNameAndStandort(vsName, vsStandort).Rows(0)("Key") - 1
                 Else
                     viAuswahlNb = 1
                     Call T_Archiv_KonfigurationTableAdapter.InsertRow((viKey + 1), vsName, vsStandort, vsBeschreibung, vsDatum, vsTime, vsVersion, False, viAuswahlNb)
@@ -522,6 +532,8 @@ Public Class Konfigurations_Archiv
                 IO.File.Copy(gDataPath & "Datenbanken\TextG3.db", gDataPath & "Archive\Konfiguration\" & fGenKonfFileName(vsName, vsStandort, "TextG3.db"))
 
                 fLoadKonfArchivDataGrid()
+                Button_Laden.Enabled = True
+                Button_Loeschen.Enabled = True
                 DataGrid_Archiv.CurrentCell = DataGrid_Archiv.Rows(viNbRows).Cells("AL_Key")
                 TextBox_Name.Text = DataGrid_Archiv.CurrentRow.Cells("AL_Name").Value
                 TextBox_Standort.Text = DataGrid_Archiv.CurrentRow.Cells("AL_Standort").Value.ToString
@@ -622,6 +634,10 @@ Public Class Konfigurations_Archiv
         Dim vdActDate As DateTime = DateTime.Now()
         Dim viRowSelected As Integer
 
+        If (T_Archiv_KonfigurationTableAdapter.GetCountOfRows() = 0) Then
+            Exit Sub
+        End If
+
         viRowSelected = DataGrid_Archiv.CurrentRow.Index
 
         vsDatum = vdActDate.ToString("dd.MM.yy")
@@ -716,6 +732,10 @@ Public Class Konfigurations_Archiv
         Dim viArchivKonfigVersion As Integer
         Dim vsArchivKonfigVersion As String
 
+
+        If (T_Archiv_KonfigurationTableAdapter.GetCountOfRows() = 0) Then
+            Exit Sub
+        End If
 
         vsName = DataGrid_Archiv.CurrentRow.Cells("AL_Name").Value.ToString
         vsStandort = DataGrid_Archiv.CurrentRow.Cells("AL_Standort").Value.ToString
