@@ -76,7 +76,7 @@ Public Class Popup_Texte
         For lIndex = 0 To T_Touch_LayoutTableAdapter.GetCountOfRowsBySiteNb(vSiteNb) - 1
             lTable.Rows.Add()
             lTable.Rows(lIndex).Item("TXT_Nr") = lIndex + 1
-            ' Touch rows use 0 for key and product. CellEndEdit identifies them by row position
+            ' Touch rows use 0 for key and product. CellEndEdit identifies them by TXT_Nr
             ' instead.
             lTable.Rows(lIndex).Item("TXT_Key") = 0
             lTable.Rows(lIndex).Item("TXT_ProdNb") = 0
@@ -320,9 +320,9 @@ Public Class Popup_Texte
         ' Each end of edit writes all six texts of the current row straight to the database. There
         ' is no separate save step, and an edit cannot be undone here.
         If gPopupTyp = Defines.eTextPopup.TouchProdukt Then
-            ' Touch rows carry no key, so the place number is taken from the grid position. This
-            ' relies on the grid showing the GetRowsBySiteNb rows in order, numbered from 1.
-            T_Touch_LayoutTableAdapter.UpdateTextsBySiteNbAndPlaceNb(lText_1, lText_2, lText_3, lText_4, lText_5, lText_6, vSiteNb, DataGrid_TexteBearbeiten.CurrentRow.Index + 1)
+            ' Touch rows carry no key, so the place number is taken from the row's TXT_Nr, which
+            ' the loader numbers from 1 in GetRowsBySiteNb order.
+            T_Touch_LayoutTableAdapter.UpdateTextsBySiteNbAndPlaceNb(lText_1, lText_2, lText_3, lText_4, lText_5, lText_6, vSiteNb, CInt(DataGrid_TexteBearbeiten.CurrentRow.Cells("TXT_Nr").Value))
         Else
             T_TastaturenTableAdapter.UpdateTextByKey(lText_1, lText_2, lText_3, lText_4, lText_5, lText_6, lKey)
         End If
