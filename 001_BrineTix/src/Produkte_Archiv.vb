@@ -875,7 +875,11 @@ Public Class Produkte_Archiv
             Dim BeschreibungVersions As String
             ' For "Tropicana - V3" iPos is 10, so the tail starts at character 13 and gives "V3".
             ' A length beyond the end just returns the rest.
-            BeschreibungVersions = Mid(sNewDosBeschreibung, iPos + separator.Length, sNewDosBeschreibung.Length)
+            If iPos > 0 Then
+                BeschreibungVersions = Mid(sNewDosBeschreibung, iPos + separator.Length, sNewDosBeschreibung.Length)
+            Else
+                BeschreibungVersions = sNewDosBeschreibung
+            End If
 
             If iDosTyp = 0 Then
                 sNewDosBeschreibung = "Tropicana"
@@ -1104,12 +1108,14 @@ Public Class Produkte_Archiv
             ' Both grids list products in the same order, so the current row index is carried over
             ' before the other tab loads. Returning to Produkte reloads both product and dosage
             ' grids so edited names show.
-            gProdArch_MarkedRow = DataGrid_PA_Texte.CurrentRow.Index
+            If DataGrid_PA_Texte.CurrentRow IsNot Nothing Then gProdArch_MarkedRow = DataGrid_PA_Texte.CurrentRow.Index
             fReloadArchivTabellen()
         End If
         If TabControl1.SelectedIndex = TabControl1.TabPages.IndexOf(Tab_Texte) Then
-            gProdArch_MarkedRow = DataGrid_PA_Produkte.CurrentRow.Index
-            fLoad_PATX_Tabelle()
+            If DataGrid_PA_Produkte.CurrentRow IsNot Nothing Then
+                gProdArch_MarkedRow = DataGrid_PA_Produkte.CurrentRow.Index
+                fLoad_PATX_Tabelle()
+            End If
         End If
     End Sub
 
