@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Net.Sockets
 Imports System.Windows.Forms
 
@@ -211,15 +212,17 @@ Public Class Telnet
 
         If tcpClient.Connected Then
             If tcpClient.Available Then
+                Try
 
                 networkStream = tcpClient.GetStream
-                ' The read is capped at the buffer size. Older bytes beyond this read stay in the
-                ' buffer, and the whole buffer is decoded below.
-                networkStream.Read(readBytes, 0, Math.Min(tcpClient.Available, readBytes.Length))
+                ' The read is capped at the buffer size. The buffer is cleared first and only the
+                ' bytes of this read are decoded below.
+                Array.Clear(readBytes, 0, readBytes.Length)
+                Dim readCount As Integer = networkStream.Read(readBytes, 0, Math.Min(tcpClient.Available, readBytes.Length))
 
                 If vCompatibility = eCompatibility.Disconnected Or vCompatibility = eCompatibility.NichtG3 Or vCompatibility = eCompatibility.OhneTelnetProtoll Then
                     Call fReplaceSpecChars(readBytes)
-                    Dim P_String As String = System.Text.Encoding.Default.GetString(readBytes)
+                    Dim P_String As String = System.Text.Encoding.Default.GetString(readBytes, 0, readCount)
                     If StrComp(LSet(P_String, 6), "Telnet") = 0 Then
                         vAutomatenSW = "-"
                         vWelcomeKonf = "-"
@@ -271,6 +274,10 @@ Public Class Telnet
                     networkStream.Write(writeBytes, 0, 10)
                 End If
                 Timeout = 0
+                Catch ex As IOException
+                    ' Connection lost: reach the limit below so the connection is closed and reset.
+                    Timeout = 31
+                End Try
             Else
                 ' Ticks without data or without a connection count toward the limit. With a 100 ms
                 ' interval, more than 30 misses is about 3.1 seconds.
