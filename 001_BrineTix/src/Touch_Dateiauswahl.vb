@@ -64,6 +64,9 @@ Public Class Touch_Dateiauswahl
          ' vPath is joined without a separator, so it must end with one. An existing file of the
          ' same name is never overwritten.
          Dim vDestination As String = vPath & vfName
+         If vDiashowSubdir Then
+            vDestination = System.IO.Path.Combine(vPath & ComboBox_Auswahl.SelectedItem, vfName)
+         End If
 
          If Not File.Exists(vDestination) Then
             File.Copy(vsource, vDestination)
