@@ -393,7 +393,9 @@ Public Class Touchscreen_Seite
         Dim gefunden As Boolean = False
 
         seitentexte = T_Touch_SeitenTableAdapter.GetData()
-        DataGrid_Seitentexte.Rows.Add()
+        If DataGrid_Seitentexte.Rows.Count = 0 OrElse DataGrid_Seitentexte.Rows(0).IsNewRow Then
+            DataGrid_Seitentexte.Rows.Add()
+        End If
         DataGrid_Seitentexte.Rows(0).Cells("TXT_Text_1").Value = seitentexte.Rows(vSiteNb - 1)("Text_1").ToString
         DataGrid_Seitentexte.Rows(0).Cells("TXT_Text_2").Value = seitentexte.Rows(vSiteNb - 1)("Text_2").ToString
         DataGrid_Seitentexte.Rows(0).Cells("TXT_Text_3").Value = seitentexte.Rows(vSiteNb - 1)("Text_3").ToString
@@ -464,6 +466,7 @@ Public Class Touchscreen_Seite
         If e.ColumnIndex = DataGrid_Produkte.Columns("PRO_Name").Index Then
             Dim NamenBearbeiten As New Popup_Texte(2, DataGrid_Produkte.CurrentRow.Index, vSiteNb, 0)
             NamenBearbeiten.ShowDialog()
+            NamenBearbeiten.Dispose()
 
             Dim row As Integer = DataGrid_Produkte.CurrentRow.Index
             DataGrid_Produkte.DataSource = LoadProdukte(vSiteNb)
@@ -493,7 +496,8 @@ Public Class Touchscreen_Seite
     ''' </summary>
     Private Sub DataGrid_Produkte_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGrid_Produkte.KeyUp
 
-        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Tab _
+            Or e.KeyCode = Keys.PageDown Or e.KeyCode = Keys.PageUp Or e.KeyCode = Keys.Home Or e.KeyCode = Keys.End Then
             Dim row As Integer = DataGrid_Produkte.CurrentRow.Index + 1
             LoadDirektwahl(row)
             LoadVorwahl(row)
@@ -620,6 +624,7 @@ Public Class Touchscreen_Seite
     Private Sub Button_NameBearbeiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_NameBearbeiten.Click
         Dim NamenBearbeiten As New Popup_Texte(2, DataGrid_Produkte.CurrentRow.Index, vSiteNb, 0)
         NamenBearbeiten.ShowDialog()
+        NamenBearbeiten.Dispose()
 
         Dim row As Integer = DataGrid_Produkte.CurrentRow.Index
         DataGrid_Produkte.DataSource = LoadProdukte(vSiteNb)
@@ -651,9 +656,11 @@ Public Class Touchscreen_Seite
         ' The selection only moves on when a next row exists.
         If row < DataGrid_Produkte.Rows.Count - 1 Then
             DataGrid_Produkte.CurrentCell = DataGrid_Produkte.Rows(row + 1).Cells("PRO_PlaceNb")
+        Else
+            DataGrid_Produkte.CurrentCell = DataGrid_Produkte.Rows(row).Cells("PRO_PlaceNb")
         End If
-        LoadDirektwahl(PlaceNb)
-        LoadVorwahl(PlaceNb)
+        LoadDirektwahl(DataGrid_Produkte.CurrentRow.Index + 1)
+        LoadVorwahl(DataGrid_Produkte.CurrentRow.Index + 1)
 
     End Sub
 
@@ -1213,6 +1220,7 @@ Public Class Touchscreen_Seite
 
         Dim Direktwahlen As New Popup_Direktwahlen_Bearbeiten
         Direktwahlen.ShowDialog()
+        Direktwahlen.Dispose()
         fReloadDirektwahlCallback()
     End Sub
 
