@@ -142,7 +142,8 @@ Public Class Uebertragung
 
     Private Sub Button_SWUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SWUpdate.Click
 
-        If actAutomatSW = "" Then
+        If Label_SwUSBUpdate.Text = "" AndAlso gLogin <> eLogin.Administrator AndAlso gLogin <> eLogin.Fabrikation AndAlso
+           (telnetCom.Compatibility = Telnet.eCompatibility.NichtG3 OrElse bAutomatSWActual = False) Then
             MsgBox(String.Format(gKonfTexteTable.Rows(264).Item(gLangString).ToString, actAutomatSW), vbCritical, gKonfTexteTable.Rows(158).Item(gLangString).ToString)
             Exit Sub
         End If
@@ -164,8 +165,8 @@ Public Class Uebertragung
 
         ' Non-admins send only software to machines that are not G3. G3 machines get configuration
         ' and software when the machine's software differs, otherwise the configuration only.
-        ' Administrators always send the file chosen in the combo box.
-        If gLogin <> eLogin.Administrator Then
+        ' Administrators and Fabrikation users always send the file chosen in the combo box.
+        If gLogin <> eLogin.Administrator And gLogin <> eLogin.Fabrikation Then
             If telnetCom.Compatibility = Telnet.eCompatibility.NichtG3 Then
                 vPopup_Uebertragung = New Popup_Uebertragung(Ftp.eFTPTransfer.ftpSendSw)
                 ftpCom.fStartTransfer(Ftp.eFTPTransfer.ftpSendSw, actAutomatSW, False)
@@ -678,9 +679,9 @@ Public Class Uebertragung
     Private Sub Button_KonfUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_KonfUpdate.Click
         ' Sends the configuration alone through the same FTP path. The result handlers restart
         ' telnet afterwards.
+        telnetCom.fStopCommunication()
         vPopup_Uebertragung = New Popup_Uebertragung(Ftp.eFTPTransfer.ftpSendKonf)
         ftpCom.fStartTransfer(Ftp.eFTPTransfer.ftpSendKonf, "", True)
-        telnetCom.fStopCommunication()
         vPopup_Uebertragung.SetStatusText(gKonfTexteTable.Rows(128).Item(gLangString).ToString, gKonfTexteTable.Rows(129).Item(gLangString).ToString)
 
         vPopup_Uebertragung.ShowDialog()
@@ -763,7 +764,7 @@ Public Class Uebertragung
         If MsgBox(gKonfTexteTable.Rows(290).Item(gLangString).ToString, vbOKCancel + vbCritical, gKonfTexteTable.Rows(291).Item(gLangString).ToString) = MsgBoxResult.Ok Then
 
             If Not IO.File.Exists(gWorkPath & "Software\" & Label_sw_downgrade.Text) Then
-                MsgBox(String.Format(gKonfTexteTable.Rows(264).Item(gLangString).ToString, actAutomatSW), vbCritical, gKonfTexteTable.Rows(158).Item(gLangString).ToString)
+                MsgBox(String.Format(gKonfTexteTable.Rows(264).Item(gLangString).ToString, Label_sw_downgrade.Text), vbCritical, gKonfTexteTable.Rows(158).Item(gLangString).ToString)
                 Exit Sub
             End If
 
