@@ -229,7 +229,7 @@ Partial Public Class Zahlungssystem
         ' Price numbers are restricted to 1 to 14. Cancelling the event keeps the user in the cell
         ' until a valid number is entered.
         If e.ColumnIndex = DataGrid_PreisProdukt.Columns("PR_PriceNr").Index Then
-            Dim value As Integer = e.FormattedValue
+            Dim value As Integer = If(IsNumeric(e.FormattedValue), CInt(e.FormattedValue), 0)
             Dim MinValue As Integer = 1
             Dim MaxValue As Integer = 14
             If value < MinValue Or value > MaxValue Then
@@ -246,7 +246,7 @@ Partial Public Class Zahlungssystem
 
     Private Sub TextBox_Rabatt_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Rabatt.Validated
         ' Like the loader, this writes only to price level 1.
-        T_PriceTableAdapter.UpdateRabattNoCupByPriceNb(CInt(TextBox_Rabatt.Text), 1)
+        If IsNumeric(TextBox_Rabatt.Text) Then T_PriceTableAdapter.UpdateRabattNoCupByPriceNb(CInt(TextBox_Rabatt.Text), 1)
     End Sub
 
     Public Function fLoadPaySysEinstellungen() As Integer
@@ -365,15 +365,15 @@ Partial Public Class Zahlungssystem
     End Function
 
     Private Sub TextBox_Max_Kredit_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Max_Kredit.Validated
-        T_ParTableAdapter.UpdateParValByParNb(CInt(CInt(TextBox_Max_Kredit.Text)), 23)
+        If IsNumeric(TextBox_Max_Kredit.Text) Then T_ParTableAdapter.UpdateParValByParNb(CInt(CInt(TextBox_Max_Kredit.Text)), 23)
     End Sub
 
     Private Sub TextBox_Max_Rueckgabe_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Max_Rueckgabe.Validated
-        T_ParTableAdapter.UpdateParValByParNb(CInt(TextBox_Max_Rueckgabe.Text), 24)
+        If IsNumeric(TextBox_Max_Rueckgabe.Text) Then T_ParTableAdapter.UpdateParValByParNb(CInt(TextBox_Max_Rueckgabe.Text), 24)
     End Sub
 
     Private Sub TextBox_Muenzoffset_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Muenzoffset.Validated
-        T_ParTableAdapter.UpdateParValByParNb(CInt(TextBox_Muenzoffset.Text), 25)
+        If IsNumeric(TextBox_Muenzoffset.Text) Then T_ParTableAdapter.UpdateParValByParNb(CInt(TextBox_Muenzoffset.Text), 25)
     End Sub
 
     Private Sub DataGrid_Muenzsperre_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid_Muenzsperre.CellEndEdit
