@@ -113,7 +113,7 @@ Public Class Zeitsteuerung
         End If
         Dim hWert As Integer
         hWert = TextBox_Stunde.Text
-        If hWert > 23 Then
+        If hWert < 0 Or hWert > 23 Then
             TextBox_Stunde.Text = "00"
             e.Cancel = True
             Exit Sub
@@ -133,7 +133,7 @@ Public Class Zeitsteuerung
         End If
         Dim hWert As Integer
         hWert = TextBox_Minute.Text
-        If hWert > 59 Then
+        If hWert < 0 Or hWert > 59 Then
             TextBox_Minute.Text = "00"
             e.Cancel = True
             Exit Sub
