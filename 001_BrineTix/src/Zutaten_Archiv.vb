@@ -40,6 +40,7 @@ Public Class Zutaten_Archiv
         Dim Massenstrom As Integer
 
         ' The whole row is written back, keyed by its OrderNb.
+        If DataGrid_Archiv.CurrentRow.Cells("OrderNb").Value Is Nothing OrElse IsDBNull(DataGrid_Archiv.CurrentRow.Cells("OrderNb").Value) Then Exit Sub
         Field = CType(DataGrid_Archiv.CurrentRow.Cells("OrderNb").Value, Integer)
         DE = DataGrid_Archiv.CurrentRow.Cells("Text_1").Value.ToString
         FR = DataGrid_Archiv.CurrentRow.Cells("Text_2").Value.ToString
@@ -47,7 +48,11 @@ Public Class Zutaten_Archiv
         NL = DataGrid_Archiv.CurrentRow.Cells("Text_4").Value.ToString
         CZ = DataGrid_Archiv.CurrentRow.Cells("Text_5").Value.ToString
         SE = DataGrid_Archiv.CurrentRow.Cells("Text_6").Value.ToString
-        Massenstrom = CType(DataGrid_Archiv.CurrentRow.Cells("Massenstrom").Value, Integer)
+        If IsDBNull(DataGrid_Archiv.CurrentRow.Cells("Massenstrom").Value) Then
+            Massenstrom = 0
+        Else
+            Massenstrom = CType(DataGrid_Archiv.CurrentRow.Cells("Massenstrom").Value, Integer)
+        End If
 
         T_ProdBehaelterTableAdapter.UpdateRowByOrderNb(DE, FR, EN, NL, CZ, SE, Massenstrom, Field)
         fLoad_Zutaten()
