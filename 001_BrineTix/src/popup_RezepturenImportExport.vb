@@ -251,7 +251,10 @@ Public Class Popup_RezepturenImportExport
                 If produktoptionyb = 0 Then
                     .Item("PRO_Option") = ""
                 Else
-                    .Item("PRO_Option") = System.Text.Encoding.Default.GetString(lProductAdapter.GetRowByProdNb(produktoptionyb).Rows(0).Item(gLangString))
+                    Dim optionName As Object = lProductAdapter.GetRowByProdNb(produktoptionyb).Rows(0).Item(gLangString)
+                    If Not IsDBNull(optionName) Then
+                        .Item("PRO_Option") = System.Text.Encoding.Default.GetString(optionName)
+                    End If
 
                 End If
 
