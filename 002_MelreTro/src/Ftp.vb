@@ -193,6 +193,8 @@ Public Class Ftp
 
         If vSuccess Then
 
+            Try
+
             Dim BR_DataSet As New MelreTro.DataSet_BrauG3TableAdapters.T_DatabaseTableAdapter
 
             SqlConn.ConnectionString = "DataSource=" & gDataPath & "FTP\Konf_Receive\" & "BrauG3.db"
@@ -223,8 +225,8 @@ Public Class Ftp
                 ' Clearing the pools releases pooled SQLite handles so that File.Copy can
                 ' overwrite the live database files.
                 SQLiteConnection.ClearAllPools(True)
-                ' Rollback.txt exists only while the three live databases are being overwritten.
-                ' It marks the time when they may be a mix of old and new files.
+                ' Rollback.txt exists while the three live databases are being overwritten, and stays
+                ' if a copy fails: they may then be a mix of old and new files.
                 File.WriteAllText(gDataPath & "FTP\Konf_Backup\Rollback.txt", "")
                 File.Copy(gDataPath & "FTP\Konf_Receive\BrauG3.db", gDataPath & "Datenbanken\BrauG3.db", True)
                 File.Copy(gDataPath & "FTP\Konf_Receive\ProdG3.db", gDataPath & "Datenbanken\ProdG3.db", True)
@@ -236,6 +238,12 @@ Public Class Ftp
                 File.Copy(gDataPath & "FTP\Konf_Receive\TextG3.db", gDataPath & "FTP\Konf_Backup\TextG3_Backup.db", True)
 
             End If
+
+            Catch ex As Exception
+
+                vSuccess = False
+
+            End Try
 
         End If
 
@@ -343,24 +351,24 @@ Public Class Ftp
             Try
 
                 Path = gDataPath & "FTP\Konf_Receive\BrauG3.db"
-                Dim Filestream1 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
+                Using Filestream1 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
                 FileLength = Convert.ToInt32(Filestream1.Length)
                 ' The three files must fit together in ResponseFile, which holds 2,400,001 bytes.
                 ' Otherwise the read throws and the catch below sets the CRC to 0.
                 Filestream1.Read(ResponseFile, 0, FileLength)
-                Filestream1.Close()
+                End Using
 
                 Path = gDataPath & "FTP\Konf_Receive\ProdG3.db"
-                Dim Filestream2 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
+                Using Filestream2 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
                 Filestream2.Read(ResponseFile, FileLength, Convert.ToInt32(Filestream2.Length))
                 FileLength += Convert.ToInt32(Filestream2.Length)
-                Filestream2.Close()
+                End Using
 
                 Path = gDataPath & "FTP\Konf_Receive\TextG3.db"
-                Dim Filestream3 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
+                Using Filestream3 As New System.IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read)
                 Filestream3.Read(ResponseFile, FileLength, Convert.ToInt32(Filestream3.Length))
                 FileLength += Convert.ToInt32(Filestream3.Length)
-                Filestream3.Close()
+                End Using
 
                 ' Eigen CRC32
                 DatabaseCrc32 = Force.Crc32.Crc32Algorithm.Compute(ResponseFile, 0, FileLength)
@@ -437,6 +445,10 @@ Public Class Ftp
             End Using
 
         Catch ftpEx As WebException
+
+            Success = False
+
+        Catch ioEx As System.IO.IOException
 
             Success = False
 
