@@ -477,7 +477,7 @@ Public Class Grafik_Automat
             If telnetCom.RXCleanState = Telnet.eCleanState.TablReinGedrueckt Then
 
                 'ja nur wenn Bestätigung des Benutzers !!!
-                msgBox.SetBox(fGetText(eTexte.F19Touch_Tablettenreinigung), fGetText(eTexte.F22Touch_USB_Stick_entfernen_und_Automat_aus_und_wieder_einschalten), MessageBox_Grafik.eMsgBox.OKAndCancel)
+                msgBox.SetBox(fGetText(eTexte.F19Touch_Tablettenreinigung), "", MessageBox_Grafik.eMsgBox.OKAndCancel)
                 SetGrafik_Automat(msgBox, eMenuTyp.Unsichtbar, False, False)
 
             ElseIf telnetCom.RXCleanState = Telnet.eCleanState.AutSpuelung Or telnetCom.RXCleanState = Telnet.eCleanState.TablReinLaeuft Then
@@ -1526,6 +1526,7 @@ Public Class Grafik_Automat
         End If
         Me.UpdateInhalt()
         RaiseEvent RefreshWindow()
+        DataStreamRefreshWindowCounter = 5
         DataStreamRefreshWindowTimer.Start()
     End Sub
     Private Sub GrafikDataStream_VlcPaused() Handles gDataStream.VlcMediaStatePaused
