@@ -80,11 +80,12 @@ Partial Public Class Grafik_Footer : Inherits UserControl
     End Sub
 
     ''' <summary>
-    ''' No timer is started, so the service keypad stays open until OK or ESC.
+    ''' The idle timer is stopped and not started, so the service keypad stays open until OK or ESC.
     ''' </summary>
     Public Sub ShowServiceKeypad()
         Keypad_Content.Content = vServiceKeypad
         Keypad_Content.Visibility = Visibility.Visible
+        If TimeoutTimer.IsEnabled Then TimeoutTimer.Stop()
     End Sub
 
     Public Event ServiceKeypadOkPushed(Result As String, sender As Object)
