@@ -112,6 +112,7 @@ Public Class Produktwahl_Daten
 
         myT_Touch_DirektwahlDataTable = myT_Touch_DirektwahlTableAdapter.GetRowsBySiteNbAndPlaceNb(vSiteNb, vPlaceNb)
         vAnz_Direktwahl = 0
+        vIsWater = False
         ' A row whose ProdNb is 0 or less is an empty slot and is not counted.
         For i = 0 To 4
             If myT_Touch_DirektwahlDataTable.Rows(i).Item("ProdNb") > 0 Then
@@ -121,7 +122,6 @@ Public Class Produktwahl_Daten
 
                 myT_DosageDataTable = myT_DosageTableAdapter.GetRowsByProdNb(myT_Touch_DirektwahlDataTable.Rows(i).Item("ProdNb"))
                 y = 0
-                vIsWater = False
                 Do Until y >= myT_DosageDataTable.Rows.Count
                     ' A product counts as water-based if any of its dosage rows lists water in any
                     ' of the four ingredient columns. With no filled slot IsWater stays False.
@@ -156,8 +156,8 @@ Public Class Produktwahl_Daten
             vText = System.Text.Encoding.Default.GetString(vLayoutRow.Item(gLangString))
         End If
 
-        For i = 0 To vAnz_Direktwahl - 1
-            vDirektwahl_Daten(i).ReloadTexte()
+        For i = 0 To UBound(vDirektwahl_Daten)
+            If vDirektwahl_Daten(i) IsNot Nothing Then vDirektwahl_Daten(i).ReloadTexte()
         Next
     End Sub
 
