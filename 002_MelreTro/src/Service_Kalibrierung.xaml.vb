@@ -153,6 +153,7 @@ Partial Public Class Service_Kalibrierung
                     tabDosage = adpDosage.GetRowsByProdNb(ProdNb)
                 Catch ex As Exception
                     ErrorHandler("ProdG3.db", "T_Dosage", "LoadKalibrierungen")
+                    tabDosage = New DataSet_Produkte.T_DosageDataTable
                 End Try
 
                 For j As Integer = 0 To tabDosage.Rows.Count - 1
