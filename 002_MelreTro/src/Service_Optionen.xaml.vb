@@ -9,6 +9,7 @@ Public Class Service_Optionen
     Private vAufstellungscode As Integer
     Private vTempInst_Start As Integer
     Private vTempFB_Start As Integer
+    Private vPar45Gesendet As Boolean
     Private vSlider_Inst As Parameter_Slider
     Private vSlider_FB As Parameter_Slider
     Private vAutomatentyp As Defines.eAutomatentyp
@@ -73,6 +74,7 @@ Public Class Service_Optionen
 
         vSlider_FB.Init()
         vTempFB_Start = vSlider_FB.Wert
+        vPar45Gesendet = False
 
         'Anpassung des Displays an Automatentyp
         If vAutomatentyp = Defines.eAutomatentyp.BREWBOY Then
@@ -246,8 +248,9 @@ Public Class Service_Optionen
         vCallbackDataCmd.Invoke(Telnet.eDataCmd.SetParValue, TempSend)
         'Abwärtskomp: Par32 = Par45 (Steuerung II)
 
-        If vSlider_FB.Wert <> vTempFB_Start Then
+        If vSlider_FB.Wert <> vTempFB_Start OrElse vPar45Gesendet Then
             Dim FaktorOld As Integer
+            vPar45Gesendet = True
             ' Parameter 45 mirrors parameter 32 for older controllers. "/" divides as floating
             ' point, and assigning to Integer rounds, so 230 gives (11 / 3) + 14 = 17.67, stored
             ' as 18.
