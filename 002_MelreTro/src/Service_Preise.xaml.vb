@@ -235,27 +235,27 @@ Public Class Service_Preise
 
     Private Sub TextBox_Rabatt_PreviewTouchDown(sender As Object, e As System.Windows.Input.TouchEventArgs) Handles TextBox_Rabatt.PreviewTouchDown
         vFooter.ShowServiceKeypad()
-        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_Rabatt.Text), 0, 65536, TextBox_Rabatt)
+        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_Rabatt.Text), 0, 65535, TextBox_Rabatt)
     End Sub
 
     Private Sub TextBox_Zuschlag_PreviewTouchDown(sender As Object, e As System.Windows.Input.TouchEventArgs) Handles TextBox_ZuschlagGrossePortion.PreviewTouchDown
         vFooter.ShowServiceKeypad()
-        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_ZuschlagGrossePortion.Text), 0, 65536, TextBox_ZuschlagGrossePortion)
+        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_ZuschlagGrossePortion.Text), 0, 65535, TextBox_ZuschlagGrossePortion)
     End Sub
 
     Private Sub TextBox_RabattKleinePortion_PreviewTouchDown(sender As Object, e As System.Windows.Input.TouchEventArgs) Handles TextBox_RabattKleinePortion.PreviewTouchDown
         vFooter.ShowServiceKeypad()
-        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_RabattKleinePortion.Text), 0, 65536, TextBox_RabattKleinePortion)
+        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_RabattKleinePortion.Text), 0, 65535, TextBox_RabattKleinePortion)
     End Sub
 
     Private Sub TextBox_ZuschlagZucker_PreviewTouchDown(sender As Object, e As System.Windows.Input.TouchEventArgs) Handles TextBox_ZuschlagZucker.PreviewTouchDown
         vFooter.ShowServiceKeypad()
-        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_ZuschlagZucker.Text), 0, 65536, TextBox_ZuschlagZucker)
+        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_ZuschlagZucker.Text), 0, 65535, TextBox_ZuschlagZucker)
     End Sub
 
     Private Sub TextBox_Kreditlimite_Jeton_PreviewTouchDown(sender As Object, e As System.Windows.Input.TouchEventArgs) Handles TextBox_Kreditlimite_Jeton.PreviewTouchDown
         vFooter.ShowServiceKeypad()
-        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_Kreditlimite_Jeton.Text), 0, 65536, TextBox_Kreditlimite_Jeton)
+        DirectCast(vFooter.Keypad_Content.Content, Service_Keypad).ShowValue(CInt(TextBox_Kreditlimite_Jeton.Text), 0, 65535, TextBox_Kreditlimite_Jeton)
     End Sub
 
     Private Sub DataGrid_PreisProdukt_CellClick(ByVal sender As Object, ByVal e As RoutedEventArgs)
