@@ -297,6 +297,7 @@ Partial Public Class Service_Rezepturen
         Dim vMuehle As Telnet.eMuehle
 
         'Platz-Modul und Platz-Nr auslesen
+        If DataGrid_Produkte.SelectedIndex < 0 Then Exit Sub
         vProdNb = DataGrid_Produkte.Items(DataGrid_Produkte.SelectedIndex).Item("PRO_ProdNb")
 
         Try
@@ -320,6 +321,7 @@ Partial Public Class Service_Rezepturen
                         )
         End Try
 
+        If table_Layout.Rows.Count = 0 Then Exit Sub
         ' Layout keys are 1-based and the callback takes a 0-based index, e.g. Key 3 gives 2.
         vTastIndex = table_Layout.Rows(0).Item("Key") - 1
 
