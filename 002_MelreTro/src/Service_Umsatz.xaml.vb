@@ -80,8 +80,8 @@ Public Class Service_Umsatz
         If (IO.File.Exists(gDataPath + "FTP\Konf_Receive\UM.CSV")) Then
             Dim lines() As String = IO.File.ReadAllLines(gDataPath + "FTP\Konf_Receive\UM.CSV", System.Text.Encoding.Default)
 
-            LoadZaehlerTable(lines)
             LoadZutatenTable(lines)
+            LoadZaehlerTable(lines)
 
             Dim Row_Produkte2 As Integer
 
