@@ -114,6 +114,7 @@ Public Class Service_Zahlsysteme
       dt = dtads.GetData
     Catch ex As Exception
       Call Functions.ErrorHandler("BrauG3.db", "T_Coins", "Load_MuenzwertigkeitenGrid")
+      Exit Sub
     End Try
     For i As Integer = 0 To 7
       ' Needs at least eight rows in T_Coins; row i fills MW_(i+1) in the order GetData returns.
