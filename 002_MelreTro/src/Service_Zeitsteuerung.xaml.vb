@@ -70,7 +70,7 @@ Public Class Service_Zeitsteuerung
 
     Private Sub LoadFreiNachtTable()
         ' If GetData fails, ErrorHandler is called and the table stays the empty one created on
-        ' the next line. The code below still reads rows 0 to 6 of it unconditionally.
+        ' the next line. The method then returns without filling the time boxes.
         Dim tTimeControlTableAdapter As New MelreTro.DataSet_BrauG3TableAdapters.T_TimeControlTableAdapter()
         Dim tTimeControlDataTable As New DataSet_BrauG3.T_TimeControlDataTable()
         Dim lIterator As UInt32 = 0
@@ -82,6 +82,7 @@ Public Class Service_Zeitsteuerung
 
         Catch ex As Exception
             ErrorHandler("BrauG3.db", "T_TimeControl", "Load_Zeiten")
+            Exit Sub
         End Try
 
         ' Rows 0 to 6 are taken as Monday to Sunday in the order GetData returns them.
@@ -168,6 +169,7 @@ Public Class Service_Zeitsteuerung
         Else
             Me.GridParameterSpuelen.Visibility = Windows.Visibility.Collapsed
         End If
+        If tTimeControlDataTable.Rows.Count = 0 Then Exit Sub
         ' The rows are taken as Monday to Sunday, the same as in LoadFreiNachtTable.
         lIterator = 0
         'Load Montag
