@@ -87,6 +87,7 @@ Public Class Zubereitung_Grafik
                 Image_Ruehrstab.Source = New BitmapImage(New Uri(Globals.gDataPath & "Bilder\Layout\Bild nicht gefunden.png"))
             End If
             TextBlock_Ruehrstab.Text = fGetKonfText(260)
+            TextBlock_Ruehrstab.Visibility = Windows.Visibility.Visible
         Else
             Grid_Ruehrstab.Visibility = Windows.Visibility.Collapsed
             ' TextBlock_Ruehrstab sits beside Grid_Ruehrstab, not inside it, so it has to be
