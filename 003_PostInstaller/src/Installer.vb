@@ -508,12 +508,15 @@ Public Class Installer
                             End If 'sFilename.Contains("\Update\Dokumentation\Bilder\") Then
 
                         End If 'regComponentPathFilenames IsNot Nothing AndAlso regComponentPathFilenames.Length <> 0 Then
+                        regComponentSubKey.Close()
                     End If 'If regComponentSubKey IsNot Nothing Then
                 Next
 
+                regSubKey.Close()
             End If 'If regSubKey IsNot Nothing Then
 
         Next
+        RegistryKey.Close()
 
     End Sub
 
@@ -563,7 +566,8 @@ Public Class Installer
     End Sub
 
     ''' <summary>
-    ''' Deletes a folder tree depth-first and returns False if any step failed.
+    ''' Deletes a folder tree depth-first and returns False if any step failed. A subfolder that
+    ''' cannot be removed ends the walk.
     ''' </summary>
     Public Function DelTreeVB(ByVal Path As String) As Boolean
 
@@ -607,7 +611,11 @@ Public Class Installer
 
                     'Yes, Call yourself recursively and specify the current
                     'file as the subtree path.
-                    RetCode = DelTreeVB(Path & CurrentFile & "\")
+                    If Not DelTreeVB(Path & CurrentFile & "\") Then
+                        RetCode = False
+                        ' A subfolder that cannot be removed would be listed again, so stop here.
+                        Exit Do
+                    End If
 
                     'Now, go back for the next file at the current level.
                     CurrentFile = Dir(Path & "*.*", vbDirectory Or vbHidden)
@@ -633,8 +641,8 @@ Public Class Installer
 
         GoTo OverAndOut
 
-' Any error marks the result as failed and continues with the next statement, so the walk does not
-' stop at the first failure.
+' Any error marks the result as failed and continues with the next statement, so a file that cannot
+' be deleted does not stop the walk.
 MyError:
         RetCode = False
         Resume Next
