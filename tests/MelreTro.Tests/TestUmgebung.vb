@@ -237,6 +237,8 @@ Class Maschine
                 ' Already stopped (an older machine makes the touch stop by itself).
             End Try
         Next
+        ' A tick queued before the stop still runs: let it run now, while the settings point here.
+        Warten(Function() False, 0.2)
         MyBase.Dispose()
     End Sub
 
