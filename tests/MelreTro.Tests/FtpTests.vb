@@ -60,6 +60,13 @@ Public Class FtpTests
             Assert.Equal(2, server.Abrufe("BRAUG3.DB"))
             Assert.Equal(2, server.Abrufe("TEXTG3.DB"))
             Assert.Equal("Demo", Sql(Echt(gDataPath & "Datenbanken\BrauG3.db"), "SELECT Name FROM T_Database"))
+
+            ' The machine's T_Database has no row: the sync fails, the installed databases stay.
+            Sql(Path.Combine(server.Wurzel, "BRAUG3.DB"), "DELETE FROM T_Database")
+            Sql(Echt(gDataPath & "FTP\Konf_Receive\BrauG3.db"), "UPDATE T_Database SET Name = 'Lokal'")
+            Assert.Equal("failed", Abgleich(f, Ftp.eFTPTransfer.ftpReceiveDatabase))
+            Assert.Equal(3, server.Abrufe("BRAUG3.DB"))
+            Assert.Equal("Demo", Sql(Echt(gDataPath & "Datenbanken\BrauG3.db"), "SELECT Name FROM T_Database"))
         End Using
     End Sub
 
