@@ -42,6 +42,15 @@ Public Class ProduktwahlTests
             Assert.Equal("Café", kaffee.Text)
             Assert.Equal("Fort", kaffee.Produkt_Data(1).Text)
             Assert.Equal("Texte 24", RTrim(fGetText(24)))
+
+            ' An empty first direct choice before a filled one: the switch reaches the filled one.
+            Sql(Echt(gDataPath & "Datenbanken\BrauG3.db"), "UPDATE T_Touch_Direktwahl SET ProdNb = 0 WHERE SiteNb = 1 AND PlaceNb = 1 AND WahlNb = 1")
+            gLangString = "Text_1"
+            Dim luecke As Produktwahl_Daten = Seite(1)(0)
+            Assert.Equal("Stark", luecke.Produkt_Data(1).Text)
+            gLangString = "Text_2"
+            luecke.ReloadTexte()
+            Assert.Equal("Fort", luecke.Produkt_Data(1).Text)
         End Using
     End Sub
 
