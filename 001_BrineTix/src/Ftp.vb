@@ -209,6 +209,8 @@ Public Class Ftp
             End Using
         Catch ex As WebException
             bSuccess = False
+        Catch ex As IOException
+            bSuccess = False
         End Try
 
         ' Releases the request whether the download succeeded or not.
