@@ -321,8 +321,9 @@ Public Class Produktwahl_Grafik
         ReloadPrice()
 
         ' Direct selection numbers depend on the cup size, so every button is renumbered after a
-        ' size change. Loop bounds require a button at each index below Anzahl_Direktwahl.
-        For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+        ' size change. Empty slots have no button and are skipped.
+        For index As Integer = 0 To 4
+            If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
 
             vDirektwahl_Button(index).UpdateDirektwahlNb(fGetDirektNb(vProduktwahl_Daten.SiteNb,
                                                                       vProduktwahl_Daten.PlaceNb,
@@ -343,7 +344,8 @@ Public Class Produktwahl_Grafik
         vAnyProductChangeCallback.Invoke()
         ReloadPrice()
 
-        For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+        For index As Integer = 0 To 4
+            If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
 
             vDirektwahl_Button(index).UpdateDirektwahlNb(fGetDirektNb(vProduktwahl_Daten.SiteNb,
                                                                       vProduktwahl_Daten.PlaceNb,
@@ -364,7 +366,8 @@ Public Class Produktwahl_Grafik
         vAnyProductChangeCallback.Invoke()
         ReloadPrice()
 
-        For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+        For index As Integer = 0 To 4
+            If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
 
             vDirektwahl_Button(index).UpdateDirektwahlNb(fGetDirektNb(vProduktwahl_Daten.SiteNb,
                                                                       vProduktwahl_Daten.PlaceNb,
@@ -475,7 +478,8 @@ Public Class Produktwahl_Grafik
 
             'v0.78; start
             'Zuckerdose bei Direktwahl mit Zucker 100%
-            For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+            For index As Integer = 0 To 4
+                If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
                 ' The sugar slider is only offered if at least one direct selection contains sugar
                 ' with Zucker = 100. Sugar is always checked first while vSlidCount is 0, so
                 ' vZuckerSliderNb becomes 0 here.
@@ -503,9 +507,9 @@ Public Class Produktwahl_Grafik
             enabled = False
 
             'v0.78; start
-            For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
-                ' Uses And, not AndAlso, so Produkt_Data(index) must exist for every index below
-                ' Anzahl_Direktwahl.
+            For index As Integer = 0 To 4
+                If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
+                ' Uses And, not AndAlso, so empty slots are skipped before it.
                 If CheckZutat(eZutaten.Milch, vProduktwahl_Daten.Produkt_Data(index).ProdNb) And
                    vProduktwahl_Daten.Produkt_Data(index).Milch = 100 Then
                     enabled = True
@@ -648,24 +652,25 @@ Public Class Produktwahl_Grafik
 
                 'slider wert > minimum
 
-                For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+                For index As Integer = 0 To 4
+                    If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
                     If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) And
                       vProduktwahl_Daten.Produkt_Data(index).Zucker = 100 Then
 
                         vWahlNb = index + 1
-                        ' Setting the loop variable past the upper bound ends the For loop after
-                        ' this pass, so the first matching direct selection wins.
-                        index = vProduktwahl_Daten.Anzahl_Direktwahl
+                        ' The first matching direct selection wins.
+                        Exit For
 
                     End If
                 Next
 
             Else
 
-                For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+                For index As Integer = 0 To 4
+                    If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
                     If Not CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) Then
                         vWahlNb = index + 1
-                        index = vProduktwahl_Daten.Anzahl_Direktwahl
+                        Exit For
                     End If
                 Next
 
@@ -736,7 +741,8 @@ Public Class Produktwahl_Grafik
                 '********************************************
                 'Preisberechnung bei Direktwahl
 
-                For index As Integer = 0 To vProduktwahl_Daten.Anzahl_Direktwahl - 1
+                For index As Integer = 0 To 4
+                    If IsNothing(vProduktwahl_Daten.Produkt_Data(index)) Then Continue For
 
                     'Preis err#r
                     If CheckZutat(eZutaten.Zucker, vProduktwahl_Daten.Produkt_Data(index).ProdNb) Then
