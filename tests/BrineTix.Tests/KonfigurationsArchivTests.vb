@@ -34,6 +34,10 @@ Public Class KonfigurationsArchivTests
         k.TextBox_Name.Text = "" : k.TextBox_Standort.Text = "Basel"
         Assert.Equal({KonfText(159)}, MitDialogen(Sub() k.Button_Speichern.PerformClick()))
         Assert.Equal("2", Sql(Konfigurator, "SELECT COUNT(*) FROM T_Archiv_Konfiguration"))
+        ' a place that no file name can hold: message 120, no entry
+        k.TextBox_Name.Text = "Neu" : k.TextBox_Standort.Text = "Basel/Ost"
+        Assert.Equal({KonfText(120)}, MitDialogen(Sub() k.Button_Speichern.PerformClick()))
+        Assert.Equal("2", Sql(Konfigurator, "SELECT COUNT(*) FROM T_Archiv_Konfiguration"))
     End Sub
 
     <Fact>
@@ -49,6 +53,15 @@ Public Class KonfigurationsArchivTests
         Assert.Equal("Kunde2|Umbenannt|0", Sql(Konfigurator, "SELECT Name, Beschreibung, Typ FROM T_Archiv_Konfiguration WHERE ""Key"" = 2"))
         Assert.Equal("Kunde2|Umbenannt|0", Sql(konf & "Kunde2_Bern_BrauG3.db", "SELECT Name, Beschreibung, Typ FROM T_Database"))
         Assert.False(File.Exists(konf & "Kunde_Bern_BrauG3.db"))
+
+        ' renamed to the other entry's name and place: Cancel puts the cells back, OK overwrites that entry
+        Bearbeite(g, 1, "AL_Name", "Demo")
+        Assert.Equal({"Demo: " & KonfText(154)}, MitDialogen(Sub() Bearbeite(g, 1, "AL_Standort", "Werk"), Antwort(DialogResult.Cancel)))
+        Assert.Equal("Bern", g.Rows(1).Cells("AL_Standort").Value)
+        Assert.Equal({"Demo: " & KonfText(154)}, MitDialogen(Sub() Bearbeite(g, 1, "AL_Standort", "Werk")))
+        Application.DoEvents()
+        Assert.Equal({"1|Demo|Werk|Umbenannt"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells("AL_Key").Value, r.Cells("AL_Name").Value, r.Cells("AL_Standort").Value, r.Cells("AL_Beschreibung").Value)).ToArray())
+        Assert.Equal("1|Demo|Werk|Umbenannt", Sql(Konfigurator, "SELECT ""Key"", Name, Standort, Beschreibung FROM T_Archiv_Konfiguration"))
     End Sub
 
     <Fact>
