@@ -14,11 +14,13 @@ Public Class AnzeigetexteTests
         Bearbeite(a.DataGrid_Texte, 5, "TX_Text_2", "Attendez")
         Assert.Equal("3|Bitte warten|Texte 3 5|Text 5|Attendez", Sql(textG3, "SELECT TextNb, CAST(Text_1 AS TEXT), CAST(Text_2 AS TEXT) FROM T_Text WHERE TextNb IN (3, 5)").Replace(vbLf, " "))
 
-        ' the marked text 5 comes back from the archive, text 3 stays
+        ' the marked text 5 comes back from the archive, its missing Swedish text too, text 3 stays
+        Sql(TestDaten.Archiv & "Texte/Texte_Archiv.db", "UPDATE T_Text SET Text_6 = NULL WHERE TextNb = 5")
         a.DataGrid_Texte.CurrentCell = a.DataGrid_Texte.Rows(5).Cells("TX_TextNb")
         a.RadioButton_MarkierteTexte.Checked = True
         Assert.Equal({KonfText(30)}, MitDialogen(Sub() a.Button_Update.PerformClick()))
         Assert.Equal("Texte 5", Sql(textG3, "SELECT CAST(Text_2 AS TEXT) FROM T_Text WHERE TextNb = 5"))
+        Assert.Equal("1", Sql(textG3, "SELECT Text_6 IS NULL FROM T_Text WHERE TextNb = 5"))
         Assert.Equal("Bitte warten", Sql(textG3, "SELECT CAST(Text_1 AS TEXT) FROM T_Text WHERE TextNb = 3"))
 
         ' all texts: TextG3.db is the archive again, the old one is kept as backup
