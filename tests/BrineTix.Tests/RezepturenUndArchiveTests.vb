@@ -143,6 +143,9 @@ Public Class RezepturenUndArchiveTests
         dosierungen.CurrentCell = dosierungen.Rows(1).Cells("PADO_Nr")
         seite.Button_DosRauf.PerformClick()
         Assert.Equal("2,1", Sql(ProdArchiv, "SELECT group_concat(DosNb) FROM (SELECT DosNb FROM T_Dosage WHERE ProdNb = 5 ORDER BY Key)"))
+        ' A new dose type renames the dosage; a description without " - " stays whole behind the new name.
+        Bearbeite(dosierungen, 0, "PADO_DosTyp", "Reserve")
+        Assert.Equal("Ecuador - Milchkaffee gross", Sql(ProdArchiv, "SELECT Beschreibung FROM T_Dosage WHERE ProdNb = 5 AND DosNb = 2"))
         seite.TabControl1.SelectedTab = seite.Tab_Texte
         Bearbeite(seite.DataGrid_PA_Texte, 3, "PATX_Text_1", "Latte")
         Assert.Equal("Latte", Sql(ProdArchiv, "SELECT CAST(Text_1 AS TEXT) FROM T_Product WHERE ProdNb = 5"))
