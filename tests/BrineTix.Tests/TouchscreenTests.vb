@@ -40,6 +40,15 @@ Public Class TouchscreenTests
         seite.DataGrid_Produkte.CurrentCell = seite.DataGrid_Produkte.Rows(0).Cells("PRO_PlaceNb")
         MitDialogen(Sub() Bearbeite(seite.DataGrid_Produkte, 0, "PRO_Name", Nothing), Sub(f) TextEingeben(f, "Café crème"))
         Assert.Equal("Café crème|Kaffee.jpg Schokolade|Kaffee.jpg", Sql(BrauG3, "SELECT CAST(Text_1 AS TEXT), Bildname FROM T_Touch_Layout WHERE SiteNb = 1 AND PlaceNb IN (1, 3)").Replace(vbLf, " "))
+        ' with the popup's rows sorted by the Swedish texts, place 3's texts still go to place 3
+        MitDialogen(Sub() Bearbeite(seite.DataGrid_Produkte, 2, "PRO_Name", Nothing),
+                 Sub(f)
+                     Dim g As DataGridView = CType(f, Popup_Texte).DataGrid_TexteBearbeiten
+                     g.Sort(g.Columns("TXT_Text_6"), System.ComponentModel.ListSortDirection.Ascending)
+                     g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("TXT_Nr").Value) = 3).Cells("TXT_Text_1")
+                     TextEingeben(f, "Heisse Schoggi")
+                 End Sub)
+        Assert.Equal("Heisse Schoggi", Sql(BrauG3, "SELECT CAST(Text_1 AS TEXT) FROM T_Touch_Layout WHERE SiteNb = 1 AND PlaceNb = 3"))
     End Sub
 
     <Fact>
