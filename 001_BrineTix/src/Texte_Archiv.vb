@@ -60,7 +60,7 @@ Public Class Texte_Archiv
 
 
         Value = CInt(DataGrid_Texte.CurrentRow.Cells("TX_TextNb").Value)
-        Length = CInt(DataGrid_Texte.CurrentRow.Cells("TX_Length").Value)
+        If Not Integer.TryParse(Convert.ToString(DataGrid_Texte.CurrentRow.Cells("TX_Length").Value), Length) Then Exit Sub
 
 
         ' GetBytes replaces the 41-byte arrays, so the stored length follows the text, up to the
