@@ -294,9 +294,13 @@ Class Service_Diagnose
         R = ((Bitvalue * 4800) / 4700)
 
         ' Divider conversion on a 256 scale, with R1 referenced to 10000. Example: Bitvalue 128
-        ' gives R = 130.7, then 10000 * 130.7 / 125.3 = 10435, about 24.1 degrees. At R = 256 the
-        ' division yields infinity, which falls to the coldest row.
-        R = 10000 * R / (256 - R)
+        ' gives R = 130.7, then 10000 * 130.7 / 125.3 = 10435, about 24.1 degrees. From R = 256 on
+        ' (Bitvalue 251 and above) it is taken as the highest resistance, which falls to the coldest row.
+        If R < 256 Then
+            R = 10000 * R / (256 - R)
+        Else
+            R = Double.MaxValue
+        End If
 
         ' Only rows 0 to COUNT_OF_NTC_POINT - 1 are read. A resistance below every row keeps the
         ' 125 preset, and one above row 0 gives 5.
