@@ -99,6 +99,14 @@ Public Class RezepturenUndArchiveTests
         Assert.Equal("Milchkaffee Kunde|Milchkaffee Kunde", Sql(ProdG3, "SELECT group_concat(Beschreibung, '|') FROM T_Dosage WHERE ProdNb = 2"))
         Assert.Equal("6", Sql(ProdG3, "SELECT COUNT(*) FROM T_ProdSequence WHERE ProdNb = 2 AND DosNb = 1"))
         File.Delete(datei)
+
+        ' A recipe whose option has no name in this language is listed for export, its option empty.
+        Sql(ProdG3, "UPDATE T_Product SET OptionProdNb = 3 WHERE ProdNb = 4; UPDATE T_Product SET Text_1 = NULL WHERE ProdNb = 3")
+        MitDialogen(AddressOf seite.ButtonExport.PerformClick,
+            Sub(f)
+                Assert.Equal("", AlsPopup(f).DataGridProduktlistePopup.Rows(3).Cells("PROPU_Option").FormattedValue)
+                Schliessen(f)
+            End Sub)
     End Sub
 
     <Fact>

@@ -65,10 +65,15 @@ Public Class TouchscreenTests
     <Fact>
     Public Sub Touchscreen_Vorwahl_XL_Becher()
         Dim hf As Hauptform = TestDaten.StarteHinterLogin()
+        Sql(BrauG3, "UPDATE T_Touch_Vorwahl SET [Port En] = 1 WHERE SiteNb = 1 AND PlaceNb = 2")
         Dim ts As Touchscreen = Oeffne(Of Touchscreen)(hf, hf.Button_Konfiguration, hf.MenuButton4)
         Dim seite As Touchscreen_Seite = CType(ts.TabControl_Seiten.TabPages(0).Controls(0), Touchscreen_Seite)
         seite.CheckBox_XLBecher.Checked = True
         Assert.Equal("1", Sql(BrauG3, "SELECT [XL En] FROM T_Touch_Vorwahl WHERE SiteNb = 1 AND PlaceNb = 1"))
+        ' emptying place 1 moves on to place 2, whose preselection stays as stored
+        seite.Button_Loeschen.PerformClick()
+        Assert.Equal("1|1|1|1|0|0", Sql(BrauG3, "SELECT [Zu En], [Mi En], [Ka En], [Port En], [XL En], [Small En] FROM T_Touch_Vorwahl WHERE SiteNb = 1 AND PlaceNb = 2"))
+        Assert.True(seite.CheckBox_Portionierbar.Checked)
     End Sub
 
     <Fact>

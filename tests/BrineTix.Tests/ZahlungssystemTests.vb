@@ -43,6 +43,11 @@ Public Class ZahlungssystemTests
         zs.TextBox_Kreditlimite_Jeton.Focus()
         Assert.Equal("35", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 103"))
         Assert.Equal("12", Sql(BrauG3, "SELECT RabattNoCup FROM T_Price WHERE PriceNb = 1"))
+        ' a cleared discount box keeps the stored discount
+        zs.TextBox_Rabatt.Focus()
+        zs.TextBox_Rabatt.Text = ""
+        zs.TextBox_Kreditlimite_Jeton.Focus()
+        Assert.Equal("12", Sql(BrauG3, "SELECT RabattNoCup FROM T_Price WHERE PriceNb = 1"))
     End Sub
 
     <Fact>

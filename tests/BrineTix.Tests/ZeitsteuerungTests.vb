@@ -59,6 +59,11 @@ Public Class ZeitsteuerungTests
         z.TextBox_Minute.Text = "30"
         z.ComboBox_Zeitsteuerung.Focus()
         Assert.Equal("530", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 79"))
+        ' a negative hour is refused and the rinse time stays
+        z.TextBox_Stunde.Focus()
+        z.TextBox_Stunde.Text = "-5"
+        z.ComboBox_Zeitsteuerung.Focus()
+        Assert.Equal("530", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 79"))
     End Sub
 
 End Class
