@@ -101,7 +101,10 @@ Public Class Produkte_Definition
             If (lDataProd = 0) Then
                 lTabelleProdukteData.Rows(counter).Item("PRO_Option") = ""
             Else
-                lTabelleProdukteData.Rows(counter).Item("PRO_Option") = System.Text.Encoding.Default.GetString(CType(gProductAdapter.GetRowByProdNb(CType(lDataProd, Long)).Rows(0).Item(gLangString), Byte()))
+                Dim optionName As Object = gProductAdapter.GetRowByProdNb(CType(lDataProd, Long)).Rows(0).Item(gLangString)
+                If Not IsDBNull(optionName) Then
+                    lTabelleProdukteData.Rows(counter).Item("PRO_Option") = System.Text.Encoding.Default.GetString(CType(optionName, Byte()))
+                End If
             End If
 
             lTabelleProdukteData.Rows(counter).EndEdit()
@@ -166,7 +169,10 @@ Public Class Produkte_Definition
             If (lDataProd = 0) Then
                 lTabelleProdukteData.Rows(counter).Item("PRO_Option") = ""
             Else
-                lTabelleProdukteData.Rows(counter).Item("PRO_Option") = System.Text.Encoding.Default.GetString(CType(gProductAdapter.GetRowByProdNb(CType(lDataProd, Long)).Rows(0).Item(gLangString), Byte()))
+                Dim optionName As Object = gProductAdapter.GetRowByProdNb(CType(lDataProd, Long)).Rows(0).Item(gLangString)
+                If Not IsDBNull(optionName) Then
+                    lTabelleProdukteData.Rows(counter).Item("PRO_Option") = System.Text.Encoding.Default.GetString(CType(optionName, Byte()))
+                End If
             End If
 
             lTabelleProdukteData.Rows(counter).EndEdit()
