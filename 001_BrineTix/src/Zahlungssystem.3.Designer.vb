@@ -1,4 +1,0 @@
-Partial Class Zahlungssystem
-    Inherits System.Windows.Forms.UserControl
-
-End Class
