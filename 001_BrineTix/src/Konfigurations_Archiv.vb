@@ -439,7 +439,7 @@ Public Class Konfigurations_Archiv
         Dim vbUpdate = False
         Dim vbAux(40) As Byte
         Dim TBrauG As New SQLiteConnection
-        Dim TViskoseG3 As New SQLiteConnection
+        Dim TProdG3 As New SQLiteConnection
         Dim TTextG3 As New SQLiteConnection
         Dim vdActDate As DateTime = DateTime.Now()
 
@@ -498,9 +498,9 @@ Public Class Konfigurations_Archiv
                 End If
 
                 TBrauG.ConnectionString = "DataSource=" + gDataPath + "Datenbanken\BrauG3.db"
-                TViskoseG3.ConnectionString = "DataSource=" + gDataPath + "Datenbanken\ProdG3.db"
+                TProdG3.ConnectionString = "DataSource=" + gDataPath + "Datenbanken\ProdG3.db"
                 TTextG3.ConnectionString = "DataSource=" + gDataPath + "Datenbanken\TextG3.db"
-                vsVersion = fGetKonfigurationsVersion(TBrauG, TViskoseG3, TTextG3)
+                vsVersion = fGetKonfigurationsVersion(TBrauG, TProdG3, TTextG3)
 
                 ' An overwrite keeps the entry's previous type. A new entry always starts with
                 ' type 1.
