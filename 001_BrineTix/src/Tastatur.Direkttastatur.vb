@@ -27,26 +27,26 @@ Partial Public Class Tastatur
         ' and 167. With option 0 only the key table changes, and the assignments stay as they are.
         If lOptionNb > 0 Then
             'Tasten der Vorwahl zurücksetzen
-            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, &H5A + lKey)
-            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, &H72 + lKey)
-            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, &H8A + lKey)
-            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, &HA2 + lKey)
+            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, cTAST_DIR_ERST_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, cTAST_DIR_ZWEIT_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, cTAST_DIR_ERST_OPTION_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateDirTast(0, 1, 1, 0, 1, 0, cTAST_DIR_ZWEIT_OPTION_OFFSET + lKey)
 
             bTextEmpty = System.Text.Encoding.Default.GetBytes("")
-            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, &H5A + lKey)
-            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, &H72 + lKey)
-            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, &H8A + lKey)
-            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, &HA2 + lKey)
+            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, cTAST_DIR_ERST_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, cTAST_DIR_ZWEIT_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, cTAST_DIR_ERST_OPTION_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateTextByKey(bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, bTextEmpty, cTAST_DIR_ZWEIT_OPTION_OFFSET + lKey)
 
-            T_TastaturenTableAdapter.UpdateMuehleByKey(0, &H5A + lKey)
-            T_TastaturenTableAdapter.UpdateMuehleByKey(0, &H72 + lKey)
-            T_TastaturenTableAdapter.UpdateMuehleByKey(0, &H8A + lKey)
-            T_TastaturenTableAdapter.UpdateMuehleByKey(0, &HA2 + lKey)
+            T_TastaturenTableAdapter.UpdateMuehleByKey(0, cTAST_DIR_ERST_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateMuehleByKey(0, cTAST_DIR_ZWEIT_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateMuehleByKey(0, cTAST_DIR_ERST_OPTION_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdateMuehleByKey(0, cTAST_DIR_ZWEIT_OPTION_OFFSET + lKey)
 
-            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, &H5A + lKey)
-            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, &H72 + lKey)
-            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, &H8A + lKey)
-            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, &HA2 + lKey)
+            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, cTAST_DIR_ERST_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, cTAST_DIR_ZWEIT_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, cTAST_DIR_ERST_OPTION_OFFSET + lKey)
+            T_TastaturenTableAdapter.UpdatePriceNbByKey(1, cTAST_DIR_ZWEIT_OPTION_OFFSET + lKey)
 
 
         End If
