@@ -201,7 +201,7 @@ Public Class Popup_RezepturenImportExport
         ' Variablen
         Dim typnb As Integer
         Dim klassenb As Integer
-        Dim produktoptionyb As Integer
+        Dim produktoptionnb As Integer
         Dim produktnb As Integer
         Dim count, active_count As Integer
 
@@ -231,7 +231,7 @@ Public Class Popup_RezepturenImportExport
             ' Every listed ProdNb must have a row, otherwise Rows(0) throws.
             typnb = CInt(datensatzprodukt.Rows(0).Item("Typ"))
             klassenb = CInt(datensatzprodukt.Rows(0).Item("Klasse"))
-            produktoptionyb = CInt(datensatzprodukt.Rows(0).Item("OptionProdNb"))
+            produktoptionnb = CInt(datensatzprodukt.Rows(0).Item("OptionProdNb"))
             produkttabelle.Rows.Add()
             With produkttabelle.Rows(count)
                 .BeginEdit()
@@ -248,10 +248,10 @@ Public Class Popup_RezepturenImportExport
                 .Item("PRO_Typ") = gsTyp(typnb)
                 ' OptionProdNb 0 means no option. Otherwise the option's name is read from the
                 ' same database.
-                If produktoptionyb = 0 Then
+                If produktoptionnb = 0 Then
                     .Item("PRO_Option") = ""
                 Else
-                    Dim optionName As Object = lProductAdapter.GetRowByProdNb(produktoptionyb).Rows(0).Item(gLangString)
+                    Dim optionName As Object = lProductAdapter.GetRowByProdNb(produktoptionnb).Rows(0).Item(gLangString)
                     If Not IsDBNull(optionName) Then
                         .Item("PRO_Option") = System.Text.Encoding.Default.GetString(optionName)
                     End If
