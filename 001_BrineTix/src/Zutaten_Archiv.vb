@@ -60,17 +60,17 @@ Public Class Zutaten_Archiv
 
     Private Sub Button_Hinzufuegen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Hinzufuegen.Click
 
-        Dim lAntaNb As New Integer
+        Dim lOrderNb As New Integer
         Dim lIntNb As New Integer
 
         ' Max + 1 keeps IntNb unique even after gaps; count + 1 appends the entry as the last
         ' OrderNb.
         lIntNb = CInt(T_ProdBehaelterTableAdapter.GetMaxIntNb + 1)
-        lAntaNb = CInt(T_ProdBehaelterTableAdapter.GetCountOfRows + 1)
+        lOrderNb = CInt(T_ProdBehaelterTableAdapter.GetCountOfRows + 1)
 
-        T_ProdBehaelterTableAdapter.InsertRow("", "", "", lIntNb, lAntaNb, 0, "", "", "")
+        T_ProdBehaelterTableAdapter.InsertRow("", "", "", lIntNb, lOrderNb, 0, "", "", "")
         DataGrid_Archiv.DataSource = T_ProdBehaelterTableAdapter.GetData
-        DataGrid_Archiv.CurrentCell = DataGrid_Archiv.Rows(lAntaNb - 1).Cells("OrderNb")
+        DataGrid_Archiv.CurrentCell = DataGrid_Archiv.Rows(lOrderNb - 1).Cells("OrderNb")
     End Sub
 
     Private Sub Button_Runter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Runter.Click
