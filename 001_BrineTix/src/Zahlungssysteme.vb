@@ -365,7 +365,7 @@ Partial Public Class Zahlungssystem
     End Function
 
     Private Sub TextBox_Max_Kredit_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Max_Kredit.Validated
-        If IsNumeric(TextBox_Max_Kredit.Text) Then T_ParTableAdapter.UpdateParValByParNb(CInt(CInt(TextBox_Max_Kredit.Text)), 23)
+        If IsNumeric(TextBox_Max_Kredit.Text) Then T_ParTableAdapter.UpdateParValByParNb(CInt(TextBox_Max_Kredit.Text), 23)
     End Sub
 
     Private Sub TextBox_Max_Rueckgabe_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Max_Rueckgabe.Validated
