@@ -156,8 +156,18 @@ Module Bedienung
         Return t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
     End Function
 
-    ''' <summary>Answers a modal open or save file dialog with a file name, as typed into its name box.</summary>
+    ''' <summary>
+    ''' Answers a modal open or save file dialog with a file name, as typed into its name box. First the
+    ''' dialog's messages are pumped for the time a user takes to type: Mono's file view makes thumbnails
+    ''' of image files on a thread that calls into the dialog under a lock that closing the dialog takes
+    ''' too, so a close while that thread runs can deadlock.
+    ''' </summary>
     Sub DateiWaehlen(f As Form, datei As String)
+        Dim bis As Date = Date.Now.AddSeconds(0.5)
+        Do While Date.Now < bis
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
         Dim dlg As Object = Feld(f, "owner")
         CType(Feld(dlg, "fileNameComboBox"), ComboBox).Text = datei
         CType(Feld(dlg, "openSaveButton"), Button).PerformClick()
