@@ -155,11 +155,12 @@ Partial Public Class Automaten_Definition
         If e.KeyCode = Keys.Enter Then
 
             iParNb = CInt(DataGrid_Parameter.CurrentRow.Cells("PAR_Nb").Value)
-            iVal = CInt(TextBox_Wert.Text)
+            iVal = If(IsNumeric(TextBox_Wert.Text), CInt(TextBox_Wert.Text), 0)
 
             ' fValidateParValue returns True when the value is rejected, the same result the
-            ' Validating handler uses as e.Cancel, so only False writes to the database.
-            If (fValidateParValue(iParNb, iVal) = False) Then
+            ' Validating handler uses as e.Cancel, so only False writes to the database. Text that
+            ' is not a number writes nothing.
+            If IsNumeric(TextBox_Wert.Text) AndAlso (fValidateParValue(iParNb, iVal) = False) Then
                 Me.T_ParTableAdapter.UpdateParValByParNb(CLng(iVal), CLng(iParNb))
                 DataGrid_Parameter.CurrentRow.Cells("PAR_Wert").Value = TextBox_Wert.Text
             End If
@@ -265,11 +266,11 @@ Partial Public Class Automaten_Definition
         Dim iVal As Integer
 
         iParNb = CInt(DataGrid_Parameter.CurrentRow.Cells("PAR_Nb").Value)
-        iVal = CInt(TextBox_Wert.Text)
+        iVal = If(IsNumeric(TextBox_Wert.Text), CInt(TextBox_Wert.Text), 0)
 
-        ' A True result keeps focus in the text box. CInt throws on text that is not a number,
-        ' before the check runs.
-        e.Cancel = fValidateParValue(iParNb, iVal)
+        ' A True result keeps focus in the text box. So does text that is not a number, without a
+        ' message.
+        e.Cancel = Not IsNumeric(TextBox_Wert.Text) OrElse fValidateParValue(iParNb, iVal)
 
     End Sub
 #End Region
@@ -283,7 +284,7 @@ Partial Public Class Automaten_Definition
         ' Only the percentage column is checked and stored. Rows 0 to 2 map to parameters 68 to
         ' 70, and every later row shares parameter 153.
         If e.ColumnIndex = DataGrid_MengenInstant.Columns("ME_InstProz").Index Then
-            iNewVal = CInt(e.FormattedValue)
+            iNewVal = If(IsNumeric(e.FormattedValue), CInt(e.FormattedValue), 0)
 
             If e.ColumnIndex = DataGrid_MengenInstant.Columns("ME_InstProz").Index Then
                 If e.RowIndex = 0 Then
@@ -297,7 +298,7 @@ Partial Public Class Automaten_Definition
                 End If
             End If
 
-            If (fValidateParValue(iParNb, iNewVal) = False) Then
+            If IsNumeric(e.FormattedValue) AndAlso (fValidateParValue(iParNb, iNewVal) = False) Then
                 ' The value is written while validating, before the grid commits the cell, so a
                 ' rejected value never reaches the database.
                 Me.T_ParTableAdapter.UpdateParValByParNb(CLng(iNewVal), CLng(iParNb))
@@ -322,7 +323,7 @@ Partial Public Class Automaten_Definition
         ' Only rows 0 and 1 of the percentage and Massenstrom columns are checked and stored. Row
         ' 2 and all other columns pass unchecked.
         If ((e.ColumnIndex = DataGrid_MengenBohne.Columns("ME_BohnProz").Index) And (e.RowIndex < 2)) Or ((e.ColumnIndex = DataGrid_MengenBohne.Columns("ME_Massenstrom").Index) And (e.RowIndex < 2)) Then
-            iNewVal = CInt(e.FormattedValue)
+            iNewVal = If(IsNumeric(e.FormattedValue), CInt(e.FormattedValue), 0)
 
             If e.ColumnIndex = DataGrid_MengenBohne.Columns("ME_BohnProz").Index Then
                 If e.RowIndex = 0 Then
@@ -338,7 +339,7 @@ Partial Public Class Automaten_Definition
                 End If
             End If
 
-            If (fValidateParValue(iParNb, iNewVal) = False) Then
+            If IsNumeric(e.FormattedValue) AndAlso (fValidateParValue(iParNb, iNewVal) = False) Then
                 Me.T_ParTableAdapter.UpdateParValByParNb(CLng(iNewVal), CLng(iParNb))
             Else
                 e.Cancel = True
