@@ -629,10 +629,11 @@ Public Class Touchscreen
 
         If e.KeyCode = Keys.Enter Then
             Dim ParNb As Integer = DataGrid_Parameter.CurrentRow.Cells("PAR_Nb").Value
-            Dim ParVal As Integer = TextBox_Wert.Text
+            Dim ParVal As Integer = If(IsNumeric(TextBox_Wert.Text), CInt(TextBox_Wert.Text), 0)
             ' fValidateParValue returns True for a rejected value. So False means "save" here, and
-            ' in Validating the result goes straight into e.Cancel.
-            If fValidateParValue(ParNb, ParVal) = False Then
+            ' in Validating the result goes straight into e.Cancel. Text that is not a number saves
+            ' nothing.
+            If IsNumeric(TextBox_Wert.Text) AndAlso fValidateParValue(ParNb, ParVal) = False Then
                 T_ParTableAdapter.UpdateParValByParNb(ParVal, ParNb)
                 ' Only the grid's in-memory row is updated. The database row was written just
                 ' above, so no reload is needed.
@@ -655,9 +656,10 @@ Public Class Touchscreen
     Private Sub TextBox_Wert_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox_Wert.Validating
 
         Dim ParNb As Integer = DataGrid_Parameter.CurrentRow.Cells("PAR_Nb").Value
-        Dim ParVal As Integer = TextBox_Wert.Text
+        Dim ParVal As Integer = If(IsNumeric(TextBox_Wert.Text), CInt(TextBox_Wert.Text), 0)
 
-        e.Cancel = fValidateParValue(ParNb, ParVal)
+        ' Text that is not a number keeps the focus in the box, without a message.
+        e.Cancel = Not IsNumeric(TextBox_Wert.Text) OrElse fValidateParValue(ParNb, ParVal)
 
     End Sub
 
