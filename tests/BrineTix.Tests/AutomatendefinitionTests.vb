@@ -23,6 +23,18 @@ Public Class AutomatendefinitionTests
         Assert.Equal("= " & 2.75D.ToString("0.###") & "s", ad.Label_val_par121.Text)
         Assert.Equal("71|3 121|2750 127|2500 135|2", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (71, 121, 127, 135) ORDER BY ParNb").Replace(vbLf, " "))
 
+        ' the quantity grids refuse a blank or letters as they refuse a value out of range: the cell
+        ' is held in edit, no message, nothing stored (instant 1 and grinder 2's mass flow keep 100)
+        Dim leer As DataGridViewCellValidatingEventArgs = Nothing, buchstaben As DataGridViewCellValidatingEventArgs = Nothing
+        Assert.Empty(MitDialogen(
+            Sub()
+                leer = Pruefen(ad.DataGrid_MengenInstant, 0, "ME_InstProz", "")
+                buchstaben = Pruefen(ad.DataGrid_MengenBohne, 1, "ME_Massenstrom", "abc")
+            End Sub))
+        Assert.True(leer.Cancel)
+        Assert.True(buchstaben.Cancel)
+        Assert.Equal("68|100 113|100", Sql(BrauG3, "SELECT ParNb, ParVal FROM T_Par WHERE ParNb IN (68, 113) ORDER BY ParNb").Replace(vbLf, " "))
+
         ad = Wiederoeffnen(hf)
         Assert.Equal(3, ad.ComboBox_Automatentyp.SelectedIndex)
         Assert.Equal(2, ad.ComboBox_spi1.SelectedIndex)
@@ -48,6 +60,15 @@ Public Class AutomatendefinitionTests
         ad.TextBox_Wert.Text = "200"
         Assert.Empty(MitDialogen(Sub() Ausloesen(ad.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
         Assert.Equal("200", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 1"))
+        ' a blank or letters are refused without a message: Enter stores nothing, leaving the box is
+        ' held up
+        ad.TextBox_Wert.Text = ""
+        Assert.Empty(MitDialogen(Sub() Ausloesen(ad.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
+        Assert.Equal("200", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 1"))
+        ad.TextBox_Wert.Text = "abc"
+        Dim verlassen As New ComponentModel.CancelEventArgs()
+        Ausloesen(ad.TextBox_Wert, "OnValidating", verlassen)
+        Assert.True(verlassen.Cancel)
 
         ' opened anew on the same tab, the grid shows the stored value
         ad = Wiederoeffnen(hf)
@@ -77,6 +98,16 @@ Public Class AutomatendefinitionTests
         Assert.Equal({"Ovomaltine", "120"}, {ad.DataGrid_Produktmotor.Rows(2).Cells("PM_Motor").Value.ToString(), ad.DataGrid_Produktmotor.Rows(2).Cells("PM_Massenstrom").Value.ToString()})
         Assert.Equal({"Schokolade", "V3"}, {ad.DataGrid_Mixer.Rows(2).Cells("MI_1").Value.ToString(), ad.DataGrid_Mixer.Rows(2).Cells("MI_VH").Value.ToString()})
     End Sub
+
+    ''' <summary>
+    ''' Ends a cell's edit with the typed text as Windows does: CellValidating gets the text itself.
+    ''' (Mono parses the text first and stops one that is no number before the event.)
+    ''' </summary>
+    Private Function Pruefen(grid As DataGridView, zeile As Integer, spalte As String, text As String) As DataGridViewCellValidatingEventArgs
+        Dim e As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {grid.Columns(spalte).Index, zeile, text}, Nothing), DataGridViewCellValidatingEventArgs)
+        Ausloesen(grid, "OnCellValidating", e)
+        Return e
+    End Function
 
     ''' <summary>Opens another screen, then the machine definition again, as Hauptform builds it anew.</summary>
     Private Function Wiederoeffnen(hf As Hauptform) As Automaten_Definition

@@ -123,6 +123,15 @@ Public Class TouchscreenTests
         Dim meldungen As List(Of String) = MitDialogen(Sub() Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter)))
         Assert.Equal({String.Format(KonfText(175), "0", "10")}, meldungen)
         Assert.Equal("7", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 97"))
+        ' a blank or letters are refused without a message: Enter stores nothing, leaving the box is
+        ' held up
+        ts.TextBox_Wert.Text = ""
+        Assert.Empty(MitDialogen(Sub() Ausloesen(ts.TextBox_Wert, "OnKeyDown", New KeyEventArgs(Keys.Enter))))
+        Assert.Equal("7", Sql(BrauG3, "SELECT ParVal FROM T_Par WHERE ParNb = 97"))
+        ts.TextBox_Wert.Text = "abc"
+        Dim verlassen As New ComponentModel.CancelEventArgs()
+        Ausloesen(ts.TextBox_Wert, "OnValidating", verlassen)
+        Assert.True(verlassen.Cancel)
     End Sub
 
     <Fact>
