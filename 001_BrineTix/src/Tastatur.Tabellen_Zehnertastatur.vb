@@ -425,9 +425,10 @@ Partial Public Class Tastatur
     Private Sub DataGrid_Zehner_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGrid_Zehner.CellValidating
 
         If e.ColumnIndex = DataGrid_Zehner.Columns("Z_Sugar").Index Or e.ColumnIndex = DataGrid_Zehner.Columns("Z_Milk").Index Or e.ColumnIndex = DataGrid_Zehner.Columns("Z_Coffee").Index Then
-            ' Percentages from 0 to 200 are accepted. Cancel keeps the user in the cell, and text
-            ' 175 takes the two bounds as {0} and {1}.
-            If (e.FormattedValue < 0) Or (e.FormattedValue > 200) Then
+            ' Percentages from 0 to 200 are accepted, and text that is no number is refused the
+            ' same way. Cancel keeps the user in the cell, and text 175 takes the two bounds as {0}
+            ' and {1}.
+            If Not IsNumeric(e.FormattedValue) OrElse ((e.FormattedValue < 0) Or (e.FormattedValue > 200)) Then
                 MsgBox(String.Format(gKonfTexteTable.Rows(175)(gLangString).ToString, "0", "200"), MsgBoxStyle.Critical, gKonfTexteTable.Rows(158)(gLangString).ToString)
                 ' Mono validates the cell again once the form is active after the box, so the
                 ' stored value is put back and the message comes once.
