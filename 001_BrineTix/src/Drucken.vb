@@ -778,7 +778,7 @@ Module Drucken
             zr_KopfTabelle = fLoad_DosView(gProdseqAdapter.GetRowsByProdNbAndDosNb(gProdNb, k))
             gYPoint = fPrintDataGrid(g, gDosDataView, zr_KopfTabelle.Table, gXPoint, gYPoint, gColumnWidth, gBold_8, gRegular_8, 0) + 2 * gYZeile
             ' Überlauferkennung
-            If j + 1 < gDosageAdapter.GetCountOfRowsByProdNb(gProdNb) Then
+            If j < l Then
                 k = gDosageAdapter.GetRowsByProdNb(gProdNb).Rows(j + 1).Item("DosNb")
                 Zeilen = gProdseqAdapter.GetCountOfRowsByProdNbAndDosNb(gProdNb, k).Value
                 ' The next dosage in the list must fit: its sequence rows times gYZeile, plus one
