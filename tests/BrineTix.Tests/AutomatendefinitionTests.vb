@@ -99,16 +99,6 @@ Public Class AutomatendefinitionTests
         Assert.Equal({"Schokolade", "V3"}, {ad.DataGrid_Mixer.Rows(2).Cells("MI_1").Value.ToString(), ad.DataGrid_Mixer.Rows(2).Cells("MI_VH").Value.ToString()})
     End Sub
 
-    ''' <summary>
-    ''' Ends a cell's edit with the typed text as Windows does: CellValidating gets the text itself.
-    ''' (Mono parses the text first and stops one that is no number before the event.)
-    ''' </summary>
-    Private Function Pruefen(grid As DataGridView, zeile As Integer, spalte As String, text As String) As DataGridViewCellValidatingEventArgs
-        Dim e As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {grid.Columns(spalte).Index, zeile, text}, Nothing), DataGridViewCellValidatingEventArgs)
-        Ausloesen(grid, "OnCellValidating", e)
-        Return e
-    End Function
-
     ''' <summary>Opens another screen, then the machine definition again, as Hauptform builds it anew.</summary>
     Private Function Wiederoeffnen(hf As Hauptform) As Automaten_Definition
         hf.MenuButton2.PerformClick()

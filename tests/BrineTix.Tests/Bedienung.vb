@@ -53,6 +53,16 @@ Module Bedienung
         m.Invoke(c, {e})
     End Sub
 
+    ''' <summary>
+    ''' Ends a cell's edit with the typed text as Windows does: CellValidating gets the text itself.
+    ''' (Mono parses the text first and stops one that is no number before the event.)
+    ''' </summary>
+    Function Pruefen(grid As DataGridView, zeile As Integer, spalte As String, text As String) As DataGridViewCellValidatingEventArgs
+        Dim e As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {grid.Columns(spalte).Index, zeile, text}, Nothing), DataGridViewCellValidatingEventArgs)
+        Ausloesen(grid, "OnCellValidating", e)
+        Return e
+    End Function
+
     ''' <summary>Releases a key on a control (KeyUp), as after the user pressed it.</summary>
     Sub Taste(c As Control, taste As Keys)
         Ausloesen(c, "OnKeyUp", New KeyEventArgs(taste))

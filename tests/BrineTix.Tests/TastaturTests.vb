@@ -23,6 +23,11 @@ Public Class TastaturTests
         ' key 1 takes a sugar dose of 80; 250 % milk on key 2 is refused with message 175, once: after
         ' the box Mono activates the form again, and the grid's Leave ends the edit once more
         Bearbeite(t.DataGrid_Zehner, 0, "Z_Sugar", "80")
+        ' a cleared coffee percentage, handed to the check as text as Windows does, is refused with the
+        ' same message
+        Dim leer As List(Of String) = MitDialogen(Sub() Pruefen(t.DataGrid_Zehner, 2, "Z_Coffee", ""))
+        Assert.Equal({String.Format(KonfText(175), "0", "200")}, leer)
+        Assert.Equal("100", Sql(BrauG3, "SELECT Coffee FROM T_Tastaturen WHERE ""Key"" = 3"))
         Dim meldungen As List(Of String) = MitDialogen(
             Sub()
                 Bearbeite(t.DataGrid_Zehner, 1, "Z_Milk", "250")
