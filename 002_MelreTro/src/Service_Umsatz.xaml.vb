@@ -334,9 +334,9 @@ Public Class Service_Umsatz
         ' handled.
         If sender.GetType = GetType(TextBox) Then
             If CType(sender, TextBox).Equals(TextBox_Passwort) Then
-                ' Only one fixed result string moves on to reading. Any other input puts the error
-                ' text in the box and stays in Passwort.
-                If Result = "0000" Then
+                ' Only the PIN of the setting Umsatz_Pin (default 0000) moves on to reading. Any other
+                ' input puts the error text in the box and stays in Passwort.
+                If Result = My.Settings.Umsatz_Pin Then
 
                     SetState(eState.Auslesen)
                     ' The state is set first, so the wait display is visible while the file is

@@ -116,6 +116,15 @@ Namespace My
                 Return CType(Me("Stream_Quelle_Adresse"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0000")>  _
+        Public ReadOnly Property Umsatz_Pin() As String
+            Get
+                Return CType(Me("Umsatz_Pin"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
